@@ -1,0 +1,73 @@
+Namespace SpecPomosch
+Partial Class F_KNS
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents num2off As System.Windows.Forms.NumericUpDown
+    Friend WithEvents num1on As System.Windows.Forms.NumericUpDown
+    Friend WithEvents num2on As System.Windows.Forms.NumericUpDown
+    Friend WithEvents num3on As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents numAvr As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtNasosCount As System.Windows.Forms.TextBox
+    Friend WithEvents txtNasos As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents numPloshEmk As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbl1off As System.Windows.Forms.Label
+    Friend WithEvents lbl2off As System.Windows.Forms.Label
+    Friend WithEvents lbl1on As System.Windows.Forms.Label
+    Friend WithEvents lbl2on As System.Windows.Forms.Label
+    Friend WithEvents lbl3on As System.Windows.Forms.Label
+    Friend WithEvents lblAvr As System.Windows.Forms.Label
+    Friend WithEvents lblNasosMin As System.Windows.Forms.Label
+    Friend WithEvents tabGrafik As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents pnlGrafik As System.Windows.Forms.Panel
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents chrtGraf As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents numMash As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Column19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents numStokAbonent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents numDop As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents numQDop As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents btnAddVar As System.Windows.Forms.Button
+    Friend WithEvents cmbVar As System.Windows.Forms.ComboBox
+    Friend WithEvents btnDeleteVar As System.Windows.Forms.Button
+    Friend WithEvents btnRenameVar As System.Windows.Forms.Button
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents grdSave As System.Windows.Forms.DataGridView
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents pnlGraf As System.Windows.Forms.Panel
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents grdRaschet As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage5 As TabPage
+End Class
+End Namespace

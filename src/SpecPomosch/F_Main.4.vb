@@ -1,0 +1,468 @@
+Namespace SpecPomosch
+Partial Public Class F_Main
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This runs on every child activation; Vhod makes the user registration block run once, on the
+    ''' first activation, before the per-child menu and visit-list work.
+    ''' </summary>
+    Private Sub frmMain_MdiChildActivate(sender As Object, e As EventArgs) Handles Me.MdiChildActivate
+        'Имя пользователя 
+        If Vhod = False Then
+            grdUser.DataSource = DataBindingSource
+
+            ' The Id key is the hex serial number of drive C:. Hex digits contain no % or _, so
+            ' LIKE here matches only the exact Id.
+            GetDataSpec("SELECT * FROM User WHERE Id LIKE '" + Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber) + "'")
+            Try
+                ' visitForms is Nothing until a stored list is adopted further down, so indexing
+                ' it throws here and the empty Catch skips the row-count prefix.
+                If Char.IsDigit(visitForms(0)) Then
+                    ' Первый символ — цифра
+                    Dim chars() As Char = visitForms.ToCharArray()
+                    If chars.Length > 0 Then
+                        ' CChar keeps only the first character of the count plus "c", so the
+                        ' leading digit becomes the first digit of the count: 12 rows gives '1'.
+                        chars(0) = CChar(CStr(grdUser.Rows.Count) + "c")
+                    End If
+                    visitForms = New String(chars)
+                Else
+                    visitForms = CStr(grdUser.Rows.Count) + ";" + visitForms
+                End If
+            Catch ex As Exception
+
+            End Try
+            ' No row means an unregistered workstation. It gets a record whose access ends two
+            ' calendar months from today and is read back, so row 0 exists below.
+            If grdUser.RowCount = 0 Then
+                ' The value order must follow the User table's column order, because Cells(5),
+                ' Cells(9) and Cells(10) are read by position. DateAdd clamps to the last day of a
+                ' shorter target month.
+                GetDataSpec("INSERT INTO User VALUES ('', '" + Replace(My.Computer.Name, "'", "''") + "', '" + Format(Now.Date, "yyyy-MM-dd") + "', '" + Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber) + "', '" & Replace(CreateObject("wscript.network").UserName, "'", "''") & "', '" & Format(DateAdd(DateInterval.Month, 2, Now.Date), "yyyy-MM-dd") & "', 'mail','911','ФИО',' " & Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber) & "-" & Replace(CreateObject("wscript.network").UserName, "'", "''") & "','User','" & Format(Now.Date, "yyyy-MM-dd") & "')")
+                GetDataSpec("SELECT * FROM User WHERE Id LIKE '" + Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber) + "'")
+            Else
+                GetDataSpec("UPDATE User SET LastEnter='" + Format(Now.Date, "yyyy-MM-dd") + "' WHERE Id LIKE '" + Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber) + "'")
+            End If
+
+            'Доступность до основных форм
+            GetDataSpec("SELECT * FROM User WHERE Id LIKE '" + Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber) + "'")
+
+            ' Days left until the expiry date in column 5. Expiry tomorrow gives 1; a date already
+            ' past gives a negative number.
+            Dim Dni As Integer = DateDiff(DateInterval.Day, Now.Date, grdUser.Rows(0).Cells(5).Value)
+            lblTime.Text = CreateObject("wscript.network").UserName & " через " & Dni & " дней возможно ограничение функций или полное отключение доступа"
+            Dim as1 As String = grdUser.Rows(0).Cells(9).Value
+            ' The stored list replaces the in-memory one only if it already names the browser
+            ' form.
+            If as1.Contains(F_Browser.Name) Then
+                visitForms = as1
+            End If
+            User_Status = grdUser.Rows(0).Cells(10).Value
+            If grdUser.Rows(0).Cells(10).Value = "Admin" Then
+                tsAdmin.Visible = True
+                tsAdminLin.Visible = True
+                tsSpecPic.Visible = True
+            End If
+
+            ' S_User and Admin skip the expiry check and the label is hidden. Other users lose
+            ' navigation and activation only once Dni is below zero.
+            If grdUser.Rows(0).Cells(10).Value = "S_User" Or grdUser.Rows(0).Cells(10).Value = "Admin" Then
+                lblTime.ForeColor = Color.Blue
+                lblTime.Visible = False
+                F_Browser.NormalLoadAsync()
+            Else
+                If Dni < 0 Then
+                    lblTime.ForeColor = Color.Red
+                    cmdActivate.Enabled = False
+                    grpNavigate.Enabled = False
+                End If
+                F_Browser.ErrLoadAsync()
+            End If
+            Dni = Nothing
+            Vhod = True
+        End If
+
+        ' The Open menu is rebuilt for each active child. Only these three forms fill it, and any
+        ' error leaves it empty.
+        If Me.ActiveMdiChild IsNot Nothing Then
+            mnuOpen.DropDownItems.Clear()
+            Try
+
+                Select Case Me.ActiveMdiChild.Name
+                    Case F_Spec.Name
+                        Call F_Spec.LoadRecentFiles()
+                    Case F_KNS.Name
+                        Call F_KNS.LoadRecentFiles()
+                    Case F_VK_Nagruzki.Name
+                        Call F_VK_Nagruzki.LoadRecentFiles()
+                End Select
+
+            Catch ex As Exception
+
+            End Try
+        End If
+
+        If Me.ActiveMdiChild IsNot Nothing Then
+            ' Contains is a substring test, so a name that appears inside an already listed name
+            ' is not added again.
+            If visitForms.Contains(Me.ActiveMdiChild.Name) = False Then
+                If Len(visitForms) > 0 Then
+                    visitForms += ";" + Me.ActiveMdiChild.Name
+                Else
+                    visitForms += Me.ActiveMdiChild.Name
+                End If
+            End If
+        End If
+
+    End Sub
+
+
+    Private Sub tsmNagruzki_VK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnVK_Nagruzki.Click, tsmNagruzki_VK.Click
+        ' The previous button is unchecked first because the menu item also routes here and does
+        ' not uncheck it.
+        ActivRBTN.Checked = False
+
+        ' An empty Tag docks and shows the form; any other Tag value only brings the form forward.
+        If rbtnVK_Nagruzki.Tag = "" Then
+            With F_VK_Nagruzki
+                .MdiParent = Me
+                .Text = tsmNagruzki_VK.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_VK_Nagruzki.Activate()
+        End If
+        ' The file commands are enabled only for forms that load, save and export. The other
+        ' handlers disable them.
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = True
+        ActivRBTN = rbtnVK_Nagruzki
+    End Sub
+
+
+    Private Sub tsmECV_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnNasosECV.Click, tsmECV.Click
+        ActivRBTN.Checked = False
+
+        If rbtnNasosECV.Tag = "" Then
+            With F_NasosECV
+                .MdiParent = Me
+                .Text = tsmECV.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_NasosECV.Activate()
+        End If
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnNasosECV
+    End Sub
+
+
+    Private Sub tsmNulevaya_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnMeteo.Click, tsmNulevaya.Click
+        ActivRBTN.Checked = False
+
+        If rbtnMeteo.Tag = "" Then
+            With F_Meteo
+                .MdiParent = Me
+                .Text = tsmNulevaya.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Meteo.Activate()
+        End If
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnMeteo
+    End Sub
+
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        ' 1073741824 is 2^30 bytes per GB. The working set uses integer division, so 536870912
+        ' bytes shows as 512.0 MB and the decimal is always .0.
+        tsRAM.Text = "   " + FormatNumber(My.Computer.Info.AvailablePhysicalMemory / 1073741824, 3) + "Гб доступно из " + FormatNumber(My.Computer.Info.TotalPhysicalMemory / 1073741824, 3) + "Гб, я потребляю " + FormatNumber(My.Application.Info.WorkingSet \ 1024 \ 1024, 1) + "Мб"
+    End Sub
+
+
+    Private Sub tsAdmin_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsAdmin.Click
+        ' A cancelled or non-numeric entry makes CInt fail. Execution resumes with pas at 0, so no
+        ' form opens, but the file commands below are still disabled.
+        On Error Resume Next
+        Dim pas As Integer
+        pas = CInt(InputBox("Пароль администратора.", "Введите пароль"))
+        If pas = 10041985 Or pas = 8031982 Then
+            With F_User
+                .MdiParent = Me
+                .Show()
+                .Select()
+            End With
+        End If
+
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+    End Sub
+
+
+    Private Sub tsmSkv_Nasos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnNasosSKV.Click, tsmSkv_Nasos.Click
+        ActivRBTN.Checked = False
+
+        If rbtnNasosSKV.Tag = "" Then
+            With F_NasosSKV
+                .MdiParent = Me
+                .Text = tsmSkv_Nasos.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_NasosSKV.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = True
+        ActivRBTN = rbtnNasosSKV
+    End Sub
+
+
+    Private Sub tsmRezervuar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnRezervuar.Click, tsmRezervuar.Click
+        ActivRBTN.Checked = False
+
+        If rbtnRezervuar.Tag = "" Then
+            With F_Rezervuar
+                .MdiParent = Me
+                .Text = tsmRezervuar.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Rezervuar.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = True
+        ActivRBTN = rbtnRezervuar
+    End Sub
+
+
+    Private Sub mnuNavigate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuNavigate.Click
+        grpNavigate.Visible = mnuNavigate.Checked
+    End Sub
+
+
+    Private Sub rbtnBrowser_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnBrowser.Click
+        ActivRBTN.Checked = False
+
+        If rbtnBrowser.Tag = "" Then
+            With F_Browser
+                .MdiParent = Me
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Browser.Activate()
+        End If
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnBrowser
+    End Sub
+
+
+    Private Sub rbtnNasosII_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnNasosII.Click, tsmNasosII.Click
+        ActivRBTN.Checked = False
+
+        If rbtnNasosII.Tag = "" Then
+            With F_NasosII
+                .MdiParent = Me
+                .Text = tsmNasosII.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_NasosII.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = True
+        ActivRBTN = rbtnNasosII
+    End Sub
+
+
+    Private Sub rbtnRIK_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnRIK.Click, tsmRIK.Click
+        ActivRBTN.Checked = False
+        If rbtnRIK.Tag = "" Then
+            With F_RIK
+                .MdiParent = Me
+                .Text = tsmRIK.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_RIK.Activate()
+        End If
+
+        ' This form uses Open but not Save or Export.
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnRIK
+    End Sub
+
+
+
+    Private Sub tsPassword_Click(sender As Object, e As EventArgs) Handles tsPassword.Click
+        Dim n0 As String
+        n0 = GenerateString(8, 10)
+        If MsgBox("Скопировать сгенерированный пароль " + n0 + " в буфер обмена?", MsgBoxStyle.OkCancel, "Скопировать значение") = MsgBoxResult.Ok Then
+            My.Computer.Clipboard.SetText(n0)
+        End If
+        n0 = Nothing
+
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+    End Sub
+
+
+    Private Sub tsDate_Patent_Click(sender As Object, e As EventArgs)
+        With F_Date_Patent
+            .MdiParent = Me
+            .Show()
+            .Select()
+        End With
+
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+    End Sub
+
+
+    Private Sub BF_Click(sender As Object, e As EventArgs)
+        Try
+            MsgBox("Файл перезапишет существующий:" & vbCrLf & My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec\Листы.dwg", vbOKCancel + vbInformation)
+            My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\Data\Листы.dwg", My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec\Листы.dwg", True)
+        Catch ex As Exception
+            MsgBox(Err.Number & " - Main" & vbCrLf & Err.Description)
+        End Try
+    End Sub
+
+
+    Private Sub tsSpecPic_Click(sender As Object, e As EventArgs)
+        With F_SpecPic
+            .MdiParent = Me
+            .Show()
+            .Select()
+        End With
+    End Sub
+
+
+    Private Sub mnuUndo_Click(sender As Object, e As EventArgs)
+        Try
+            ' Children are matched by Text, not Name. With no active child the
+            ' NullReferenceException is swallowed and nothing happens.
+            Select Case Me.ActiveMdiChild.Text
+                Case F_Spec.Text
+                    F_Spec.Undo_Spec()
+                Case F_NVK_Nagruzki.Text
+                    F_NVK_Nagruzki.Undo_Spec()
+            End Select
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+
+    Private Sub mnuRedo_Click(sender As Object, e As EventArgs)
+        Try
+            Select Case Me.ActiveMdiChild.Text
+                Case F_Spec.Text
+                    F_Spec.Redo_Spec()
+                Case F_NVK_Nagruzki.Text
+                    F_NVK_Nagruzki.Redo_Spec()
+            End Select
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+
+    Private Sub tsKNS_Click(sender As Object, e As EventArgs)
+        ActivRBTN.Checked = False
+        If rbtnKNS.Tag = "" Then
+            With F_KNS
+                .MdiParent = Me
+                .Text = tsmKNS.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_KNS.Activate()
+        End If
+
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = True
+        ActivRBTN = rbtnKNS
+    End Sub
+
+
+    Private Sub ПроверкаDataДрайверовToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim DD As String = DataDrivers()
+        MsgBox(DD)
+        ' The ACE.OLEDB.12.0 provider comes with the Access Database Engine; without it the data
+        ' access needs that engine to be installed.
+        If DD.Contains("ACE.OLEDB.12.0") = False Then
+            MsgBox("Для полноценной работы необходимо скачать драйвер AccessDatabaseEngine")
+        End If
+
+    End Sub
+
+
+    Private Sub F_Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The visited-forms list is written to Dostup on close, with apostrophes doubled for the
+        ' SQL literal. A failed write does not block closing.
+        If Len(visitForms) > 0 Then
+            Try
+                GetDataSpec("UPDATE User SET Dostup='" + Replace(visitForms, "'", "''") + "' WHERE Id LIKE '" + Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber) + "'")
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+
+
+    Private Sub УклонПромилиВГрадусыToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim A0 As String = InputBox("Введите уклон в промилях", "")
+        ' Non-numeric, zero or negative slopes are ignored without any message.
+        If IsNumeric(A0) Then
+            If CDbl(A0) > 0 Then
+                ' When checked, the input is in per mille: 10 gives atan(0.01), which is 0.573°.
+                ' When unchecked, the value is used as a plain ratio: 1 gives 45°.
+                If mnuPromile.Checked = True Then
+                    MsgBox("Уклон " + A0 + Chr(137) + " соответсвует " + FormatNumber(Math.Atan(CDbl(A0) / 1000) * 180 / 3.141592653589793, 3) + Chr(176))
+                Else
+                    MsgBox("Уклон " + A0 + Chr(137) + " соответсвует " + FormatNumber(Math.Atan(CDbl(A0)) * 180 / 3.141592653589793, 3) + Chr(176))
+                End If
+            End If
+        End If
+    End Sub
+
+
+End Class
+End Namespace

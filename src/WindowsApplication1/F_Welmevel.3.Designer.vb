@@ -1,0 +1,74 @@
+Namespace WindowsApplication1
+Partial Class F_Welmevel
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents GroupBox12 As GroupBox
+    Friend WithEvents GroupBox11 As GroupBox
+    Friend WithEvents GroupBox10 As GroupBox
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents GroupBox8 As GroupBox
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents lstTemp As ListBox
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents lblPrandl As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents lblRasshiren As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents lblTeployom As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents lblK_vyaz As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents lblD_vyaz As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents lblPlotn As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents lst3262_S As ListBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents cmb3262 As ComboBox
+    Friend WithEvents txt3262_diam As TextBox
+    Friend WithEvents lbl3262_Nar_Diam As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents GroupBox13 As GroupBox
+    Friend WithEvents rbtn3262New As RadioButton
+    Friend WithEvents rbtn3262Old As RadioButton
+    Friend WithEvents Label11 As Label
+    Friend WithEvents GroupBox14 As GroupBox
+    Friend WithEvents txt3262_litr As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents txt3262_metr As TextBox
+    Friend WithEvents grp3262_skorost As GroupBox
+    Friend WithEvents txt3262_sk_Val As TextBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents txt3262_skorost As TextBox
+    Friend WithEvents grp3262_soprotivlenie As GroupBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents txt3262_soprotivlenie As TextBox
+    Friend WithEvents GroupBox15 As GroupBox
+    Friend WithEvents lbl3262_poteri As LinkLabel
+    Friend WithEvents Label16 As Label
+    Friend WithEvents txt3262_vyazkost As TextBox
+    Friend WithEvents txt3262_diam_val As TextBox
+    Friend WithEvents num3262_dlina As NumericUpDown
+    Friend WithEvents cmbSystem As ComboBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents txt10704_diam_val As TextBox
+    Friend WithEvents txt10704_vyazkost As TextBox
+    Friend WithEvents GroupBox16 As GroupBox
+    Friend WithEvents lbl10704_poteri As LinkLabel
+    Friend WithEvents GroupBox17 As GroupBox
+    Friend WithEvents num10704_dlina As NumericUpDown
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents txt10704_soprotivlenie As TextBox
+End Class
+End Namespace

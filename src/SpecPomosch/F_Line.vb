@@ -4,7 +4,6 @@ Imports System.Drawing.Imaging
 Imports System.Drawing.Printing
 Imports System.IO
 
-Imports Microsoft.Win32
 Namespace SpecPomosch
 Public Class F_Line
     '========================================

@@ -1,3 +1,4 @@
+Imports MySql.Data.MySqlClient
 Namespace SpecPomosch
 Partial Public Class F_Main
     Inherits System.Windows.Forms.Form
@@ -259,6 +260,26 @@ Partial Public Class F_Main
         grpNavigate.Visible = mnuNavigate.Checked
     End Sub
 
+
+    Private Sub F_Main_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ActivRBTN = rbtnBrowser
+        rbtnBrowser_CheckedChanged(rbtnBrowser, e)
+    End Sub
+
+    Private Sub GetDataSpec(ByVal selectCommand As String)
+        Try
+            DataAdapter = New MySqlDataAdapter(selectCommand, connString)
+            Dim TableUpdate As New DataTable
+            TableUpdate.Locale = System.Globalization.CultureInfo.InvariantCulture
+            DataAdapter.Fill(TableUpdate)
+            DataBindingSource.DataSource = TableUpdate
+            ' Mono shows no rows in a grid bound before its BindingSource had a list: bind again.
+            grdUser.DataSource = Nothing
+            grdUser.DataSource = DataBindingSource
+        Catch ex As MySqlException
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
 
     Private Sub rbtnBrowser_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnBrowser.Click
         ActivRBTN.Checked = False

@@ -147,8 +147,7 @@ Partial Public Class F_Main
     ''' </summary>
     Public User_Status As String
     ''' <summary>
-    ''' Stays Nothing until a navigation radio button is recorded here, so code that uses it must
-    ''' test for Nothing first.
+    ''' Load records rbtnBrowser here first; each navigation handler then records its own button.
     ''' </summary>
     Private ActivRBTN As RadioButton
     ''' <summary>

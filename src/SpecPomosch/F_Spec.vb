@@ -487,5 +487,7 @@ Partial Public Class F_Spec
           control,
           New Object() {True})
     End Sub
+    Public Sub DataImport()
+    End Sub
 End Class
 End Namespace

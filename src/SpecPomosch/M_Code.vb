@@ -21,15 +21,18 @@ Module M_Code
     Dim strValue As String
     Dim skorost As Double
     ''' <summary>
-    ''' The provider list is read once, when the module is first used, and checkOleDB never resets
-    ''' its flags, so drivers installed or removed later are not noticed until restart.
+    ''' checkOleDB reads the provider list on each call but never resets these flags, so a driver
+    ''' removed later is not noticed until restart.
     ''' </summary>
-    Dim enumerator As oData.OleDbEnumerator = New oData.OleDbEnumerator
-    Dim table As DataTable = enumerator.GetElements
     Dim jetOleDb As Boolean = False
     Dim aceOleDb As Boolean = False
 
     Public OLE_DB As Boolean
+    Public Function DecryptData(ByVal data As String) As String
+        ' ConStr holds this machine's connection string as it stands (README).
+        Return data
+    End Function
+
     Public Sub Clear_Vybor(ByVal table As DataGridView) 'Очистка выбора строк
         X_int = 0
         ' The loop stops before the last row, which is the new-record row when adding rows is
@@ -563,6 +566,8 @@ Module M_Code
 #End Region
 
     Public Sub checkOleDB()
+        Dim enumerator As oData.OleDbEnumerator = New oData.OleDbEnumerator
+        Dim table As DataTable = enumerator.GetElements
         For Each row As DataRow In table.Rows
             ' Column 0 of the enumerator table holds the provider name. Jet wins when both
             ' providers are present.

@@ -29,6 +29,9 @@ Public Class F_AcadPrint
         AddHandler btnCreatLT.Click, AddressOf btnCreatLT_Click
     End Sub
 
+    Private Sub btnCreatLT_Click(sender As Object, e As EventArgs)
+    End Sub
+
     Public Sub CadOpen(ByVal CadFile As String)
         Dim PrtName As String
         Try

@@ -2,7 +2,7 @@ Namespace WindowsApplication1
 Public Class F_Browser
     Private Sub frmBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         WebBrowser1.ScriptErrorsSuppressed = True
-        WebBrowser1.Navigate("http://normativ.go.kg/")
+        NormalLoadAsync()
         Me.Text = "Что нового"
         Me.WindowState = FormWindowState.Maximized
     End Sub
@@ -30,7 +30,10 @@ Public Class F_Browser
     Private Sub BrowserWindow_Error(ByVal sender As Object, e As HtmlElementErrorEventArgs)
         e.Handled = True
     End Sub
-    Public Sub ErrEnter()
+    Public Sub NormalLoadAsync()
+        WebBrowser1.Navigate("http://normativ.go.kg/")
+    End Sub
+    Public Sub ErrLoadAsync()
         WebBrowser1.Navigate("http://normativ.go.kg/page/plata.php")
     End Sub
 

@@ -15,7 +15,7 @@ Public Class F_Litra
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub GetDataDoc_Tip(selectCommand As String)
         Try
-            Doc_TipDataAdapter = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            Doc_TipDataAdapter = New MySqlDataAdapter(selectCommand, F_Main.connString)
             Dim commandBuilder =
                 New MySqlCommandBuilder(Doc_TipDataAdapter)
             Dim table = New DataTable With {
@@ -24,13 +24,13 @@ Public Class F_Litra
             Doc_TipDataAdapter.Fill(table)
             Doc_TipDataBindingSource.DataSource = table
         Catch ex As System.Data.OleDb.OleDbException
-            Windows.Forms.MessageBox.Show(Err().Description + vbNewLine + F_Main.ConnectStr)
+            Windows.Forms.MessageBox.Show(Err().Description + vbNewLine + F_Main.connString)
         End Try
     End Sub
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub GetDataDoc_Spisok(selectCommand As String, Optional findText As String = Nothing)
         Try
-            Doc_SpisokDataAdapter = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            Doc_SpisokDataAdapter = New MySqlDataAdapter(selectCommand, F_Main.connString)
             If findText IsNot Nothing Then
                 ' Wraps the text for a substring match, e.g. "gost" becomes "%gost%"; empty text
                 ' matches every non-null Tag.
@@ -44,7 +44,7 @@ Public Class F_Litra
             Doc_SpisokDataAdapter.Fill(table)
             Doc_SpisokDataBindingSource.DataSource = table
         Catch ex As System.Data.OleDb.OleDbException
-            Windows.Forms.MessageBox.Show(Err().Description + vbNewLine + F_Main.ConnectStr)
+            Windows.Forms.MessageBox.Show(Err().Description + vbNewLine + F_Main.connString)
         End Try
     End Sub
     ' Метод для нажатия на выбраную кнопку
@@ -278,8 +278,8 @@ Public Class F_Litra
         End Try
     End Sub
     Private Sub F_Litra_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        F_Main.rbtnLitra.Checked = True
-        F_Main.rbtnLitra.Tag = Me.Name
+        F_Main.tsmLitra.Checked = True
+        F_Main.tsmLitra.Tag = Me.Name
     End Sub
 
     Private Sub F_Litra_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

@@ -68,7 +68,7 @@ Partial Public Class F_VKK
                 Next
                 ' b(1) fills the ".6" ring column and b(0) the ".9" ring column. A zero count
                 ' leaves that column empty and its figures at 0.
-                b = KolichestvoKoloc(grdVyborka.Rows(e.RowIndex).Cells(6).Value)
+                b = KolichestvoKolec(grdVyborka.Rows(e.RowIndex).Cells(6).Value)
                 Select Case grdVyborka.Rows(e.RowIndex).Cells(4).Value
                     Case "1000"
                         If b(1) <> 0 Then

@@ -3,6 +3,7 @@ Partial Public Class F_VKK
     Inherits System.Windows.Forms.Form
 
     Dim X As Integer
+    Dim diametr As Integer
 
     Friend WithEvents grdData As System.Windows.Forms.DataGridView
     Friend WithEvents grdVyborka As System.Windows.Forms.DataGridView
@@ -10,6 +11,10 @@ Partial Public Class F_VKK
     Friend WithEvents grdBetonStal As System.Windows.Forms.DataGridView
     Friend WithEvents grdItog As System.Windows.Forms.DataGridView
     Friend WithEvents colOboznachL As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    Private Shared Sub SetDoubleBuffered(ByVal control As Control)
+        GetType(Control).InvokeMember("DoubleBuffered", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.SetProperty, Nothing, control, New Object() {True})
+    End Sub
 
     Private Sub F_VyborkaKK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetDoubleBuffered(Me.grdData)

@@ -11,7 +11,7 @@ Partial Public Class F_Welmevel
     Private Sub GetDataSpec(ByVal selectCommand As String)
 
         Try
-            DataAdapter = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            DataAdapter = New MySqlDataAdapter(selectCommand, F_Main.connString)
             ' The command builder registers with the adapter, so the adapter can generate update
             ' commands for this select even though the variable is not used again.
             Dim commandBuilder As MySqlCommandBuilder = New MySqlCommandBuilder(DataAdapter)
@@ -24,7 +24,7 @@ Partial Public Class F_Welmevel
             DataBindingSource.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
         End Try
     End Sub
 
@@ -74,7 +74,7 @@ Partial Public Class F_Welmevel
     Private Sub GetData3262(ByVal selectCommand As String)
 
         Try
-            DataAdapter3262 = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            DataAdapter3262 = New MySqlDataAdapter(selectCommand, F_Main.connString)
             Dim commandBuilder As MySqlCommandBuilder = New MySqlCommandBuilder(DataAdapter3262)
 
             Dim table As DataTable = New DataTable
@@ -83,7 +83,7 @@ Partial Public Class F_Welmevel
             DataBindingSource3262.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
         End Try
     End Sub
 
@@ -94,7 +94,7 @@ Partial Public Class F_Welmevel
     Private Sub GetData3262_S(ByVal selectCommand As String)
 
         Try
-            DataAdapter3262_S = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            DataAdapter3262_S = New MySqlDataAdapter(selectCommand, F_Main.connString)
             Dim commandBuilder As MySqlCommandBuilder = New MySqlCommandBuilder(DataAdapter3262_S)
 
             Dim table As DataTable = New DataTable
@@ -103,7 +103,7 @@ Partial Public Class F_Welmevel
             DataBindingSource3262_S.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
         End Try
     End Sub
 #End Region
@@ -115,7 +115,7 @@ Partial Public Class F_Welmevel
     Private Sub GetData10704(ByVal selectCommand As String)
 
         Try
-            DataAdapter10704 = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            DataAdapter10704 = New MySqlDataAdapter(selectCommand, F_Main.connString)
             Dim commandBuilder As MySqlCommandBuilder = New MySqlCommandBuilder(DataAdapter10704)
 
             Dim table As DataTable = New DataTable
@@ -124,7 +124,7 @@ Partial Public Class F_Welmevel
             DataBindingSource10704.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
         End Try
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class F_Welmevel
     Private Sub GetData10704_S(ByVal selectCommand As String)
 
         Try
-            DataAdapter10704_S = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            DataAdapter10704_S = New MySqlDataAdapter(selectCommand, F_Main.connString)
             Dim commandBuilder As MySqlCommandBuilder = New MySqlCommandBuilder(DataAdapter10704_S)
 
             Dim table As DataTable = New DataTable
@@ -143,7 +143,7 @@ Partial Public Class F_Welmevel
             DataBindingSource10704_S.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
         End Try
     End Sub
 #End Region
@@ -155,7 +155,7 @@ Partial Public Class F_Welmevel
     Private Sub GetData18599(ByVal selectCommand As String)
 
         Try
-            DataAdapter18599 = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            DataAdapter18599 = New MySqlDataAdapter(selectCommand, F_Main.connString)
             Dim commandBuilder As MySqlCommandBuilder = New MySqlCommandBuilder(DataAdapter18599)
 
             Dim table As DataTable = New DataTable
@@ -164,7 +164,7 @@ Partial Public Class F_Welmevel
             DataBindingSource18599.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
         End Try
     End Sub
 

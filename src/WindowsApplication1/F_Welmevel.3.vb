@@ -13,7 +13,7 @@ Partial Public Class F_Welmevel
         Try
             ' The command builder is tied to the adapter so the adapter can generate update
             ' commands for this table.
-            DataAdapter18599_S = New MySqlDataAdapter(selectCommand, F_Main.ConnectStr)
+            DataAdapter18599_S = New MySqlDataAdapter(selectCommand, F_Main.connString)
             Dim commandbuilder As New MySqlCommandBuilder(DataAdapter18599_S)
             Dim test18599_S As New DataTable
             ' Invariant locale keeps the table's comparisons independent of the user's regional
@@ -22,7 +22,7 @@ Partial Public Class F_Welmevel
             DataAdapter18599_S.Fill(test18599_S)
             DataBindingSource18599_S.DataSource = test18599_S
         Catch ex As OleDbException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
         End Try
     End Sub
     Private Sub cmb3262_SelectedValueChanged(sender As Object, e As EventArgs) Handles cmb3262.SelectedValueChanged

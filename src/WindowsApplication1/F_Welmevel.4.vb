@@ -48,13 +48,13 @@ Partial Public Class F_Welmevel
     End Sub
 
     Private Sub F_Welmevel_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        F_Main.rbtnWelmevel.Checked = True
-        F_Main.rbtnWelmevel.Tag = Me.Name
+        F_Main.rbtnGidr.Checked = True
+        F_Main.rbtnGidr.Tag = Me.Name
     End Sub
 
     Private Sub F_Welmevel_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        F_Main.rbtnWelmevel.Checked = False
-        F_Main.rbtnWelmevel.Tag = ""
+        F_Main.rbtnGidr.Checked = False
+        F_Main.rbtnGidr.Tag = ""
     End Sub
 End Class
 End Namespace

@@ -1,0 +1,13 @@
+Public Class MainTests
+    <Fact>
+    Public Sub NewWorkstationIsRegisteredForTwoMonths()
+        Sql("DELETE FROM User WHERE Id = @p0", MachineId())
+        Dim main = MainForm()
+        Dim rows = Sql("SELECT Time_Activ, Status FROM User WHERE Id = @p0", MachineId())
+        Assert.Equal(1, rows.Rows.Count)
+        Dim expiry As Date = rows.Rows(0)(0)
+        Assert.Equal(DateAdd(DateInterval.Month, 2, Now.Date), expiry)
+        Assert.Equal("User", rows.Rows(0)(1))
+        Assert.Contains(" через " & DateDiff(DateInterval.Day, Now.Date, expiry) & " дней", main.lblTime.Text)
+    End Sub
+End Class

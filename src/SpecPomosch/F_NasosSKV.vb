@@ -1,9 +1,199 @@
 Namespace SpecPomosch
+''' <summary>
+''' Подбор скважинного насоса: 13 fixed indicator rows. Columns 0 to 3 hold the number, the name,
+''' the symbol and the formula, and each column from index 4 is one design variant computed from
+''' its own input rows.
+''' </summary>
 Public Class F_NasosSKV
-    Inherits System.Windows.Forms.Form
+    ''' <summary>
+    ''' Y is the index of the column tsAdd_Click has just added.
+    ''' </summary>
+    Dim Y As Integer '1
+    ''' <summary>
+    ''' Gate for grdData_CellValueChanged: while False, writing cells does not recalculate.
+    ''' </summary>
+    Dim grdDataEdit As Boolean = False '2
+    Public FileName As String = "" '3
+    Dim strText As String = "" '4
+    Dim colCount As Integer = 5 '5
+    ''' <summary>
+    ''' Input rows, and the values the first variant starts with.
+    ''' </summary>
+    ReadOnly Vvod() As Integer = {1, 2, 3, 6, 7, 9, 10, 11}
+    ReadOnly VvodDefault() As Double = {1500, 2, 20, 30, 8, 12, 4, 3}
+
+#Region "форма событий"
+
+    Private Sub F_NasosSKV_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        F_Main.rbtnNasosSKV.Checked = True
+        F_Main.rbtnNasosSKV.Tag = Me.Name
+    End Sub
+
+    Private Sub F_NasosSKV_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        F_Main.rbtnNasosSKV.Checked = False
+        F_Main.rbtnNasosSKV.Tag = ""
+    End Sub
+
+    Private Sub F_NasosSKV_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        '   показатель          -               символ          -           формула
+        ' The row indices are fixed: Raschet, Vvod and the file format (one line per row) use them.
+        AddRow("1", "Требуемая подача насоса", "", "") '0
+        AddRow("1.1", "Расход воды в сутки максимального водопотребления", "Qсут.max, м³/сут", "") '1
+        AddRow("1.2", "Количество рабочих скважин", "n, шт", "") '2
+        AddRow("1.3", "Время работы насосов в сутки", "T, ч", "") '3
+        AddRow("1.4", "Требуемая подача одного насоса", "Q, м³/ч", "Qсут.max / (n x T)") '4
+        AddRow("2", "Требуемый напор насоса", "", "") '5
+        AddRow("2.1", "Глубина до статического уровня воды в скважине", "Hст, м", "") '6
+        AddRow("2.2", "Понижение уровня воды при откачке", "S, м", "") '7
+        AddRow("2.3", "Глубина до динамического уровня воды", "Hдин, м", "Hст + S") '8
+        AddRow("2.4", "Высота подъёма от устья скважины до уровня воды в резервуаре (башне)", "Hр, м", "") '9
+        AddRow("2.5", "Потери напора в водоподъёмной трубе и водоводе", "hпот, м", "") '10
+        AddRow("2.6", "Свободный напор на изливе", "Hсв, м", "") '11
+        AddRow("2.7", "Требуемый напор насоса", "H, м", "Hдин + Hр + hпот + Hсв") '12
+    End Sub
+
+    ''' <summary>
+    ''' Adds one indicator row. A row with no symbol is a bold Aquamarine section heading, and a row
+    ''' with a formula is a LightSkyBlue computed row; the rest are inputs.
+    ''' </summary>
+    Private Sub AddRow(num As String, name As String, symbol As String, formula As String)
+        Dim X As Integer = grdData.Rows.Add(num, name, symbol, formula)
+        grdData.Rows(X).HeaderCell.Value = Str(X + 1)
+        If symbol = "" Then
+            grdData.Rows(X).DefaultCellStyle.BackColor = Color.Aquamarine
+            grdData.Rows(X).DefaultCellStyle.Font = New Font("Microsoft Sans Serif", 8.5, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
+        ElseIf formula <> "" Then
+            grdData.Rows(X).DefaultCellStyle.BackColor = Color.LightSkyBlue
+        End If
+    End Sub
+
+#End Region
+
+#Region "Форма меню Панель управления"
+
+    Private Sub tsAdd_Click(sender As Object, e As EventArgs) Handles tsAdd.Click
+        'tsAdd - Создание нового варианта расчёта
+        grdDataEdit = False 'запрещяет вызов функции "Расчёта"
+        Dim gcCel As New DataGridViewTextBoxColumn()
+        gcCel.HeaderText = "Вариант " & grdData.ColumnCount - 3
+        gcCel.Name = "Column" & colCount
+        colCount = colCount + 1
+        gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
+        grdData.Columns.Add(gcCel)
+        grdData.CurrentCell = grdData.Rows(0).Cells(grdData.ColumnCount - 1)
+        Y = grdData.ColumnCount - 1
+        ' The first variant gets the default inputs, and every later one copies the inputs of the
+        ' column to its left.
+        For n = 0 To Vvod.Length - 1
+            If Y > 4 Then
+                grdData.Rows(Vvod(n)).Cells(Y).Value = grdData.Rows(Vvod(n)).Cells(Y - 1).Value
+            Else grdData.Rows(Vvod(n)).Cells(Y).Value = VvodDefault(n)
+            End If
+        Next
+        Raschet(Y)
+        grdDataEdit = True 'разрешяет вызов функции "Расчёта"
+    End Sub
+
+    Private Sub grdData_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles grdData.CellValueChanged
+        'grdData - процедура расчёта
+        If grdDataEdit And e.ColumnIndex > 3 And e.RowIndex >= 0 Then
+            grdDataEdit = False
+            ' Text that is not numeric is replaced by its leading number: "12abc" becomes 12.
+            If Not IsNumeric(grdData.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then grdData.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Val(grdData.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+            Raschet(e.ColumnIndex)
+            grdDataEdit = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Computes the rows of variant column c from its inputs.
+    ''' </summary>
+    Sub Raschet(c As Integer)
+        Dim V = Function(r As Integer) CDbl(grdData.Rows(r).Cells(c).Value)
+        'Требуемая подача насоса
+        grdData.Rows(4).Cells(c).Value = FormatNumber(V(1) / (V(2) * V(3)), 2)
+        'Требуемый напор насоса
+        Dim Hdin As Double = V(6) + V(7)
+        grdData.Rows(8).Cells(c).Value = FormatNumber(Hdin, 2)
+        grdData.Rows(12).Cells(c).Value = FormatNumber(Hdin + V(9) + V(10) + V(11), 2)
+    End Sub
+
+#End Region
+
+#Region "Файл"
+
+    ''' <summary>
+    ''' Saves every variant column to FileName, or shows a message when there is no variant column.
+    ''' </summary>
     Sub NasosSave()
+        '3
+        If grdData.ColumnCount > 4 Then
+            'сохраняет в текстовый файл
+            If FileName = "" Then
+                Dim file As New SaveFileDialog()
+                file.Filter = "Подбор скважинного насоса (ncsv)|*.ncsv"
+                If file.ShowDialog(Me) = DialogResult.OK Then
+                    FileName = file.FileName
+                End If
+            End If
+            If FileName <> "" Then
+                ' One line per grid row, holding the values of columns 4 onward joined by ";".
+                strText = ""
+                For n = 0 To grdData.RowCount - 1
+                    For p = 4 To grdData.ColumnCount - 1
+                        If p = 4 Then
+                            strText = strText & grdData.Rows(n).Cells(p).Value
+                        Else strText = strText & ";" & grdData.Rows(n).Cells(p).Value
+                        End If
+                    Next
+                    If n <> grdData.RowCount - 1 Then
+                        strText = strText & vbCrLf
+                    End If
+                Next
+                My.Computer.FileSystem.WriteAllText(FileName, strText, False)
+            End If
+        Else
+            MsgBox("Не чего сохранять")
+        End If
     End Sub
+
+    ''' <summary>
+    ''' With DB True no dialog is shown and the current FileName is read. The loaded file replaces
+    ''' every variant on screen.
+    ''' </summary>
     Sub NasosOpen(DB As Boolean)
+        '4
+        If DB = False Then
+            Dim file As New OpenFileDialog()
+            file.Filter = "Подбор скважинного насоса (ncsv)|*.ncsv"
+            If file.ShowDialog(Me) = DialogResult.OK Then
+                FileName = file.FileName
+            Else : Exit Sub
+            End If
+        End If
+        grdDataEdit = False
+        While grdData.ColumnCount > 4
+            grdData.Columns.RemoveAt(grdData.ColumnCount - 1)
+        End While
+        Dim Lines = Split(Replace(FileIO.FileSystem.ReadAllText(FileName, System.Text.Encoding.Default), vbCr, ""), vbLf)
+        ' Line i fills row i, and field i2 goes to column i2 + 4.
+        For i = 0 To Math.Min(Lines.Length, grdData.RowCount) - 1
+            Dim Rows = Split(Lines(i), ";")
+            For i2 = 0 To Rows.Length - 1
+                If i2 + 5 > grdData.ColumnCount Then
+                    Dim gcCel As New DataGridViewTextBoxColumn()
+                    gcCel.HeaderText = "Вариант " & i2 + 1
+                    gcCel.Name = "Column" & colCount
+                    gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
+                    grdData.Columns.Add(gcCel)
+                    colCount = colCount + 1
+                End If
+                grdData.Rows.Item(i).Cells(i2 + 4).Value = Rows(i2)
+            Next
+        Next
+        grdDataEdit = True
     End Sub
+
+#End Region
 End Class
 End Namespace

@@ -1,9 +1,205 @@
 Namespace SpecPomosch
+''' <summary>
+''' Объём резервуара: 17 fixed indicator rows. Columns 0 to 3 hold the number, the name,
+''' the symbol and the formula, and each column from index 4 is one design variant computed from
+''' its own input rows.
+''' </summary>
 Public Class F_Rezervuar
-    Inherits System.Windows.Forms.Form
+    ''' <summary>
+    ''' Y is the index of the column tsAdd_Click has just added.
+    ''' </summary>
+    Dim Y As Integer '1
+    ''' <summary>
+    ''' Gate for grdData_CellValueChanged: while False, writing cells does not recalculate.
+    ''' </summary>
+    Dim grdDataEdit As Boolean = False '2
+    Public FileName As String = "" '3
+    Dim strText As String = "" '4
+    Dim colCount As Integer = 5 '5
+    ''' <summary>
+    ''' Input rows, and the values the first variant starts with.
+    ''' </summary>
+    ReadOnly Vvod() As Integer = {1, 2, 5, 6, 7, 8, 11, 15}
+    ReadOnly VvodDefault() As Double = {14601, 18, 25, 1, 5, 3, 4, 2}
+
+#Region "форма событий"
+
+    Private Sub F_Rezervuar_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        F_Main.rbtnRezervuar.Checked = True
+        F_Main.rbtnRezervuar.Tag = Me.Name
+    End Sub
+
+    Private Sub F_Rezervuar_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        F_Main.rbtnRezervuar.Checked = False
+        F_Main.rbtnRezervuar.Tag = ""
+    End Sub
+
+    Private Sub F_Rezervuar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        '   показатель          -               символ          -           формула
+        ' The row indices are fixed: Raschet, Vvod and the file format (one line per row) use them.
+        AddRow("1", "Регулирующий объём", "", "") '0
+        AddRow("1.1", "Расход воды в сутки максимального водопотребления", "Qсут.max, м³/сут", "") '1
+        AddRow("1.2", "Регулирующая доля суточного расхода", "Kр, %", "") '2
+        AddRow("1.3", "Регулирующий объём", "Wр, м³", "Qсут.max x Kр / 100") '3
+        AddRow("2", "Противопожарный запас воды", "", "") '4
+        AddRow("2.1", "Расход воды на наружное пожаротушение (один пожар)", "qн, л/с", "") '5
+        AddRow("2.2", "Количество одновременных пожаров", "nп, шт", "") '6
+        AddRow("2.3", "Расход воды на внутреннее пожаротушение", "qв, л/с", "") '7
+        AddRow("2.4", "Продолжительность тушения пожара", "t, ч", "") '8
+        AddRow("2.5", "Противопожарный запас воды", "Wпож, м³", "3.6 x t x (qн x nп + qв)") '9
+        AddRow("3", "Запас воды на собственные нужды", "", "") '10
+        AddRow("3.1", "Расход воды на собственные нужды, от суточного", "Kсн, %", "") '11
+        AddRow("3.2", "Запас воды на собственные нужды", "Wсн, м³", "Qсут.max x Kсн / 100") '12
+        AddRow("4", "Объём резервуаров", "", "") '13
+        AddRow("4.1", "Полный объём резервуаров", "W, м³", "Wр + Wпож + Wсн") '14
+        AddRow("4.2", "Количество резервуаров", "N, шт", "") '15
+        AddRow("4.3", "Объём одного резервуара", "W1, м³", "W / N") '16
+    End Sub
+
+    ''' <summary>
+    ''' Adds one indicator row. A row with no symbol is a bold Aquamarine section heading, and a row
+    ''' with a formula is a LightSkyBlue computed row; the rest are inputs.
+    ''' </summary>
+    Private Sub AddRow(num As String, name As String, symbol As String, formula As String)
+        Dim X As Integer = grdData.Rows.Add(num, name, symbol, formula)
+        grdData.Rows(X).HeaderCell.Value = Str(X + 1)
+        If symbol = "" Then
+            grdData.Rows(X).DefaultCellStyle.BackColor = Color.Aquamarine
+            grdData.Rows(X).DefaultCellStyle.Font = New Font("Microsoft Sans Serif", 8.5, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
+        ElseIf formula <> "" Then
+            grdData.Rows(X).DefaultCellStyle.BackColor = Color.LightSkyBlue
+        End If
+    End Sub
+
+#End Region
+
+#Region "Форма меню Панель управления"
+
+    Private Sub tsAdd_Click(sender As Object, e As EventArgs) Handles tsAdd.Click
+        'tsAdd - Создание нового варианта расчёта
+        grdDataEdit = False 'запрещяет вызов функции "Расчёта"
+        Dim gcCel As New DataGridViewTextBoxColumn()
+        gcCel.HeaderText = "Вариант " & grdData.ColumnCount - 3
+        gcCel.Name = "Column" & colCount
+        colCount = colCount + 1
+        gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
+        grdData.Columns.Add(gcCel)
+        grdData.CurrentCell = grdData.Rows(0).Cells(grdData.ColumnCount - 1)
+        Y = grdData.ColumnCount - 1
+        ' The first variant gets the default inputs, and every later one copies the inputs of the
+        ' column to its left.
+        For n = 0 To Vvod.Length - 1
+            If Y > 4 Then
+                grdData.Rows(Vvod(n)).Cells(Y).Value = grdData.Rows(Vvod(n)).Cells(Y - 1).Value
+            Else grdData.Rows(Vvod(n)).Cells(Y).Value = VvodDefault(n)
+            End If
+        Next
+        Raschet(Y)
+        grdDataEdit = True 'разрешяет вызов функции "Расчёта"
+    End Sub
+
+    Private Sub grdData_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles grdData.CellValueChanged
+        'grdData - процедура расчёта
+        If grdDataEdit And e.ColumnIndex > 3 And e.RowIndex >= 0 Then
+            grdDataEdit = False
+            ' Text that is not numeric is replaced by its leading number: "12abc" becomes 12.
+            If Not IsNumeric(grdData.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then grdData.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Val(grdData.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+            Raschet(e.ColumnIndex)
+            grdDataEdit = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Computes the rows of variant column c from its inputs.
+    ''' </summary>
+    Sub Raschet(c As Integer)
+        Dim V = Function(r As Integer) CDbl(grdData.Rows(r).Cells(c).Value)
+        Dim Wr As Double = V(1) * V(2) / 100 'Регулирующий объём
+        Dim Wpozh As Double = 3.6 * V(8) * (V(5) * V(6) + V(7)) 'Противопожарный запас
+        Dim Wsn As Double = V(1) * V(11) / 100 'Собственные нужды
+        grdData.Rows(3).Cells(c).Value = FormatNumber(Wr, 2)
+        grdData.Rows(9).Cells(c).Value = FormatNumber(Wpozh, 2)
+        grdData.Rows(12).Cells(c).Value = FormatNumber(Wsn, 2)
+        grdData.Rows(14).Cells(c).Value = FormatNumber(Wr + Wpozh + Wsn, 2)
+        grdData.Rows(16).Cells(c).Value = FormatNumber((Wr + Wpozh + Wsn) / V(15), 2)
+    End Sub
+
+#End Region
+
+#Region "Файл"
+
+    ''' <summary>
+    ''' Saves every variant column to FileName, or shows a message when there is no variant column.
+    ''' </summary>
     Sub NasosSave()
+        '3
+        If grdData.ColumnCount > 4 Then
+            'сохраняет в текстовый файл
+            If FileName = "" Then
+                Dim file As New SaveFileDialog()
+                file.Filter = "Резервуар (rcsv)|*.rcsv"
+                If file.ShowDialog(Me) = DialogResult.OK Then
+                    FileName = file.FileName
+                End If
+            End If
+            If FileName <> "" Then
+                ' One line per grid row, holding the values of columns 4 onward joined by ";".
+                strText = ""
+                For n = 0 To grdData.RowCount - 1
+                    For p = 4 To grdData.ColumnCount - 1
+                        If p = 4 Then
+                            strText = strText & grdData.Rows(n).Cells(p).Value
+                        Else strText = strText & ";" & grdData.Rows(n).Cells(p).Value
+                        End If
+                    Next
+                    If n <> grdData.RowCount - 1 Then
+                        strText = strText & vbCrLf
+                    End If
+                Next
+                My.Computer.FileSystem.WriteAllText(FileName, strText, False)
+            End If
+        Else
+            MsgBox("Не чего сохранять")
+        End If
     End Sub
+
+    ''' <summary>
+    ''' With DB True no dialog is shown and the current FileName is read. The loaded file replaces
+    ''' every variant on screen.
+    ''' </summary>
     Sub NasosOpen(DB As Boolean)
+        '4
+        If DB = False Then
+            Dim file As New OpenFileDialog()
+            file.Filter = "Резервуар (rcsv)|*.rcsv"
+            If file.ShowDialog(Me) = DialogResult.OK Then
+                FileName = file.FileName
+            Else : Exit Sub
+            End If
+        End If
+        grdDataEdit = False
+        While grdData.ColumnCount > 4
+            grdData.Columns.RemoveAt(grdData.ColumnCount - 1)
+        End While
+        Dim Lines = Split(Replace(FileIO.FileSystem.ReadAllText(FileName, System.Text.Encoding.Default), vbCr, ""), vbLf)
+        ' Line i fills row i, and field i2 goes to column i2 + 4.
+        For i = 0 To Math.Min(Lines.Length, grdData.RowCount) - 1
+            Dim Rows = Split(Lines(i), ";")
+            For i2 = 0 To Rows.Length - 1
+                If i2 + 5 > grdData.ColumnCount Then
+                    Dim gcCel As New DataGridViewTextBoxColumn()
+                    gcCel.HeaderText = "Вариант " & i2 + 1
+                    gcCel.Name = "Column" & colCount
+                    gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
+                    grdData.Columns.Add(gcCel)
+                    colCount = colCount + 1
+                End If
+                grdData.Rows.Item(i).Cells(i2 + 4).Value = Rows(i2)
+            Next
+        Next
+        grdDataEdit = True
     End Sub
+
+#End Region
 End Class
 End Namespace

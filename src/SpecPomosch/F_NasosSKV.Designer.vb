@@ -1,0 +1,132 @@
+Namespace SpecPomosch
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class F_NasosSKV
+    Inherits System.Windows.Forms.Form
+    'Форма переопределяет dispose для очистки списка компонентов.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+    'Является обязательной для конструктора форм Windows Forms
+    Private components As System.ComponentModel.IContainer
+    'Примечание: следующая процедура является обязательной для конструктора форм Windows Forms
+    'Для ее изменения используйте конструктор форм Windows Form.  
+    'Не изменяйте ее в редакторе исходного кода.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.grdData = New System.Windows.Forms.DataGridView()
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colOboznachen = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colFormula = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.tsAdd = New System.Windows.Forms.ToolStripButton()
+        CType(Me.grdData, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ToolStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'grdData
+        '
+        Me.grdData.AllowUserToAddRows = False
+        Me.grdData.AllowUserToDeleteRows = False
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.grdData.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.grdData.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.grdData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.colOboznachen, Me.colFormula})
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.grdData.DefaultCellStyle = DataGridViewCellStyle2
+        Me.grdData.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.grdData.Location = New System.Drawing.Point(0, 25)
+        Me.grdData.Name = "grdData"
+        Me.grdData.RowHeadersWidth = 50
+        Me.grdData.Size = New System.Drawing.Size(884, 536)
+        Me.grdData.TabIndex = 13
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "№ п/п"
+        Me.Column1.Name = "Column1"
+        Me.Column1.ReadOnly = True
+        Me.Column1.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Column1.Width = 40
+        '
+        'Column2
+        '
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.Column2.DefaultCellStyle = DataGridViewCellStyle3
+        Me.Column2.HeaderText = "Наименование показателя"
+        Me.Column2.Name = "Column2"
+        Me.Column2.ReadOnly = True
+        Me.Column2.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Column2.Width = 300
+        '
+        'colOboznachen
+        '
+        Me.colOboznachen.HeaderText = "Обозначение, ед. измерения"
+        Me.colOboznachen.Name = "colOboznachen"
+        Me.colOboznachen.ReadOnly = True
+        Me.colOboznachen.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.colOboznachen.Width = 120
+        '
+        'colFormula
+        '
+        Me.colFormula.HeaderText = "Формула"
+        Me.colFormula.Name = "colFormula"
+        Me.colFormula.ReadOnly = True
+        Me.colFormula.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.colFormula.Width = 180
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsAdd})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(884, 25)
+        Me.ToolStrip1.TabIndex = 12
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'tsAdd
+        '
+        Me.tsAdd.Image = My.Resources.Resources.Add1
+        Me.tsAdd.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsAdd.Name = "tsAdd"
+        Me.tsAdd.Size = New System.Drawing.Size(75, 22)
+        Me.tsAdd.Text = "&Создать"
+        '
+        'F_NasosSKV
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(884, 561)
+        Me.Controls.Add(Me.grdData)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Name = "F_NasosSKV"
+        Me.Text = "Скважинный насос"
+        CType(Me.grdData, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+    Friend WithEvents grdData As DataGridView
+    Friend WithEvents Column1 As DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As DataGridViewTextBoxColumn
+    Friend WithEvents colOboznachen As DataGridViewTextBoxColumn
+    Friend WithEvents colFormula As DataGridViewTextBoxColumn
+    Friend WithEvents ToolStrip1 As ToolStrip
+    Friend WithEvents tsAdd As ToolStripButton
+End Class
+End Namespace

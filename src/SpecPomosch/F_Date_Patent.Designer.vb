@@ -50,16 +50,18 @@ Partial Class F_Date_Patent
         '
         'dtpStart
         '
+        Me.dtpStart.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpStart.Location = New System.Drawing.Point(120, 12)
         Me.dtpStart.Name = "dtpStart"
-        Me.dtpStart.Size = New System.Drawing.Size(160, 20)
+        Me.dtpStart.Size = New System.Drawing.Size(110, 20)
         Me.dtpStart.TabIndex = 1
         '
         'dtpEnd
         '
+        Me.dtpEnd.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpEnd.Location = New System.Drawing.Point(120, 42)
         Me.dtpEnd.Name = "dtpEnd"
-        Me.dtpEnd.Size = New System.Drawing.Size(160, 20)
+        Me.dtpEnd.Size = New System.Drawing.Size(110, 20)
         Me.dtpEnd.TabIndex = 3
         '
         'lblDays
@@ -76,7 +78,7 @@ Partial Class F_Date_Patent
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(300, 110)
+        Me.ClientSize = New System.Drawing.Size(250, 110)
         Me.Controls.Add(Me.lblDays)
         Me.Controls.Add(Me.dtpEnd)
         Me.Controls.Add(Me.dtpStart)

@@ -38,14 +38,23 @@ Partial Class F_NasosSKV
         '
         Me.grdData.AllowUserToAddRows = False
         Me.grdData.AllowUserToDeleteRows = False
+        Me.grdData.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.grdData.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.grdData.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.grdData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.colOboznachen, Me.colFormula})
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         Me.grdData.DefaultCellStyle = DataGridViewCellStyle2
         Me.grdData.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grdData.Location = New System.Drawing.Point(0, 25)
@@ -71,7 +80,7 @@ Partial Class F_NasosSKV
         Me.Column2.Name = "Column2"
         Me.Column2.ReadOnly = True
         Me.Column2.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.Column2.Width = 300
+        Me.Column2.Width = 440
         '
         'colOboznachen
         '
@@ -79,7 +88,7 @@ Partial Class F_NasosSKV
         Me.colOboznachen.Name = "colOboznachen"
         Me.colOboznachen.ReadOnly = True
         Me.colOboznachen.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.colOboznachen.Width = 120
+        Me.colOboznachen.Width = 130
         '
         'colFormula
         '

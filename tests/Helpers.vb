@@ -9,10 +9,14 @@ Friend Module Helpers
         End Get
     End Property
 
-    ' The main window, shown once as the program starts it.
+    ' The main window, shown once as the program starts it, on a database with no row for this
+    ' machine: it registers the workstation on its first child activation.
     Public Function MainForm() As SpecPomosch.F_Main
         Dim f = Forms.F_Main
-        If Not f.Visible Then f.Show()
+        If Not f.Visible Then
+            Sql("DELETE FROM User WHERE Id = @p0", MachineId())
+            f.Show()
+        End If
         Application.DoEvents()
         Return f
     End Function

@@ -1,7 +1,6 @@
 Public Class MainTests
     <Fact>
     Public Sub NewWorkstationIsRegisteredForTwoMonths()
-        Sql("DELETE FROM User WHERE Id = @p0", MachineId())
         Dim main = MainForm()
         Dim rows = Sql("SELECT Time_Activ, Status FROM User WHERE Id = @p0", MachineId())
         Assert.Equal(1, rows.Rows.Count)

@@ -10,10 +10,10 @@ Partial Public Class F_Spec
     Friend WithEvents chkView As System.Windows.Forms.CheckBox
     Friend WithEvents mnuAddValue As System.Windows.Forms.ToolStripMenuItem
 
-    Private DataBindingSource As BindingSource
+    Private DataBindingSource As New BindingSource
     Private DataAdapter As MySqlDataAdapter
 
-    Private Sub frmSpec_Load(sender As Object, e As EventArgs)
+    Private Sub frmSpec_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         LoadRecentFiles()
 

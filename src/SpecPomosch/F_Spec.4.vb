@@ -13,9 +13,9 @@ Partial Public Class F_Spec
     ''' </summary>
     Dim Y As Integer
     Dim Ybuf As Integer
-    Public stac1 As Stack(Of String)
-    Public stac2 As Stack(Of String)
-    Private txtUR As TextBox
+    Public stac1 As New Stack(Of String)
+    Public stac2 As New Stack(Of String)
+    Private txtUR As New TextBox
 
     Friend WithEvents txtL2 As TextBox
     Friend WithEvents txtL1 As TextBox

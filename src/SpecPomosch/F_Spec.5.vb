@@ -307,7 +307,7 @@ Partial Public Class F_Spec
     Sub ChVl1(ByVal str As DataGridViewCell)
         ' Any error moves on to the next statement, so a failed step does not stop the rest.
         On Error Resume Next
-        str.Value = If(str.Value = Nothing, txtUR.Text, If(txtUR.Text <> str.Value, txtUR.Text, str.Value))
+        str.Value = If(str.Value = Nothing, "", If(txtUR.Text = str.Value, txtUR.Text, str.Value))
         If txtUR.Text <> str.Value Then
             ' Entries have the form gridName^row^column^text, so whatever reads them must split on
             ' "^".

@@ -1,4 +1,5 @@
 Namespace SpecPomosch
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class F_Spec
     Inherits System.Windows.Forms.Form
 

@@ -14,12 +14,12 @@ Partial Public Class F_Spec
     Public strData As String
     Private strText As String
     Public FileName As String
-    Private ReadOnly ImgDataBindingSource As BindingSource
+    Private ReadOnly ImgDataBindingSource As New BindingSource
     Private ImgDataAdapter As MySqlDataAdapter
-    Private ReadOnly Dy1DataBindingSource As BindingSource
+    Private ReadOnly Dy1DataBindingSource As New BindingSource
     Private Dy1DataAdapter As MySqlDataAdapter
     Private Const MAX_RECENT_FILES As Integer = 15
-    Private ReadOnly Dy2DataBindingSource As BindingSource
+    Private ReadOnly Dy2DataBindingSource As New BindingSource
     Private Dy2DataAdapter As MySqlDataAdapter
     Public Sub LoadRecentFiles()
         Dim recentFiles = My.Settings.SpecRecentFiles
@@ -255,12 +255,12 @@ Partial Public Class F_Spec
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub frmSpec_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmSpec_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         F_Main.txtEdit = strData
         F_Main.rbtnSpec.Checked = True
         F_Main.rbtnSpec.Tag = Name
     End Sub
-    Private Sub F_Spec_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub F_Spec_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         F_Main.rbtnSpec.Checked = False
         F_Main.rbtnSpec.Tag = ""
     End Sub
@@ -487,7 +487,31 @@ Partial Public Class F_Spec
           control,
           New Object() {True})
     End Sub
+    ''' <summary>
+    ''' Saves F_Spec_Data's rows (abbreviation, name, ГОСТ, mass, unit) to Data.csv in My
+    ''' Documents, the file its Load reads, and adds them to the catalogue as spec columns 1 to 5.
+    ''' </summary>
     Public Sub DataImport()
+        Dim fname As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Data.csv"
+        strText = ""
+        For Each row As DataGridViewRow In F_Spec_Data.grdEdit.Rows
+            If Not row.IsNewRow Then strText = strText & String.Join(";", From c As DataGridViewCell In row.Cells Select CStr(c.Value)) & vbNewLine
+        Next
+        My.Computer.FileSystem.WriteAllText(fname, strText, False, System.Text.Encoding.Default)
+        strText = ""
+        Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(fname, System.Text.Encoding.Default)
+            MyReader.SetDelimiters(";")
+            While Not MyReader.EndOfData
+                Dim fields As String() = MyReader.ReadFields()
+                Dim row As DataRow = CType(DataBindingSource.DataSource, DataTable).NewRow()
+                For X = 0 To Math.Min(fields.Length, 5) - 1
+                    row(X + 1) = If(X = 3, Val(Replace(fields(X), ",", ".")), fields(X))
+                Next
+                ' Without a picture (img 0), so lblImgSpec still gives a valid Image query.
+                row("img") = 0
+                CType(DataBindingSource.DataSource, DataTable).Rows.Add(row)
+            End While
+        End Using
     End Sub
 End Class
 End Namespace

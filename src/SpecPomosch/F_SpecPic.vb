@@ -114,7 +114,7 @@ Public Class F_SpecPic
         End Try
     End Sub
 
-    Private Sub cmbSeriya_TextChanged(sender As Object, e As EventArgs) Handles cmbSeriya.TextChanged
+    Private Sub cmbSeriya_TextChanged(sender As Object, e As EventArgs) Handles cmbSeriya.TextChanged, cmbSeriya.SelectedIndexChanged
         ' Binding the combo during Load raises TextChanged before the grids are set up. This guard
         ' skips those early reloads.
         If MeLoad Then

@@ -155,7 +155,7 @@ Namespace My
             End Set
         End Property
         <Global.System.Configuration.UserScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("True")>
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property spec_view() As Boolean
             Get
                 Return CType(Me("spec_view"), Boolean)
@@ -177,7 +177,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("False")>
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>
         Public Property spec_format_chk() As Boolean
             Get
                 Return CType(Me("spec_format_chk"), Boolean)

@@ -117,7 +117,9 @@ Partial Public Class F_NVK_Nagruzki
             Start_Edit = True
             While Not Reader.EndOfData
                 Try
-                    currentRow = Reader.ReadFields()
+                    ' One value a line, as Save_balance writes them: ReadLine keeps the blank lines
+                    ' of empty cells, which give no field but still count, so each line is its slot.
+                    currentRow = Reader.ReadLine().Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
                     Dim currentField As String
                     For Each currentField In currentRow
                         ' Decimal marks are switched to match the current culture before parsing.
@@ -145,111 +147,111 @@ Partial Public Class F_NVK_Nagruzki
                                 numBmin.Text = currentField
                             Case 8
                                 grdVoda.Rows(0).Cells(1).Value = currentField
-                            Case 9
-                                grdVoda.Rows(0).Cells(4).Value = currentField
-                            Case 10
-                                grdVoda.Rows(0).Cells(7).Value = currentField
                             Case 11
-                                grdVoda.Rows(0).Cells(9).Value = currentField
-                            Case 12
-                                grdVoda.Rows(0).Cells(10).Value = currentField
-                            Case 13
-                                grdVoda.Rows(0).Cells(11).Value = currentField
+                                grdVoda.Rows(0).Cells(4).Value = currentField
                             Case 14
-                                grdVoda.Rows(1).Cells(2).Value = currentField
-                            Case 15
-                                grdVoda.Rows(1).Cells(3).Value = currentField
+                                grdVoda.Rows(0).Cells(7).Value = currentField
                             Case 16
-                                grdVoda.Rows(1).Cells(4).Value = currentField
+                                grdVoda.Rows(0).Cells(9).Value = currentField
                             Case 17
-                                grdVoda.Rows(1).Cells(5).Value = currentField
+                                grdVoda.Rows(0).Cells(10).Value = currentField
                             Case 18
-                                grdVoda.Rows(1).Cells(6).Value = currentField
-                            Case 19
-                                grdVoda.Rows(1).Cells(7).Value = currentField
+                                grdVoda.Rows(0).Cells(11).Value = currentField
                             Case 20
-                                grdVoda.Rows(1).Cells(8).Value = currentField
+                                grdVoda.Rows(1).Cells(2).Value = currentField
                             Case 21
-                                grdVoda.Rows(1).Cells(11).Value = currentField
+                                grdVoda.Rows(1).Cells(3).Value = currentField
                             Case 22
-                                grdVoda.Rows(2).Cells(2).Value = currentField
+                                grdVoda.Rows(1).Cells(4).Value = currentField
                             Case 23
-                                grdVoda.Rows(2).Cells(3).Value = currentField
+                                grdVoda.Rows(1).Cells(5).Value = currentField
                             Case 24
-                                grdVoda.Rows(2).Cells(4).Value = currentField
+                                grdVoda.Rows(1).Cells(6).Value = currentField
                             Case 25
-                                grdVoda.Rows(2).Cells(5).Value = currentField
+                                grdVoda.Rows(1).Cells(7).Value = currentField
                             Case 26
-                                grdVoda.Rows(2).Cells(6).Value = currentField
-                            Case 27
-                                grdVoda.Rows(2).Cells(7).Value = currentField
-                            Case 28
-                                grdVoda.Rows(2).Cells(8).Value = currentField
+                                grdVoda.Rows(1).Cells(8).Value = currentField
                             Case 29
-                                grdVoda.Rows(2).Cells(11).Value = currentField
-                            Case 30
-                                grdVoda.Rows(3).Cells(2).Value = currentField
+                                grdVoda.Rows(1).Cells(11).Value = currentField
                             Case 31
-                                grdVoda.Rows(3).Cells(4).Value = currentField
+                                grdVoda.Rows(2).Cells(2).Value = currentField
                             Case 32
-                                grdVoda.Rows(3).Cells(5).Value = currentField
+                                grdVoda.Rows(2).Cells(3).Value = currentField
                             Case 33
-                                grdVoda.Rows(3).Cells(7).Value = currentField
+                                grdVoda.Rows(2).Cells(4).Value = currentField
                             Case 34
-                                grdVoda.Rows(3).Cells(8).Value = currentField
+                                grdVoda.Rows(2).Cells(5).Value = currentField
                             Case 35
-                                grdVoda.Rows(3).Cells(11).Value = currentField
+                                grdVoda.Rows(2).Cells(6).Value = currentField
                             Case 36
-                                grdVoda.Rows(4).Cells(2).Value = currentField
+                                grdVoda.Rows(2).Cells(7).Value = currentField
                             Case 37
-                                grdVoda.Rows(4).Cells(4).Value = currentField
-                            Case 38
-                                grdVoda.Rows(4).Cells(5).Value = currentField
-                            Case 39
-                                grdVoda.Rows(4).Cells(7).Value = currentField
+                                grdVoda.Rows(2).Cells(8).Value = currentField
                             Case 40
-                                grdVoda.Rows(4).Cells(8).Value = currentField
-                            Case 41
-                                grdVoda.Rows(4).Cells(11).Value = currentField
+                                grdVoda.Rows(2).Cells(11).Value = currentField
                             Case 42
-                                grdVoda.Rows(5).Cells(2).Value = currentField
-                            Case 43
-                                grdVoda.Rows(5).Cells(4).Value = currentField
+                                grdVoda.Rows(3).Cells(2).Value = currentField
                             Case 44
-                                grdVoda.Rows(5).Cells(5).Value = currentField
+                                grdVoda.Rows(3).Cells(4).Value = currentField
                             Case 45
-                                grdVoda.Rows(5).Cells(7).Value = currentField
-                            Case 46
-                                grdVoda.Rows(5).Cells(8).Value = currentField
+                                grdVoda.Rows(3).Cells(5).Value = currentField
                             Case 47
-                                grdVoda.Rows(5).Cells(11).Value = currentField
+                                grdVoda.Rows(3).Cells(7).Value = currentField
                             Case 48
-                                grdVoda.Rows(6).Cells(3).Value = currentField
-                            Case 49
-                                grdVoda.Rows(6).Cells(5).Value = currentField
-                            Case 50
-                                grdVoda.Rows(6).Cells(6).Value = currentField
+                                grdVoda.Rows(3).Cells(8).Value = currentField
                             Case 51
-                                grdVoda.Rows(6).Cells(8).Value = currentField
-                            Case 52
-                                grdVoda.Rows(6).Cells(11).Value = currentField
+                                grdVoda.Rows(3).Cells(11).Value = currentField
                             Case 53
-                                grdVoda.Rows(7).Cells(2).Value = currentField
-                            Case 54
-                                grdVoda.Rows(7).Cells(5).Value = currentField
+                                grdVoda.Rows(4).Cells(2).Value = currentField
                             Case 55
-                                grdVoda.Rows(7).Cells(8).Value = currentField
+                                grdVoda.Rows(4).Cells(4).Value = currentField
                             Case 56
-                                grdVoda.Rows(7).Cells(11).Value = currentField
-                            Case 57
-                                grdVoda.Rows(8).Cells(3).Value = currentField
+                                grdVoda.Rows(4).Cells(5).Value = currentField
                             Case 58
-                                grdVoda.Rows(8).Cells(5).Value = currentField
+                                grdVoda.Rows(4).Cells(7).Value = currentField
                             Case 59
+                                grdVoda.Rows(4).Cells(8).Value = currentField
+                            Case 62
+                                grdVoda.Rows(4).Cells(11).Value = currentField
+                            Case 64
+                                grdVoda.Rows(5).Cells(2).Value = currentField
+                            Case 66
+                                grdVoda.Rows(5).Cells(4).Value = currentField
+                            Case 67
+                                grdVoda.Rows(5).Cells(5).Value = currentField
+                            Case 69
+                                grdVoda.Rows(5).Cells(7).Value = currentField
+                            Case 70
+                                grdVoda.Rows(5).Cells(8).Value = currentField
+                            Case 73
+                                grdVoda.Rows(5).Cells(11).Value = currentField
+                            Case 76
+                                grdVoda.Rows(6).Cells(3).Value = currentField
+                            Case 78
+                                grdVoda.Rows(6).Cells(5).Value = currentField
+                            Case 79
+                                grdVoda.Rows(6).Cells(6).Value = currentField
+                            Case 81
+                                grdVoda.Rows(6).Cells(8).Value = currentField
+                            Case 84
+                                grdVoda.Rows(6).Cells(11).Value = currentField
+                            Case 86
+                                grdVoda.Rows(7).Cells(2).Value = currentField
+                            Case 89
+                                grdVoda.Rows(7).Cells(5).Value = currentField
+                            Case 92
+                                grdVoda.Rows(7).Cells(8).Value = currentField
+                            Case 95
+                                grdVoda.Rows(7).Cells(11).Value = currentField
+                            Case 98
+                                grdVoda.Rows(8).Cells(3).Value = currentField
+                            Case 100
+                                grdVoda.Rows(8).Cells(5).Value = currentField
+                            Case 101
                                 grdVoda.Rows(8).Cells(6).Value = currentField
-                            Case 60
+                            Case 103
                                 grdVoda.Rows(8).Cells(8).Value = currentField
-                            Case 61
+                            Case 106
                                 grdVoda.Rows(8).Cells(11).Value = currentField
                         End Select
                     Next currentField

@@ -602,7 +602,6 @@ Partial Class F_NVK_Nagruzki
         Me.grdBeta.RowHeadersWidth = 25
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.grdBeta.RowsDefaultCellStyle = DataGridViewCellStyle5
-        Me.grdBeta.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         Me.grdBeta.Size = New System.Drawing.Size(682, 55)
         Me.grdBeta.TabIndex = 0
         '
@@ -724,7 +723,6 @@ Partial Class F_NVK_Nagruzki
         Me.grdK.RowHeadersWidth = 25
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.grdK.RowsDefaultCellStyle = DataGridViewCellStyle8
-        Me.grdK.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         Me.grdK.Size = New System.Drawing.Size(682, 425)
         Me.grdK.TabIndex = 0
         '
@@ -1287,8 +1285,10 @@ Partial Class F_NVK_Nagruzki
         Me.GroupBox7.ResumeLayout(False)
         CType(Me.grdRaschyot, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox4.ResumeLayout(False)
+        Me.grdBeta.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         CType(Me.grdBeta, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox3.ResumeLayout(False)
+        Me.grdK.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         CType(Me.grdK, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()

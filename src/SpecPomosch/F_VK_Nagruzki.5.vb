@@ -87,7 +87,7 @@ line:
         ' already there.
         Y = grdResult.CurrentCell.ColumnIndex
 
-        grdResult.Columns(Y).HeaderText = "1-" & cmbDush.SelectedIndex
+        grdResult.Columns(Y).HeaderText = "3-" & cmbDush.SelectedIndex
 
         grdResult.Rows(0).Cells(Y).Value = rtfNaimen_Dush.Text 'Наименование
         grdResult.Rows(1).Cells(Y).Value = txtKol_Dush.Text 'Количество абонентов

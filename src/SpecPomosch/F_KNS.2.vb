@@ -230,7 +230,7 @@ Partial Public Class F_KNS
         cmbVar.Items.Add("Вариант " & colCount + 1)
         Dim newcol As New DataGridViewTextBoxColumn
         newcol.Name = "col" & colCount
-        newcol.HeaderText = cmbVar.Text
+        newcol.HeaderText = cmbVar.Items(cmbVar.Items.Count - 1)
         newcol.ValueType = GetType(Decimal)
         grdSave.Columns.Add(newcol)
         If grdSave.Rows.Count = 0 Then
@@ -329,8 +329,8 @@ Partial Public Class F_KNS
                 For Each cell As DataGridViewCell In row.Cells
                     ' Cells that are not numeric are replaced by Val of their text. Val reads only
                     ' leading digits and a period, so "3.5 м" becomes 3.5, and text without a
-                    ' leading number becomes 0.
-                    If Not IsNumeric(cell.Value) Then cell.Value = Val(cell.Value)
+                    ' leading number becomes 0, as does an empty (DBNull) cell.
+                    If Not IsNumeric(cell.Value) Then cell.Value = Val(cell.Value & "")
                 Next
             Next
 

@@ -392,5 +392,87 @@ Partial Public Class F_KNS
     Private Sub btnAddVar_Click(sender As Object, e As EventArgs) Handles btnAddVar.Click
         AddCol()
     End Sub
+
+    Private Sub btnDeleteVar_Click(sender As Object, e As EventArgs) Handles btnDeleteVar.Click
+        If MsgBox("Желаете удалить выбранный вариант?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+            ' cmbVar's items and grdSave's columns share their order, so both lose the same index.
+            grdSave.Columns.RemoveAt(cmbVar.SelectedIndex)
+            cmbVar.Items.RemoveAt(cmbVar.SelectedIndex)
+            cmbVar.SelectedIndex = cmbVar.Items.Count - 1
+        End If
+    End Sub
+
+    Private Sub btnRenameVar_Click(sender As Object, e As EventArgs) Handles btnRenameVar.Click
+        Dim ind As Integer = cmbVar.SelectedIndex
+        Dim InputVal As String = InputBox("Новое имя варианта.", "Переименовать вариант", cmbVar.Text)
+        ' Cancel returns "", which leaves the name; Save_KNS keys the saved column by its header.
+        If Len(InputVal) > 0 Then
+            grdSave.Columns(ind).HeaderText = InputVal
+            cmbVar.Items(ind) = InputVal
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The reverse of Save_KNS: grdSave rows 0-31 of the chosen column go back into the inputs. A
+    ''' column that Save_KNS has not filled yet (a new variant) leaves the inputs as they are.
+    ''' </summary>
+    Private Sub cmbVar_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVar.SelectedIndexChanged
+        Dim c As Integer = cmbVar.SelectedIndex
+        If c < 0 OrElse Len(grdSave.Rows(0).Cells(c).Value) = 0 Then Exit Sub
+
+        For x As Integer = 0 To grdNapor.Rows.Count - 1
+            ' Open_KNS turns an empty cell into 0, but an empty user flow (rows 0 and 1) is what
+            ' makes Napor take the computed column 0, so it is given back empty.
+            grdNapor.Rows(x).Cells(1).Value = If(x < 2 AndAlso Val(grdSave.Rows(8 + x).Cells(c).Value) = 0, Nothing, grdSave.Rows(8 + x).Cells(c).Value)
+        Next
+        numDvor.Value = grdSave.Rows(0).Cells(c).Value
+        numPlotnost.Value = grdSave.Rows(1).Cells(c).Value
+        numPerspektiva.Value = grdSave.Rows(2).Cells(c).Value
+        numNorma.Value = grdSave.Rows(3).Cells(c).Value
+        numAbonent.Value = grdSave.Rows(4).Cells(c).Value
+        numStokAbonent.Value = grdSave.Rows(5).Cells(c).Value
+        numDop.Value = grdSave.Rows(6).Cells(c).Value
+        numRashod.Value = grdSave.Rows(7).Cells(c).Value
+        numAvr.Value = grdSave.Rows(23).Cells(c).Value
+        num3on.Value = grdSave.Rows(24).Cells(c).Value
+        num2on.Value = grdSave.Rows(25).Cells(c).Value
+        num1on.Value = grdSave.Rows(26).Cells(c).Value
+        num2off.Value = grdSave.Rows(27).Cells(c).Value
+        num1off.Value = grdSave.Rows(28).Cells(c).Value
+        numPloshEmk.Value = grdSave.Rows(29).Cells(c).Value
+        numMash.Value = grdSave.Rows(30).Cells(c).Value
+        ' The flows, K and the pump figures follow from the inputs even where none of them changed.
+        numNorma_ValueChanged(sender, e)
+        numQDop.Value = grdSave.Rows(31).Cells(c).Value
+    End Sub
+
+    Private Sub numQDop_ValueChanged(sender As Object, e As EventArgs) Handles numQDop.ValueChanged
+        ' Only a simulation already run is run again, with the new extra inflow.
+        If grdTime.RowCount > 0 Then Button1_Click(sender, e)
+    End Sub
+
+    Private Sub tabGrafik_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabGrafik.SelectedIndexChanged
+        ' The table and the chart are redrawn from the current inputs and hourly table.
+        If grdTime.RowCount > 0 Then Button1_Click(sender, e)
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        PrintPreviewDialog1.Document = PrintDocument1
+        PrintPreviewDialog1.ShowDialog(Me)
+    End Sub
+
+    ''' <summary>
+    ''' One page: the result labels, then the filling chart scaled to the page width.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim top As Single = e.MarginBounds.Top
+        For Each lbl As Label In {lblRashSut, lblChas, lblSecSr, lblKmax, lblKmin, lblCasMax, lblCasMin, lblSecMax, lblSecMin}
+            e.Graphics.DrawString(lbl.Text, Font, Brushes.Black, e.MarginBounds.Left, top)
+            top += Font.GetHeight(e.Graphics)
+        Next
+        Dim bmp As New Bitmap(pnlGraf.Width, pnlGraf.Height)
+        pnlGraf.DrawToBitmap(bmp, New Rectangle(0, 0, bmp.Width, bmp.Height))
+        e.Graphics.DrawImage(bmp, e.MarginBounds.Left, CInt(top), e.MarginBounds.Width, e.MarginBounds.Width * bmp.Height \ bmp.Width)
+    End Sub
 End Class
 End Namespace

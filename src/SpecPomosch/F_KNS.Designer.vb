@@ -687,7 +687,6 @@ Partial Class F_KNS
         Me.grdNeravnomern.Name = "grdNeravnomern"
         Me.grdNeravnomern.ReadOnly = True
         Me.grdNeravnomern.RowHeadersWidth = 70
-        Me.grdNeravnomern.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         Me.grdNeravnomern.Size = New System.Drawing.Size(621, 551)
         Me.grdNeravnomern.TabIndex = 1
         '
@@ -777,6 +776,8 @@ Partial Class F_KNS
         Me.Column12.Name = "Column12"
         Me.Column12.ReadOnly = True
         Me.Column12.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        ' Set after the columns' sort modes: Mono checks them at once, not at EndInit.
+        Me.grdNeravnomern.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         '
         'GroupBox14
         '
@@ -1389,7 +1390,6 @@ Partial Class F_KNS
         Me.grdRashK.Name = "grdRashK"
         Me.grdRashK.ReadOnly = True
         Me.grdRashK.RowHeadersWidth = 70
-        Me.grdRashK.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         Me.grdRashK.Size = New System.Drawing.Size(621, 85)
         Me.grdRashK.TabIndex = 0
         '
@@ -1455,6 +1455,8 @@ Partial Class F_KNS
         Me.Column9.Name = "Column9"
         Me.Column9.ReadOnly = True
         Me.Column9.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        ' Set after the columns' sort modes: Mono checks them at once, not at EndInit.
+        Me.grdRashK.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         '
         'TableLayoutPanel2
         '

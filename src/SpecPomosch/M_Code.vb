@@ -791,7 +791,8 @@ Module M_Code
                 'Заполняем строку таблицы данных
                 Dim header As String = col.HeaderText
                 If header = "" Then header = col.Name
-                datarow(header) = row.Cells(col.Name).Value
+                ' An empty cell is stored as DBNull; a DataRow refuses Nothing.
+                datarow(header) = If(row.Cells(col.Name).Value, DBNull.Value)
             Next
             'Добавляем строку в таблицу данных
             db.Rows.Add(datarow)

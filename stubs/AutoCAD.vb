@@ -13,6 +13,13 @@ Namespace AutoCAD
         acPixels = 2
     End Enum
 
+    Public Enum AcPlotRotation
+        ac0degrees = 0
+        ac90degrees = 1
+        ac180degrees = 2
+        ac270degrees = 3
+    End Enum
+
     Public Enum AcSelect
         acSelectionSetWindow = 0
         acSelectionSetCrossing = 1
@@ -53,6 +60,10 @@ Namespace AutoCAD
         Public Function GetAcadState() As AcadState
             Return New AcadState
         End Function
+        ''' <summary>Centres the view of the active document's active viewport; magnify is the view height.</summary>
+        Public Sub ZoomCenter(center As Object, magnify As Double)
+            Log("ZoomCenter", ActiveDocument.Name, ActiveDocument.ActiveLayout.Name, "center", center, "height", magnify)
+        End Sub
         Public Sub Quit()
             Log("Quit")
         End Sub
@@ -87,6 +98,8 @@ Namespace AutoCAD
         Public ReadOnly Property SelectionSets As New AcadSelectionSets
         Public ReadOnly Property Blocks As New AcadBlocks
         Public ReadOnly Property PaperSpace As New AcadPaperSpace(Me)
+        Public Property MSpace As Boolean
+        Public Property ActivePViewport As AcadPViewport
         Private _active As AcadLayout
         Friend Sub New(d As AcadDocuments, name As String)
             docs = d : FullName = name
@@ -160,6 +173,15 @@ Namespace AutoCAD
             End Get
             Set(v As String)
                 _style = v : Note("StyleSheet", v)
+            End Set
+        End Property
+        Private _rotation As AcPlotRotation = AcPlotRotation.ac0degrees
+        Public Property PlotRotation As AcPlotRotation
+            Get
+                Return _rotation
+            End Get
+            Set(v As AcPlotRotation)
+                _rotation = v : Note("PlotRotation", v.ToString())
             End Set
         End Property
         Public ReadOnly Property PaperUnits As AcPlotPaperUnits = AcPlotPaperUnits.acMillimeters

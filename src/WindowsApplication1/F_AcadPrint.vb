@@ -29,7 +29,34 @@ Public Class F_AcadPrint
         AddHandler btnCreatLT.Click, AddressOf btnCreatLT_Click
     End Sub
 
+    ''' <summary>
+    ''' Each ticked row ("Обработка") becomes a layout named prefix, name, the row's block number
+    ''' (its row number when it has none) and suffix, on the chosen plotter with the row's paper
+    ''' and orientation, holding one paper-space viewport of the sheet's size that shows the row's
+    ''' centre at the row's scale.
+    ''' </summary>
     Private Sub btnCreatLT_Click(sender As Object, e As EventArgs)
+        For Each row As DataGridViewRow In Me.grdPrint.Rows
+            If row.Cells(15).Value = True Then
+                CadLayot = Me.CadDoc.Layouts.Add(Me.txtPref.Text & Me.txtName.Text & If(Len(row.Cells(0).Value) > 0, row.Cells(0).Value, Trim(row.HeaderCell.Value)) & Me.txtSuf.Text)
+                Me.CadDoc.ActiveLayout = CadLayot
+                CadLayot.ConfigName = Me.cbPrint.Text
+                CadLayot.CanonicalMediaName = row.Cells(3).Value
+                ' rbtnAlb is checked for a paper wider than high (CadSize), so its caption means
+                ' the sheet lies along the paper; the other turns it by 90 degrees.
+                CadLayot.PlotRotation = If(row.Cells(2).Value = Me.rbtnAlb.Text, AutoCAD.AcPlotRotation.ac0degrees, AutoCAD.AcPlotRotation.ac90degrees)
+                CadCenter(0) = row.Cells(7).Value / 2
+                CadCenter(1) = row.Cells(8).Value / 2
+                CadVport = Me.CadDoc.PaperSpace.AddPViewport(CadCenter, row.Cells(7).Value, row.Cells(8).Value)
+                CadVport.Display(True)
+                ' The model view is centred in the viewport's model space, then fixed to 1:scale.
+                Me.CadDoc.MSpace = True
+                Me.CadDoc.ActivePViewport = CadVport
+                Me.CadApp.ZoomCenter(New Double() {row.Cells(12).Value, row.Cells(13).Value, 0}, row.Cells(8).Value * row.Cells(9).Tag)
+                Me.CadDoc.MSpace = False
+                CadVport.CustomScale = 1 / row.Cells(9).Tag
+            End If
+        Next
     End Sub
 
     Public Sub CadOpen(ByVal CadFile As String)
@@ -126,7 +153,9 @@ Public Class F_AcadPrint
         Me.CadApp.Quit()
     End Sub
 
-    Private Sub cbPrint_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbPrint.TextChanged
+    ' The three lists are DropDownList, whose text changes only with the selection; Mono raises
+    ' no TextChanged for a selection, so their handlers take SelectedIndexChanged.
+    Private Sub cbPrint_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbPrint.SelectedIndexChanged
         CadFormat(Me.cbPrint.Text)
         Sbor = True
         X = 0
@@ -153,7 +182,7 @@ Public Class F_AcadPrint
         End If
     End Sub
 
-    Private Sub cbB_Ramka_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbB_Ramka.TextChanged
+    Private Sub cbB_Ramka_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbB_Ramka.SelectedIndexChanged
         Dim Block As AutoCAD.AcadBlockReference
         Dim FilterType(0) As Int16
         Dim FilterVal(0) As Object
@@ -403,7 +432,7 @@ Public Class F_AcadPrint
         End If
     End Sub
 
-    Private Sub cbFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbFormat.TextChanged
+    Private Sub cbFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbFormat.SelectedIndexChanged
         CadSize(cbFormat.Text)
     End Sub
 

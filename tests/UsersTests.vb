@@ -36,4 +36,78 @@ Public Class UsersTests
             "Viewport kns_Листы.dwg 7Лист-2 center (210,148.5,0) scale 0.01"}, lines.SkipWhile(Function(l) Not l.StartsWith("Layout kns_Листы.dwg 7Лист")))
         f.Close()
     End Sub
+
+    ' This machine's row, registered by F_Main at the first child window, as a new user's is.
+    Private Function MyRow() As DataRow
+        If Sql("SELECT Ind FROM User WHERE Id = @p0", MachineId()).Rows.Count = 0 Then Child(New Form).Close()
+        Return Sql("SELECT * FROM User WHERE Id = @p0", MachineId()).Rows(0)
+    End Function
+
+    <Fact>
+    Public Sub AdminListFiltersExtendsAndDeletesBehindTheAdminStatus()
+        Dim mine = MyRow()
+        Sql("INSERT INTO User (Name, Time_Reg, Id, Time_Activ, Dostup, Status, LastEnter) VALUES ('old', '2020-01-01', 'TEST-STALE', '2020-03-01', '', 'User', '2020-01-01')")
+        Sql("UPDATE User SET Status = 'Admin' WHERE Id = @p0", MachineId())   ' as an administrator sets it
+        Try
+            Dim f = Child(Forms.F_User)
+            Dim rows = Function() f.grdUser.Rows.Cast(Of DataGridViewRow).ToList()
+            Assert.Equal(Sql("SELECT COUNT(*) FROM User").Rows(0)(0), CLng(rows().Count))
+            f.cmbMain.SelectedItem = "Status"
+            Assert.True(f.btnStatus.Enabled)
+            f.btnUniq.PerformClick()
+            f.cmbSort.SelectedIndex = f.cmbSort.FindStringExact("Admin")
+            f.btnSort.PerformClick()
+            Assert.All(rows(), Sub(r) Assert.Equal("Admin", r.Cells(10).Value))
+            ' One row, two months more.
+            f.grdUser.CurrentCell = rows().Single(Function(r) r.Cells(3).Value = MachineId()).Cells(1)
+            f.numMonth.Value = 2 : f.btnMonth.PerformClick()
+            Assert.Equal(DateAdd(DateInterval.Month, 2, CDate(mine("Time_Activ"))), CDate(Sql("SELECT Time_Activ FROM User WHERE Id = @p0", MachineId()).Rows(0)(0)))
+            ' A row not entered for over a year shows pink and can be deleted.
+            f.btnUpdate.PerformClick()
+            Dim stale = rows().Single(Function(r) r.Cells(3).Value = "TEST-STALE")
+            Dim shown = stale.Cells(1).FormattedValue
+            Assert.Equal(Color.LightPink, stale.DefaultCellStyle.BackColor)
+            f.grdUser.CurrentCell = stale.Cells(1)
+            f.Button1.PerformClick()
+            Assert.Equal(0, Sql("SELECT * FROM User WHERE Id = 'TEST-STALE'").Rows.Count)
+            Assert.DoesNotContain(rows(), Function(r) r.Cells(3).Value = "TEST-STALE")
+            f.Close()
+        Finally
+            Sql("DELETE FROM User WHERE Id = 'TEST-STALE'")
+            Sql("UPDATE User SET Status = @p1, Time_Activ = @p2 WHERE Id = @p0", MachineId(), mine("Status"), mine("Time_Activ"))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UserFormShowsThisMachinesOwnRow()
+        Dim mine = MyRow()
+        Dim f = Child(Forms.F_User_Reg)
+        Assert.Equal({CStr(mine("Ind")), mine("Full_Name"), mine("Phone"), mine("Email"), mine("Status")},
+                     {f.lnkInd.Text, f.lnkR_User.Text, f.lnkPhone.Text, f.lnkMail.Text, f.lnkStatus.Text})
+        Assert.Equal(mine("Time_Activ"), CDate(f.lnkEnd.Text))   ' Mono's binding skips "dd MMMM yyyy"
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SettingsOkAppliesTheFontToTheMainWindowAndKeepsIt()
+        Dim main = MainForm(), settings = Global.My.MySettings.Default
+        Dim oldFont = main.Font, oldName = settings.fontName, oldSize = settings.fontSize
+        Dim f = Forms.F_Setting                                   ' F_Main shows it as a dialog
+        f.Show() : Application.DoEvents()
+        Try
+            f.cmbFont.SelectedIndex = f.cmbFont.Items.Count - 1 : f.numFont.Value = 11
+            Dim name = f.cmbFont.Text
+            Assert.Equal(name, f.Font.Name)                       ' the preview follows the choice
+            f.btnOk.PerformClick()
+            Assert.Equal({name, "11"}, {main.Font.Name, CStr(main.Font.Size)})
+            Assert.Equal(name, main.MenuStrip.Font.Name)
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            ' Saved at exit (SaveMySettingsOnExit); no Save here: Mono would write every untouched
+            ' setting of the test host empty, the connection string too.
+            Assert.Equal({name, "11"}, {settings.fontName, CStr(settings.fontSize)})
+        Finally
+            settings.fontName = oldName : settings.fontSize = oldSize
+            main.Font = oldFont : main.MenuStrip.Font = oldFont
+        End Try
+    End Sub
 End Class

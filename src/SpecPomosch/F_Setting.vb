@@ -145,7 +145,7 @@ Public Class F_Setting
     ''' This also fires while Load sets numFont and cmbFont. A failing Font constructor shows a
     ''' message box instead of propagating.
     ''' </summary>
-    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles cmbFont.TextChanged, numFont.ValueChanged
+    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles cmbFont.SelectedIndexChanged, numFont.ValueChanged
         Try
 
 

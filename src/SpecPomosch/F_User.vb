@@ -39,9 +39,10 @@ Public Class F_User
 
         ' The grid takes its columns from the table bound here, so the header loop and column
         ' styles below depend on GetDataSpec having filled it.
-        grdUser.DataSource = DataBindingSource
-
+        ' Bound once the BindingSource holds the table: Mono shows no rows for a grid bound to a
+        ' BindingSource before it had a list.
         GetDataSpec(SQL_Comand)
+        grdUser.DataSource = DataBindingSource
 
         ' Index 0 (Ind) and the last column (the computed Осталось) are skipped, because a name
         ' from cmbMain is used as a real User column in SQL. With 13 columns this adds indices 1

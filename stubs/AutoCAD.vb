@@ -1,8 +1,10 @@
 ' Stand-in for the AutoCAD type library (namespace AutoCAD; no AutoCAD here). It is a plain
 ' stand-in: it opens no drawing and only records what it is asked (documents opened and closed,
 ' layouts and their plotter/paper, viewports with centre/size/scale, selections) as lines appended
-' to Path.GetTempPath()\SpecPomosch_acad.log. Model space, blocks and selection sets are empty;
-' every plotter gets the same few ISO paper names, whose sizes are read from the names.
+' to Path.GetTempPath()\SpecPomosch_acad.log. Model space and blocks start empty (a caller may
+' put entities and blocks in them); a selection of all takes model space's entities, filtered by
+' layer (group code 8). Every plotter gets the same few ISO paper names, whose sizes are read from
+' the names.
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 
@@ -95,7 +97,8 @@ Namespace AutoCAD
         Private ReadOnly docs As AcadDocuments
         Public ReadOnly Property FullName As String
         Public ReadOnly Property Layouts As New AcadLayouts(Me)
-        Public ReadOnly Property SelectionSets As New AcadSelectionSets
+        Public ReadOnly Property SelectionSets As New AcadSelectionSets(Me)
+        Public ReadOnly Property ModelSpace As New List(Of AcadEntity)
         Public ReadOnly Property Blocks As New AcadBlocks
         Public ReadOnly Property PaperSpace As New AcadPaperSpace(Me)
         Public Property MSpace As Boolean
@@ -232,6 +235,7 @@ Namespace AutoCAD
 
     Public Class AcadEntity
         Public Overridable ReadOnly Property ObjectName As String = "AcDbEntity"
+        Public Property Layer As String = "0"
     End Class
 
     Public Class AcadAttributeReference
@@ -245,26 +249,34 @@ Namespace AutoCAD
         Public Property EffectiveName As String = ""
         Public Property XScaleFactor As Double = 1
         Public Property InsertionPoint As Double() = {0, 0, 0}
+        Public ReadOnly Property Attributes As New List(Of AcadAttributeReference)
         Public Function GetAttributes() As AcadAttributeReference()
-            Return {}
+            Return Attributes.ToArray()
         End Function
     End Class
 
     Public Class AcadSelectionSet
         Inherits List(Of AcadEntity)
         Public ReadOnly Property Name As String
-        Friend Sub New(n As String)
-            Name = n
+        Private ReadOnly doc As AcadDocument
+        Friend Sub New(d As AcadDocument, n As String)
+            doc = d : Name = n
         End Sub
         Public Sub [Select](mode As AcSelect, Optional point1 As Object = Nothing, Optional point2 As Object = Nothing, Optional filterType As Object = Nothing, Optional filterData As Object = Nothing)
             Log("Select", Name, mode, "filter", filterType, filterData)
+            Dim layer = If(filterType IsNot Nothing AndAlso CInt(filterType(0)) = 8, CStr(filterData(0)), Nothing)
+            If mode = AcSelect.acSelectionSetAll Then AddRange(doc.ModelSpace.Where(Function(en) layer Is Nothing OrElse en.Layer = layer))
         End Sub
     End Class
 
     Public Class AcadSelectionSets
         Inherits List(Of AcadSelectionSet)
+        Private ReadOnly doc As AcadDocument
+        Friend Sub New(d As AcadDocument)
+            doc = d
+        End Sub
         Public Overloads Function Add(name As String) As AcadSelectionSet
-            Dim s As New AcadSelectionSet(name)
+            Dim s As New AcadSelectionSet(doc, name)
             MyBase.Add(s)
             Return s
         End Function

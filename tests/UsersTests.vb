@@ -37,6 +37,28 @@ Public Class UsersTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub FramesOnThePrintLayerBecomeSheetsWithTheirPaper()
+        Dim f = Child(Forms.F_AcadPrint)
+        f.CadOpen("C:\Проект\kns_Рамки.dwg")
+        ' The drawing holds two frames of block "Рамка" at scale 100, one of them off the print layer.
+        Dim doc = CType(GetType(F_AcadPrint).GetField("CadDoc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), AutoCAD.AcadDocument)
+        doc.Blocks.Add(New AutoCAD.AcadBlock With {.Name = "Рамка"})
+        For Each layer In {"печать", "0"}
+            Dim frame As New AutoCAD.AcadBlockReference With {.EffectiveName = "Рамка", .Layer = layer, .XScaleFactor = 100, .InsertionPoint = {1000, 2000, 0}}
+            frame.Attributes.Add(New AutoCAD.AcadAttributeReference With {.TagString = "Имя", .TextString = "N1"})
+            frame.Attributes.Add(New AutoCAD.AcadAttributeReference With {.TagString = "DATA", .TextString = "A3x42000x29700"})
+            doc.ModelSpace.Add(frame)
+        Next
+        f.btnB_Upd.PerformClick()
+        f.cbB_Ramka.SelectedItem = "Рамка"
+        Dim row = f.grdPrint.Rows(0)
+        Assert.Equal(2, f.grdPrint.RowCount)                      ' one frame and the new-row line
+        Assert.Equal({"N1", "A3", "420", "297", "M1:100", "22000", "16850", "ISO_A3_(420.00_x_297.00_MM)"},
+                     {row.Cells(0).Value, row.Cells(1).Value, CStr(row.Cells(7).Value), CStr(row.Cells(8).Value), row.Cells(9).Value, CStr(row.Cells(12).Value), CStr(row.Cells(13).Value), row.Cells(3).Value})
+        f.Close()
+    End Sub
+
     ' This machine's row, registered by F_Main at the first child window, as a new user's is.
     Private Function MyRow() As DataRow
         If Sql("SELECT Ind FROM User WHERE Id = @p0", MachineId()).Rows.Count = 0 Then Child(New Form).Close()

@@ -398,7 +398,8 @@ Partial Public Class F_KNS
             ' cmbVar's items and grdSave's columns share their order, so both lose the same index.
             grdSave.Columns.RemoveAt(cmbVar.SelectedIndex)
             cmbVar.Items.RemoveAt(cmbVar.SelectedIndex)
-            cmbVar.SelectedIndex = cmbVar.Items.Count - 1
+            ' One variant always stays for Save_KNS to write into.
+            If cmbVar.Items.Count = 0 Then AddCol() Else cmbVar.SelectedIndex = cmbVar.Items.Count - 1
         End If
     End Sub
 

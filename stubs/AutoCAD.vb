@@ -1,10 +1,10 @@
 ' Stand-in for the AutoCAD type library (namespace AutoCAD; no AutoCAD here). It is a plain
 ' stand-in: it opens no drawing and only records what it is asked (documents opened and closed,
-' layouts and their plotter/paper/rotation, viewports with centre/size/scale, zooms, selections) as lines appended
-' to Path.GetTempPath()\SpecPomosch_acad.log. Model space and blocks start empty (a caller may
-' put entities and blocks in them); a selection of all takes model space's entities, filtered by
-' layer (group code 8). Every plotter gets the same few ISO paper names, whose sizes are read from
-' the names.
+' layouts and their plotter/paper/rotation, viewports with centre/size/scale, zooms, selections)
+' as lines appended to Path.GetTempPath()\SpecPomosch_acad.log. Model space and blocks start
+' empty (a caller may put entities and blocks in them); a selection of all takes model space's
+' entities, filtered by layer (group code 8). Every plotter gets the same few ISO paper names,
+' whose sizes are read from the names.
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 

@@ -1,8 +1,10 @@
 ' Stand-in for the AutoCAD type library (namespace AutoCAD; no AutoCAD here). It is a plain
 ' stand-in: it opens no drawing and only records what it is asked (documents opened and closed,
-' layouts and their plotter/paper, viewports with centre/size/scale, selections) as lines appended
-' to Path.GetTempPath()\SpecPomosch_acad.log. Model space, blocks and selection sets are empty;
-' every plotter gets the same few ISO paper names, whose sizes are read from the names.
+' layouts and their plotter/paper/rotation, viewports with centre/size/scale, zooms, selections)
+' as lines appended to Path.GetTempPath()\SpecPomosch_acad.log. Model space and blocks start
+' empty (a caller may put entities and blocks in them); a selection of all takes model space's
+' entities, filtered by layer (group code 8). Every plotter gets the same few ISO paper names,
+' whose sizes are read from the names.
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 
@@ -11,6 +13,13 @@ Namespace AutoCAD
         acInches = 0
         acMillimeters = 1
         acPixels = 2
+    End Enum
+
+    Public Enum AcPlotRotation
+        ac0degrees = 0
+        ac90degrees = 1
+        ac180degrees = 2
+        ac270degrees = 3
     End Enum
 
     Public Enum AcSelect
@@ -53,6 +62,10 @@ Namespace AutoCAD
         Public Function GetAcadState() As AcadState
             Return New AcadState
         End Function
+        ''' <summary>Centres the view of the active document's active viewport; magnify is the view height.</summary>
+        Public Sub ZoomCenter(center As Object, magnify As Double)
+            Log("ZoomCenter", ActiveDocument.Name, ActiveDocument.ActiveLayout.Name, "center", center, "height", magnify)
+        End Sub
         Public Sub Quit()
             Log("Quit")
         End Sub
@@ -84,9 +97,12 @@ Namespace AutoCAD
         Private ReadOnly docs As AcadDocuments
         Public ReadOnly Property FullName As String
         Public ReadOnly Property Layouts As New AcadLayouts(Me)
-        Public ReadOnly Property SelectionSets As New AcadSelectionSets
+        Public ReadOnly Property SelectionSets As New AcadSelectionSets(Me)
+        Public ReadOnly Property ModelSpace As New List(Of AcadEntity)
         Public ReadOnly Property Blocks As New AcadBlocks
         Public ReadOnly Property PaperSpace As New AcadPaperSpace(Me)
+        Public Property MSpace As Boolean
+        Public Property ActivePViewport As AcadPViewport
         Private _active As AcadLayout
         Friend Sub New(d As AcadDocuments, name As String)
             docs = d : FullName = name
@@ -162,6 +178,15 @@ Namespace AutoCAD
                 _style = v : Note("StyleSheet", v)
             End Set
         End Property
+        Private _rotation As AcPlotRotation = AcPlotRotation.ac0degrees
+        Public Property PlotRotation As AcPlotRotation
+            Get
+                Return _rotation
+            End Get
+            Set(v As AcPlotRotation)
+                _rotation = v : Note("PlotRotation", v.ToString())
+            End Set
+        End Property
         Public ReadOnly Property PaperUnits As AcPlotPaperUnits = AcPlotPaperUnits.acMillimeters
         Public Function GetCanonicalMediaNames() As Object
             Return New Object() {"ISO_A4_(210.00_x_297.00_MM)", "ISO_A4_(297.00_x_210.00_MM)", "ISO_A3_(297.00_x_420.00_MM)", "ISO_A3_(420.00_x_297.00_MM)"}
@@ -210,6 +235,7 @@ Namespace AutoCAD
 
     Public Class AcadEntity
         Public Overridable ReadOnly Property ObjectName As String = "AcDbEntity"
+        Public Property Layer As String = "0"
     End Class
 
     Public Class AcadAttributeReference
@@ -223,26 +249,34 @@ Namespace AutoCAD
         Public Property EffectiveName As String = ""
         Public Property XScaleFactor As Double = 1
         Public Property InsertionPoint As Double() = {0, 0, 0}
+        Public ReadOnly Property Attributes As New List(Of AcadAttributeReference)
         Public Function GetAttributes() As AcadAttributeReference()
-            Return {}
+            Return Attributes.ToArray()
         End Function
     End Class
 
     Public Class AcadSelectionSet
         Inherits List(Of AcadEntity)
         Public ReadOnly Property Name As String
-        Friend Sub New(n As String)
-            Name = n
+        Private ReadOnly doc As AcadDocument
+        Friend Sub New(d As AcadDocument, n As String)
+            doc = d : Name = n
         End Sub
         Public Sub [Select](mode As AcSelect, Optional point1 As Object = Nothing, Optional point2 As Object = Nothing, Optional filterType As Object = Nothing, Optional filterData As Object = Nothing)
             Log("Select", Name, mode, "filter", filterType, filterData)
+            Dim layer = If(filterType IsNot Nothing AndAlso CInt(filterType(0)) = 8, CStr(filterData(0)), Nothing)
+            If mode = AcSelect.acSelectionSetAll Then AddRange(doc.ModelSpace.Where(Function(en) layer Is Nothing OrElse en.Layer = layer))
         End Sub
     End Class
 
     Public Class AcadSelectionSets
         Inherits List(Of AcadSelectionSet)
+        Private ReadOnly doc As AcadDocument
+        Friend Sub New(d As AcadDocument)
+            doc = d
+        End Sub
         Public Overloads Function Add(name As String) As AcadSelectionSet
-            Dim s As New AcadSelectionSet(name)
+            Dim s As New AcadSelectionSet(doc, name)
             MyBase.Add(s)
             Return s
         End Function

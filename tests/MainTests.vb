@@ -9,4 +9,13 @@ Public Class MainTests
         Assert.Equal("User", rows.Rows(0)(1))
         Assert.Contains(" через " & DateDiff(DateInterval.Day, Now.Date, expiry) & " дней", main.lblTime.Text)
     End Sub
+
+    <Fact>
+    Public Sub SavedSettingsKeepTheConnectionString()
+        Dim settings = Global.My.MySettings.Default
+        Dim conStr = settings.ConStr
+        settings.Save()
+        settings.Reload()
+        Assert.Equal(conStr, settings.ConStr)
+    End Sub
 End Class

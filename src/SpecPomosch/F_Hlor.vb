@@ -294,6 +294,7 @@ Public Class F_Hlor
                 ' Text that is not numeric is replaced by its leading number: "12abc" becomes 12
                 ' and "abc" becomes 0. The column is then computed with that number.
                 If Not IsNumeric(grdData.CurrentCell.Value) Then grdData.CurrentCell.Value = Val(grdData.CurrentCell.Value)
+                grdDataEdit = False ' Mono raises CellValueChanged on every write, even of an equal value
                 'Пропускная способность хлораторной установки
                 '----------------------------------------------------
                 grdData.Rows(4).Cells(e.ColumnIndex).Value = FormatNumber(grdData.Rows(1).Cells(e.ColumnIndex).Value / 24, 2)
@@ -330,6 +331,7 @@ Public Class F_Hlor
                 ' 876.06. Row 17 above gives 25 x 10 / 100 = 2.5.
                 grdData.Rows(20).Cells(e.ColumnIndex).Value = FormatNumber(((grdData.Rows(5).Cells(e.ColumnIndex).Value * grdData.Rows(1).Cells(e.ColumnIndex).Value) / (10 * grdData.Rows(18).Cells(e.ColumnIndex).Value * grdData.Rows(19).Cells(e.ColumnIndex).Value)) * grdData.Rows(23).Cells(e.ColumnIndex).Value, 2)
                 grdData.Rows(22).Cells(e.ColumnIndex).Value = FormatNumber(((grdData.Rows(5).Cells(e.ColumnIndex).Value * grdData.Rows(1).Cells(e.ColumnIndex).Value) / (10 * grdData.Rows(21).Cells(e.ColumnIndex).Value * grdData.Rows(19).Cells(e.ColumnIndex).Value)) * grdData.Rows(23).Cells(e.ColumnIndex).Value, 2)
+                grdDataEdit = True
             End If
         End If
     End Sub

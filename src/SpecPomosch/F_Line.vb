@@ -39,10 +39,10 @@ Public Class F_Line
         For Each FormFam As FontFamily In FormFamily.Families
             cmbFont.Items.Add(FormFam.Name)
         Next FormFam
-        ' Needs at least 143 installed font families, or the assignment throws. This line and the
+        ' Family 142, or the last one where fewer are installed. This line and the
         ' next raise cmbFont_SelectedIndexChanged. The sample is then cleared and stays blank
         ' until the user changes the font or italic.
-        cmbFont.SelectedIndex = 142
+        cmbFont.SelectedIndex = Math.Min(142, cmbFont.Items.Count - 1)
         chkItalic.Checked = True
         lblMaket.Text = ""
         Start_Edit = True

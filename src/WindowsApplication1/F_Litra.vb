@@ -55,6 +55,9 @@ Public Class F_Litra
     End Sub
     ''''''''''''''''''''''''
     Private Sub F_Litra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono's grid shows no rows when bound to a BindingSource that has no list yet.
+        GetDataDoc_Spisok("SELECT * FROM Doc_Spisok")
+        GetDataDoc_Tip("SELECT * FROM Doc_Tip")
         grdDoc.DataSource = Doc_SpisokDataBindingSource
         grdTip.DataSource = Doc_TipDataBindingSource
 

@@ -50,16 +50,16 @@ Partial Public Class F_Welmevel
         ' DISTINCT gives one combo entry per diameter, although Truby can hold several rows for
         ' the same diameter and Sort value.
         GetData3262("SELECT DISTINCT Diam FROM Truby WHERE Sort='1'")
-        cmb3262.DataSource = DataBindingSource3262
         cmb3262.DisplayMember = "Diam"
+        cmb3262.DataSource = DataBindingSource3262
 
         GetData10704("SELECT DISTINCT Diam FROM Truby WHERE Sort='2'")
-        cmb10704.DataSource = DataBindingSource10704
         cmb10704.DisplayMember = "Diam"
+        cmb10704.DataSource = DataBindingSource10704
 
         GetData18599("SELECT DISTINCT Diam FROM Truby WHERE Sort='5'")
-        cmb18599.DataSource = DataBindingSource18599
         cmb18599.DisplayMember = "Diam"
+        cmb18599.DataSource = DataBindingSource18599
 
         ' cmbSystem must already contain at least five items, or this assignment throws.
         cmbSystem.SelectedIndex = 4

@@ -203,6 +203,7 @@ Partial Public Class F_Welmevel
         GetData10704_S("SELECT Stena FROM Truby WHERE Sort='2' AND Diam='" & MySqlHelper.EscapeString(cmb10704.Text) & "'")
         lst10704_S.DataSource = DataBindingSource10704_S
         lst10704_S.DisplayMember = "Stena"
+        lst10704_S.SelectedIndex = 0 ' Mono leaves a bound ListBox unselected
         ' The outer diameter comes straight from the combo, so one recompute after rebinding is
         ' enough.
         Skorost_10704()
@@ -308,6 +309,7 @@ Partial Public Class F_Welmevel
         Me.GetData18599_S("SELECT Stena FROM Truby WHERE Sort='5' AND Diam='" & MySqlHelper.EscapeString(cmb18599.Text) & "'")
         lst18599_S.DataSource = DataBindingSource18599_S
         lst18599_S.DisplayMember = "Stena"
+        lst18599_S.SelectedIndex = 0 ' Mono leaves a bound ListBox unselected
         Skorost_18599()
     End Sub
 

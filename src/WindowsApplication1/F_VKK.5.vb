@@ -46,6 +46,7 @@ Partial Public Class F_VKK
             End If
         Next
 
+        My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Spec")
         My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Spec\Data.csv", sText, False)
 
 

@@ -3,7 +3,7 @@ Partial Public Class F_VKK
     Inherits System.Windows.Forms.Form
 
     Dim X As Integer
-    Dim diametr As Integer
+    Dim diametr As Double
 
     Friend WithEvents grdData As System.Windows.Forms.DataGridView
     Friend WithEvents grdVyborka As System.Windows.Forms.DataGridView
@@ -11,6 +11,13 @@ Partial Public Class F_VKK
     Friend WithEvents grdBetonStal As System.Windows.Forms.DataGridView
     Friend WithEvents grdItog As System.Windows.Forms.DataGridView
     Friend WithEvents colOboznachL As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    Public Sub New()
+        InitializeComponent()
+        ' Error cells and zero figures are marked in these colours (grdData, grdBetonStal).
+        ErrColor = Color.LightCoral
+        DefColor = Color.Gainsboro
+    End Sub
 
     Private Shared Sub SetDoubleBuffered(ByVal control As Control)
         GetType(Control).InvokeMember("DoubleBuffered", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.SetProperty, Nothing, control, New Object() {True})

@@ -626,9 +626,9 @@ Module M_Code
                 kol = 1
             Case "КСП"
                 kol = 1
-            Case "КСУ1"
+            Case "КСУ-1"
                 kol = 1.5
-            Case "КСУ2"
+            Case "КСУ-2"
                 kol = 2
         End Select
         ' DiametrLotok - 0.4 is diametrK again. Example: diametrK 1.0, lotok 0.3, radiusT 0.1,

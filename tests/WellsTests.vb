@@ -51,6 +51,8 @@ Public Class WellsTests
         Assert.Equal(0.79D, CDec(itog.Cells(v.colRBeton.Index).Value))
         Assert.Equal(21.4D, CDec(itog.Cells(v.colRStal.Index).Value))
         Assert.Equal("C1-01", itog.Cells(v.colTipS.Index).Value)
+        ' Outer waterproofing π·(1.08·3.2 + 0.54²) of a 1080 mm shell 3.2 m high.
+        Assert.Equal("11.773", itog.Cells(v.colGidrNar.Index).Value)
     End Sub
 
     <Fact>

@@ -360,7 +360,7 @@ Partial Public Class F_Main
     End Sub
 
 
-    Private Sub tsDate_Patent_Click(sender As Object, e As EventArgs)
+    Private Sub tsDate_Patent_Click(sender As Object, e As EventArgs) Handles tsDate_Patent.Click
         With F_Date_Patent
             .MdiParent = Me
             .Show()
@@ -374,9 +374,9 @@ Partial Public Class F_Main
     End Sub
 
 
-    Private Sub BF_Click(sender As Object, e As EventArgs)
+    Private Sub BF_Click(sender As Object, e As EventArgs) Handles BF.Click
         Try
-            MsgBox("Файл перезапишет существующий:" & vbCrLf & My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec\Листы.dwg", vbOKCancel + vbInformation)
+            If MsgBox("Файл перезапишет существующий:" & vbCrLf & My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec\Листы.dwg", vbOKCancel + vbInformation) = MsgBoxResult.Cancel Then Exit Sub
             My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\Data\Листы.dwg", My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec\Листы.dwg", True)
         Catch ex As Exception
             MsgBox(Err.Number & " - Main" & vbCrLf & Err.Description)
@@ -384,7 +384,7 @@ Partial Public Class F_Main
     End Sub
 
 
-    Private Sub tsSpecPic_Click(sender As Object, e As EventArgs)
+    Private Sub tsSpecPic_Click(sender As Object, e As EventArgs) Handles tsSpecPic.Click
         With F_SpecPic
             .MdiParent = Me
             .Show()
@@ -393,7 +393,7 @@ Partial Public Class F_Main
     End Sub
 
 
-    Private Sub mnuUndo_Click(sender As Object, e As EventArgs)
+    Private Sub mnuUndo_Click(sender As Object, e As EventArgs) Handles mnuUndo.Click
         Try
             ' Children are matched by Text, not Name. With no active child the
             ' NullReferenceException is swallowed and nothing happens.
@@ -409,7 +409,7 @@ Partial Public Class F_Main
     End Sub
 
 
-    Private Sub mnuRedo_Click(sender As Object, e As EventArgs)
+    Private Sub mnuRedo_Click(sender As Object, e As EventArgs) Handles mnuRedo.Click
         Try
             Select Case Me.ActiveMdiChild.Text
                 Case F_Spec.Text
@@ -423,7 +423,7 @@ Partial Public Class F_Main
     End Sub
 
 
-    Private Sub tsKNS_Click(sender As Object, e As EventArgs)
+    Private Sub tsKNS_Click(sender As Object, e As EventArgs) Handles rbtnKNS.Click, tsmKNS.Click
         ActivRBTN.Checked = False
         If rbtnKNS.Tag = "" Then
             With F_KNS
@@ -444,7 +444,7 @@ Partial Public Class F_Main
     End Sub
 
 
-    Private Sub ПроверкаDataДрайверовToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ПроверкаDataДрайверовToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПроверкаDataДрайверовToolStripMenuItem.Click
         Dim DD As String = DataDrivers()
         MsgBox(DD)
         ' The ACE.OLEDB.12.0 provider comes with the Access Database Engine; without it the data
@@ -468,7 +468,7 @@ Partial Public Class F_Main
     End Sub
 
 
-    Private Sub УклонПромилиВГрадусыToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub УклонПромилиВГрадусыToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles УклонПромилиВГрадусыToolStripMenuItem.Click
         Dim A0 As String = InputBox("Введите уклон в промилях", "")
         ' Non-numeric, zero or negative slopes are ignored without any message.
         If IsNumeric(A0) Then
@@ -484,6 +484,268 @@ Partial Public Class F_Main
         End If
     End Sub
 
+
+    Private Sub tsmSpec_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnSpec.Click, tsmSpec.Click
+        ActivRBTN.Checked = False
+
+        If rbtnSpec.Tag = "" Then
+            With F_Spec
+                .MdiParent = Me
+                .Text = tsmSpec.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Spec.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = True
+        ActivRBTN = rbtnSpec
+    End Sub
+
+
+    Private Sub tsmVyborka_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnVyborka.Click, tsmVyborka.Click
+        ActivRBTN.Checked = False
+
+        If rbtnVyborka.Tag = "" Then
+            With F_Vyborka
+                .MdiParent = Me
+                .Text = tsmVyborka.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Vyborka.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnVyborka
+    End Sub
+
+
+    Private Sub tsmHlor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnHlor.Click, tsmHlor.Click
+        ActivRBTN.Checked = False
+
+        If rbtnHlor.Tag = "" Then
+            With F_Hlor
+                .MdiParent = Me
+                .Text = tsmHlor.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Hlor.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = False
+        ActivRBTN = rbtnHlor
+    End Sub
+
+
+    Private Sub tsmLine_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnLine.Click, tsmLine.Click
+        ActivRBTN.Checked = False
+
+        If rbtnLine.Tag = "" Then
+            With F_Line
+                .MdiParent = Me
+                .Text = tsmLine.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Line.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = False
+        ActivRBTN = rbtnLine
+    End Sub
+
+
+    Private Sub tsmBalance_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnNVK_Nagruzki.Click, tsmBalance.Click
+        ActivRBTN.Checked = False
+
+        If rbtnNVK_Nagruzki.Tag = "" Then
+            With F_NVK_Nagruzki
+                .MdiParent = Me
+                .Text = tsmBalance.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_NVK_Nagruzki.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = True
+        SaveToolStripMenuItem.Enabled = True
+        tsExport.Enabled = False
+        ActivRBTN = rbtnNVK_Nagruzki
+    End Sub
+
+
+    Private Sub tsmSbornik_39_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnSbornik_39.Click, tsmSbornik_39.Click
+        ActivRBTN.Checked = False
+
+        If rbtnSbornik_39.Tag = "" Then
+            With F_Sbornik
+                .MdiParent = Me
+                .Text = tsmSbornik_39.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Sbornik.Activate()
+        End If
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnSbornik_39
+    End Sub
+
+
+    Private Sub tsmEnergoID_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnEnergoID.Click, tsmEnergoID.Click
+        ActivRBTN.Checked = False
+
+        If rbtnEnergoID.Tag = "" Then
+            With F_Liven
+                .MdiParent = Me
+                .Text = tsmEnergoID.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Liven.Activate()
+        End If
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnEnergoID
+    End Sub
+
+
+    Private Sub tsmLukin_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnGidr.Click, tsmLukin.Click
+        ActivRBTN.Checked = False
+
+        If rbtnGidr.Tag = "" Then
+            With F_Welmevel
+                .MdiParent = Me
+                .Text = tsmLukin.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Welmevel.Activate()
+        End If
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnGidr
+    End Sub
+
+
+    Private Sub mnuGidra_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnCivil_Data.Click, mnuGidra.Click
+        ActivRBTN.Checked = False
+
+        If rbtnCivil_Data.Tag = "" Then
+            With F_Civil_Data
+                .MdiParent = Me
+                .Text = mnuGidra.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Civil_Data.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnCivil_Data
+    End Sub
+
+
+    Private Sub mnuAcadLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtnAcadLst.Click, mnuAcadLst.Click
+        ActivRBTN.Checked = False
+
+        If rbtnAcadLst.Tag = "" Then
+            With F_AcadPrint
+                .MdiParent = Me
+                .Text = mnuAcadLst.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_AcadPrint.Activate()
+        End If
+        mnuOpen.Enabled = True
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+        ActivRBTN = rbtnAcadLst
+    End Sub
+
+
+    Private Sub tsmLitra_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmLitra.Click
+        ActivRBTN.Checked = False
+        ' The program has no button for F_Litra: its Activated keeps the form's name in this item's Tag.
+
+        If tsmLitra.Tag = "" Then
+            With F_Litra
+                .MdiParent = Me
+                .Text = tsmLitra.Text
+                .Show()
+                .Select()
+            End With
+        Else
+            F_Litra.Activate()
+        End If
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+    End Sub
+
+
+    Private Sub OptionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionsToolStripMenuItem.Click
+        F_Setting.ShowDialog()
+    End Sub
+
+
+    Private Sub IndexToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IndexToolStripMenuItem.Click
+        With F_User_Reg
+            .MdiParent = Me
+            .Show()
+            .Select()
+        End With
+
+        mnuOpen.Enabled = False
+        SaveAsToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = False
+        tsExport.Enabled = False
+    End Sub
+
+
+    Private Sub Spec_3_Click(sender As Object, e As EventArgs) Handles Spec_3.Click, VK.Click, VV.Click
+        ' Each item writes its template into the Spec folder under My Documents, made when missing.
+        Try
+            My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec")
+            If sender Is Spec_3 Then My.Computer.FileSystem.WriteAllBytes(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec\Spec_Table.xlsx", My.Resources.Spec_Table, False)
+            If sender Is VK Then My.Computer.FileSystem.WriteAllBytes(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec\VK_Table.xlsx", My.Resources.VK_Table, False)
+            If sender Is VV Then My.Computer.FileSystem.WriteAllBytes(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Spec\VV_Table.xlsx", My.Resources.VV_Table, False)
+        Catch ex As Exception
+            MsgBox(Err.Number & " - Main" & vbCrLf & Err.Description)
+        End Try
+    End Sub
 
 End Class
 End Namespace

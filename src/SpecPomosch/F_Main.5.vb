@@ -10,7 +10,7 @@ Namespace SpecPomosch
 Partial Public Class F_Main
     Inherits Form
 
-    Private Sub УклонГрадусыВПромилиToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub УклонГрадусыВПромилиToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles УклонГрадусыВПромилиToolStripMenuItem.Click
         Dim Ugol As String
         Ugol = InputBox("Введите уклон в градусах")
         If IsNumeric(Ugol) Then
@@ -26,7 +26,7 @@ Partial Public Class F_Main
             End If
         End If
     End Sub
-    Private Sub РедакторПодшивокВЫЕToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub РедакторПодшивокВЫЕToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles rbtnDST.Click, РедакторПодшивокВЫЕToolStripMenuItem.Click
         ' ActivRBTN must already be set here, or this line throws.
         ActivRBTN.Checked = False
         Dim frm As Form
@@ -47,7 +47,7 @@ Partial Public Class F_Main
         tsExport.Enabled = True
         ActivRBTN = rbtnDST
     End Sub
-    Private Sub КоординатыИзКартинкиToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub КоординатыИзКартинкиToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles КоординатыИзКартинкиToolStripMenuItem.Click
         Dim openFileDialog As New OpenFileDialog()
         openFileDialog.Filter = "Картинка с координатами (*.jpg;*.jpeg)|*.jpg;*.jpeg|PNG Files (*.png)|*.png|All Files (*.*)|*.*"
         If openFileDialog.ShowDialog(Me) = DialogResult.OK Then
@@ -120,15 +120,15 @@ Partial Public Class F_Main
 
         Return coordinate
     End Function
-    Private Sub ПодборШвеллераToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ПодборШвеллераToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПодборШвеллераToolStripMenuItem.Click
 
         Dim frm As Form
         ' This follows the same pattern for F_Shveler, but it leaves ActivRBTN and the file menu
         ' items unchanged.
-        If rbtnEnergoID.Tag = "" Then
+        If ПодборШвеллераToolStripMenuItem.Tag = "" Then
             frm = F_Shveler
             frm.MdiParent = Me
-            frm.Text = tsmEnergoID.Text
+            frm.Text = ПодборШвеллераToolStripMenuItem.Text
             frm.Show()
             frm.Select()
         Else

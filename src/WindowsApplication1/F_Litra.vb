@@ -283,8 +283,8 @@ Public Class F_Litra
     End Sub
 
     Private Sub F_Litra_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        F_Main.rbtnLine.Checked = False
-        F_Main.rbtnLine.Tag = ""
+        F_Main.tsmLitra.Checked = False
+        F_Main.tsmLitra.Tag = ""
     End Sub
 
 

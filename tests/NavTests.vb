@@ -48,6 +48,21 @@ Public Class NavTests
         If form = "F_Shveler" Then Assert.Equal(Item(menuItem).Text, frm.Text)
     End Sub
 
+    ' F_Litra has no button: its menu item holds the Tag, which closing the form clears.
+    <Fact>
+    Public Sub LitraOpensFromItsMenuItem()
+        Dim main = MainForm()
+        Click("tsmLitra")
+        Dim frm = Forms.F_Litra
+        Assert.Same(main, frm.MdiParent)
+        Assert.Equal(main.tsmLitra.Text, frm.Text)
+        Assert.Equal(frm.Name, main.tsmLitra.Tag)
+        frm.Close()
+        Application.DoEvents()
+        Assert.Equal("", main.tsmLitra.Tag)
+        Assert.False(main.tsmLitra.Checked)
+    End Sub
+
     ' Save acts on the active child: the same command writes F_DST's file while F_DST is active
     ' and F_Hlor's file while F_Hlor is active.
     <Fact>
@@ -67,17 +82,15 @@ Public Class NavTests
         Assert.True(IO.File.Exists(hlorFile))
     End Sub
 
-    ' The Извлечь items write their templates into My Documents\Spec, made when missing.
+    ' The Извлечь items write their templates into the Spec folder under My Documents (shared with
+    ' other runs, so only these files are removed first).
     <Fact>
     Public Sub ExtractItemsWriteTemplates()
-        Dim dir = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/Spec"
-        Dim aside = dir & ".navtest"
-        If IO.Directory.Exists(dir) Then IO.Directory.Move(dir, aside)
-        Try
-            Click("Spec_3") : Click("VK") : Click("VV")
-            Assert.Equal({"Spec_Table.xlsx", "VK_Table.xlsx", "VV_Table.xlsx"}, IO.Directory.GetFiles(dir).Select(Function(f) IO.Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
-        Finally
-            If IO.Directory.Exists(aside) Then IO.Directory.Delete(dir, True) : IO.Directory.Move(aside, dir)
-        End Try
+        Dim files = {"Spec_Table.xlsx", "VK_Table.xlsx", "VV_Table.xlsx"}.Select(Function(f) My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/Spec/" & f).ToArray()
+        For Each f In files.Where(AddressOf IO.File.Exists)
+            IO.File.Delete(f)
+        Next
+        Click("Spec_3") : Click("VK") : Click("VV")
+        Assert.All(files, Sub(f) Assert.True(IO.File.Exists(f), f))
     End Sub
 End Class

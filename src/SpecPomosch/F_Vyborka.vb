@@ -2,14 +2,14 @@ Namespace SpecPomosch
 Public Class F_Vyborka
 
     Private Sub F_Vyborka_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        F_Main.rbtnRIK.Checked = True
+        F_Main.rbtnVyborka.Checked = True
         ' Tag holds this form's name while open; FormClosing clears it.
-        F_Main.rbtnRIK.Tag = Me.Name
+        F_Main.rbtnVyborka.Tag = Me.Name
     End Sub
 
     Private Sub F_Vyborka_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        F_Main.rbtnRIK.Checked = False
-        F_Main.rbtnRIK.Tag = ""
+        F_Main.rbtnVyborka.Checked = False
+        F_Main.rbtnVyborka.Tag = ""
     End Sub
 
     Private Sub F_Vyborka_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -40,36 +40,36 @@ Partial Public Class F_Main
 
     '---------------------------------------------------------------------------------------------------------
     Private Sub OpenFile(sender As Object, e As EventArgs) Handles mnuOpen.Click
-        ' Opens a saved file into the active calculation form, chosen by the active MDI child's
-        ' caption.
+        ' Opens a saved file into the active calculation form. The form is told by the active MDI
+        ' child's type: reading each form's caption would create every form named before it.
         Try
-            Select Case ActiveMdiChild.Text
-                Case F_Spec.Text
+            Select Case True
+                Case TypeOf ActiveMdiChild Is F_Spec
                     F_Spec.Open_spec(False)
-                Case F_Line.Text
+                Case TypeOf ActiveMdiChild Is F_Line
                     F_Line.Open_Line()
-                Case F_NVK_Nagruzki.Text
+                Case TypeOf ActiveMdiChild Is F_NVK_Nagruzki
                     F_NVK_Nagruzki.Open_balance(False)
                 ' F_RIK, F_Line and F_Civil_Data take no argument, unlike the others.
-                Case F_RIK.Text
+                Case TypeOf ActiveMdiChild Is F_RIK
                     F_RIK.OpenBase()
-                Case F_Civil_Data.Text
+                Case TypeOf ActiveMdiChild Is F_Civil_Data
                     F_Civil_Data.Open_Civil()
-                Case F_NasosSKV.Text
+                Case TypeOf ActiveMdiChild Is F_NasosSKV
                     F_NasosSKV.NasosOpen(False)
-                Case F_NasosII.Text
+                Case TypeOf ActiveMdiChild Is F_NasosII
                     F_NasosII.NasosOpen(False)
-                Case F_Rezervuar.Text
+                Case TypeOf ActiveMdiChild Is F_Rezervuar
                     F_Rezervuar.NasosOpen(False)
-                Case F_Hlor.Text
+                Case TypeOf ActiveMdiChild Is F_Hlor
                     F_Hlor.NasosOpen(False)
-                Case F_VK_Nagruzki.Text
+                Case TypeOf ActiveMdiChild Is F_VK_Nagruzki
                     F_VK_Nagruzki.VKOpen(False)
-                Case F_KNS.Text
+                Case TypeOf ActiveMdiChild Is F_KNS
                     F_KNS.Open_KNS(False)
-                Case F_DST.Text
+                Case TypeOf ActiveMdiChild Is F_DST
                     F_DST.LoadDST()
-                Case F_AcadPrint.Text
+                Case TypeOf ActiveMdiChild Is F_AcadPrint
                     ' F_AcadPrint has no dialog of its own: the drawing is chosen here.
                     Dim ofd As New OpenFileDialog With {.Filter = "Чертежи AutoCAD (*.dwg)|*.dwg"}
                     If ofd.ShowDialog(Me) = DialogResult.OK Then F_AcadPrint.CadOpen(ofd.FileName)
@@ -84,27 +84,27 @@ Partial Public Class F_Main
         ' FileName, so the form's own save asks for a new name.
         Try
             If sender Is SaveAsToolStripMenuItem Then CObj(ActiveMdiChild).FileName = ""
-            Select Case ActiveMdiChild.Text
-                Case F_DST.Text
-                    F_DST.SaveDST()
-                Case F_Hlor.Text
-                    F_Hlor.NasosSave()
-                Case F_Spec.Text
+            Select Case True
+                Case TypeOf ActiveMdiChild Is F_Spec
                     F_Spec.Save_spec()
-                Case F_Line.Text
+                Case TypeOf ActiveMdiChild Is F_Line
                     F_Line.Save_Line()
-                Case F_NVK_Nagruzki.Text
+                Case TypeOf ActiveMdiChild Is F_NVK_Nagruzki
                     F_NVK_Nagruzki.Save_balance()
-                Case F_NasosSKV.Text
+                Case TypeOf ActiveMdiChild Is F_NasosSKV
                     F_NasosSKV.NasosSave()
-                Case F_NasosII.Text
+                Case TypeOf ActiveMdiChild Is F_NasosII
                     F_NasosII.NasosSave()
-                Case F_Rezervuar.Text
+                Case TypeOf ActiveMdiChild Is F_Rezervuar
                     F_Rezervuar.NasosSave()
-                Case F_VK_Nagruzki.Text
+                Case TypeOf ActiveMdiChild Is F_Hlor
+                    F_Hlor.NasosSave()
+                Case TypeOf ActiveMdiChild Is F_VK_Nagruzki
                     F_VK_Nagruzki.VKSave()
-                Case F_KNS.Text
+                Case TypeOf ActiveMdiChild Is F_KNS
                     F_KNS.Save_KNS()
+                Case TypeOf ActiveMdiChild Is F_DST
+                    F_DST.SaveDST()
             End Select
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -113,14 +113,14 @@ Partial Public Class F_Main
 
     Private Sub ExportFile(sender As Object, e As EventArgs) Handles tsExport.Click
         Try
-            Select Case ActiveMdiChild.Text
-                Case F_Spec.Text
+            Select Case True
+                Case TypeOf ActiveMdiChild Is F_Spec
                     ' The specification goes to Excel or to a DXF drawing, as the file type chosen.
                     Dim sfd As New SaveFileDialog With {.Filter = "Книга Excel (*.xlsx)|*.xlsx|Чертёж DXF (*.dxf)|*.dxf"}
                     If sfd.ShowDialog(Me) = DialogResult.OK Then
                         If sfd.FilterIndex = 1 Then F_Spec.spec_excel(sfd.FileName) Else F_Spec.spec_dxf(sfd.FileName)
                     End If
-                Case F_KNS.Text
+                Case TypeOf ActiveMdiChild Is F_KNS
                     F_KNS.Export_Excel()
             End Select
         Catch ex As Exception

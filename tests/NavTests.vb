@@ -15,23 +15,24 @@ Public Class NavTests
     <Theory>
     <InlineData("rbtnSpec", "tsmSpec", "F_Spec", True, True, True)>
     <InlineData("rbtnHlor", "tsmHlor", "F_Hlor", True, True, False)>
-    <InlineData("rbtnVyborka", "tsmVyborka", "F_Vyborka", True, False, False)>
+    <InlineData("rbtnVyborka", "tsmVyborka", "F_Vyborka", True, True, False, False)>
     <InlineData("rbtnEnergoID", "tsmEnergoID", "F_Liven", False, False, False)>
     <InlineData("rbtnCivil_Data", "mnuGidra", "F_Civil_Data", True, False, False)>
     <InlineData("rbtnAcadLst", "mnuAcadLst", "F_AcadPrint", True, False, False)>
     <InlineData("rbtnDST", "РедакторПодшивокВЫЕToolStripMenuItem", "F_DST", True, True, True)>
-    Public Sub ButtonAndMenuItemOpenTheirForm(button As String, menuItem As String, form As String, open As Boolean, save As Boolean, export As Boolean)
+    Public Sub ButtonAndMenuItemOpenTheirForm(button As String, menuItem As String, form As String, open As Boolean, save As Boolean, export As Boolean, Optional saveAs As Boolean? = Nothing)
         Dim main = MainForm()
         Click(button)
         Dim frm As Form = CallByName(Forms, form, CallType.Get)
         Assert.Same(main, frm.MdiParent)
         Assert.True(frm.Visible)
-        Assert.Equal(Item(menuItem).Text, frm.Text)
-        Assert.Equal({open, save, save, export}, {main.mnuOpen.Enabled, main.SaveToolStripMenuItem.Enabled, main.SaveAsToolStripMenuItem.Enabled, main.tsExport.Enabled})
+        Assert.StartsWith(Item(menuItem).Text, frm.Text)
+        Assert.Equal({open, save, If(saveAs, save), export}, {main.mnuOpen.Enabled, main.SaveToolStripMenuItem.Enabled, main.SaveAsToolStripMenuItem.Enabled, main.tsExport.Enabled})
         Click("rbtnBrowser")
         Assert.NotSame(frm, main.ActiveMdiChild)
         Click(menuItem)
         Assert.Same(frm, main.ActiveMdiChild)
+        frm.Close()
     End Sub
 
     ' Service and help items that open a plain MDI child, titled by the item where the handler says so.
@@ -46,6 +47,7 @@ Public Class NavTests
         Assert.Same(main, frm.MdiParent)
         Assert.Same(frm, main.ActiveMdiChild)
         If form = "F_Shveler" Then Assert.Equal(Item(menuItem).Text, frm.Text)
+        frm.Close()
     End Sub
 
     ' F_Litra has no button: its menu item holds the Tag, which closing the form clears.

@@ -69,6 +69,8 @@ Partial Public Class F_Main
                     F_KNS.Open_KNS(False)
                 Case TypeOf ActiveMdiChild Is F_DST
                     F_DST.LoadDST()
+                Case TypeOf ActiveMdiChild Is F_Vyborka
+                    F_VKK.OpenVKK()
                 Case TypeOf ActiveMdiChild Is F_AcadPrint
                     ' F_AcadPrint has no dialog of its own: the drawing is chosen here.
                     Dim ofd As New OpenFileDialog With {.Filter = "Чертежи AutoCAD (*.dwg)|*.dwg"}
@@ -105,6 +107,8 @@ Partial Public Class F_Main
                     F_KNS.Save_KNS()
                 Case TypeOf ActiveMdiChild Is F_DST
                     F_DST.SaveDST()
+                Case TypeOf ActiveMdiChild Is F_Vyborka
+                    F_VKK.SaveVKK()
             End Select
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -521,7 +521,7 @@ Partial Public Class F_Main
         End If
         mnuOpen.Enabled = True
         SaveAsToolStripMenuItem.Enabled = False
-        SaveToolStripMenuItem.Enabled = False
+        SaveToolStripMenuItem.Enabled = True
         tsExport.Enabled = False
         ActivRBTN = rbtnVyborka
     End Sub

@@ -262,6 +262,9 @@ Partial Public Class F_Main
 
 
     Private Sub F_Main_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' The font chosen in F_Setting, as its OK applies it.
+        Font = New Font(My.Settings.fontName, Convert.ToSingle(My.Settings.fontSize), Drawing.FontStyle.Regular, GraphicsUnit.Point, CType(204, Byte))
+        MenuStrip.Font = Font
         ActivRBTN = rbtnBrowser
         rbtnBrowser_CheckedChanged(rbtnBrowser, e)
     End Sub

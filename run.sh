@@ -3,7 +3,7 @@
 # display it runs inside Xvfb.
 set -e
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
+export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
 bash src/Database/setup.sh
 [ -f src/bin/Debug/net48/SpecPomosch.exe ] || dotnet build src/App.vbproj -nologo -v q
 if [ -n "$DISPLAY" ]; then exec mono src/bin/Debug/net48/SpecPomosch.exe "$@"; fi

@@ -2,6 +2,15 @@ Imports SpecPomosch
 
 ' F_KNS, the sewage pumping station, opened as F_Main's tsKNS_Click opens it.
 Public Class KnsTests
+    Implements IDisposable
+
+    ' Each test closes the form it opened, leaving the main window as it found it.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In MainForm().MdiChildren.OfType(Of F_KNS)().ToArray()
+            f.Close()
+        Next
+    End Sub
+
     Private Function Kns() As F_KNS
         Dim main = MainForm()
         Dim f = Forms.F_KNS

@@ -1,5 +1,14 @@
 ' F_Liven, "Ливневые стоки": places, surfaces, coefficients, variant columns and the stormwater results.
 Public Class LivenTests
+    Implements IDisposable
+
+    ' Each test closes the form it opened, leaving the main window as it found it.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In MainForm().MdiChildren.OfType(Of F_Liven)().ToArray()
+            f.Close()
+        Next
+    End Sub
+
     ' A fresh form each test, opened as F_Main's "Ливневка" handler opens it.
     Private Function Liven() As F_Liven
         If Forms.F_Liven.Visible Then Forms.F_Liven.Close()

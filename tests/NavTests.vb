@@ -82,6 +82,7 @@ Public Class NavTests
         Click("tsmHlor")
         Click("SaveToolStripMenuItem")
         Assert.True(IO.File.Exists(hlorFile))
+        Forms.F_Hlor.Close() : Forms.F_DST.Close()
     End Sub
 
     ' The Извлечь items write their templates into the Spec folder under My Documents (shared with

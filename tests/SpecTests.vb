@@ -1,6 +1,15 @@
 ' F_Spec (the specification with its catalogue), F_SpecPic (series pictures) and F_Spec_Data.
 ' Runs on the shipped catalogue, src/Database/Spec.sql.
 Public Class SpecTests
+    Implements IDisposable
+
+    ' Each test closes the form it opened, leaving the main window as it found it.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In MainForm().MdiChildren.OfType(Of F_Spec)().ToArray()
+            f.Close()
+        Next
+    End Sub
+
     ' The specification as F_Main shows it, with an empty table; rows() fills it.
     Private Function Spec(ParamArray rows()() As Object) As F_Spec
         Dim f = Forms.F_Spec

@@ -59,8 +59,10 @@ Public Class UsersTests
         f.Close()
     End Sub
 
-    ' This machine's row, registered by F_Main at the first child window, as a new user's is.
+    ' This machine's row, registered by F_Main at the first child window, as a new user's is (the
+    ' main window is shown first: showing it the first time replaces the row).
     Private Function MyRow() As DataRow
+        MainForm()
         If Sql("SELECT Ind FROM User WHERE Id = @p0", MachineId()).Rows.Count = 0 Then Child(New Form).Close()
         Return Sql("SELECT * FROM User WHERE Id = @p0", MachineId()).Rows(0)
     End Function

@@ -2,6 +2,14 @@ Imports Microsoft.VisualBasic.FileIO
 
 ' F_Vyborka (water and sewer well selections, UC_VVK and UC_VKK with F_VKK) and F_Sbornik.
 Public Class WellsTests
+    Implements IDisposable
+
+    ' Each test closes the selection it opened, so F_Main's button opens it anew with its caption.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In MainForm().MdiChildren.OfType(Of F_Vyborka)().ToArray()
+            f.Close()
+        Next
+    End Sub
 
     ' A fresh F_Vyborka opened as F_Main opens its forms: an MDI child of the main window.
     Private Shared Function Vyborka(ByVal tab As Integer) As F_Vyborka

@@ -7,9 +7,13 @@ Public Class LoadsTests
     Implements IDisposable
     Private Shared nvkForm As F_NVK_Nagruzki
 
-    ' Mono leaves a closed form's ToolStripTextBoxes to the finalizer, which at the test domain's
-    ' unload measures text with fonts already finalized and hangs the unload: dispose them here.
+    ' Each test closes the forms it opened. Mono leaves a closed form's ToolStripTextBoxes to the
+    ' finalizer, which at the test domain's unload measures text with fonts already finalized and
+    ' hangs the unload: dispose them here.
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In MainForm().MdiChildren.OfType(Of F_VK_Nagruzki)().ToArray()
+            f.Close()
+        Next
         If nvkForm Is Nothing OrElse nvkForm.IsDisposed Then Return
         nvkForm.tsGod.Dispose()
         nvkForm.tsNaimen.Dispose()

@@ -96,4 +96,14 @@ Public Class NavTests
         Click("Spec_3") : Click("VK") : Click("VV")
         Assert.All(files, Sub(f) Assert.True(IO.File.Exists(f), f))
     End Sub
+
+    ' Окна > Закрыть все closes every child window.
+    <Fact>
+    Public Sub CloseAllClosesEveryChildWindow()
+        Dim main = MainForm()
+        Click("tsDate_Patent")
+        Click("ПодборШвеллераToolStripMenuItem")
+        Click("CloseAllToolStripMenuItem")
+        Assert.DoesNotContain(main.MdiChildren, Function(f) TypeOf f Is F_Date_Patent OrElse TypeOf f Is F_Shveler OrElse TypeOf f Is F_Browser)
+    End Sub
 End Class

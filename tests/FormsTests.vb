@@ -155,4 +155,21 @@ Public Class FormsTests
         Assert.Equal("-", f.lblDraiv.Text)
         f.Close()
     End Sub
+
+    ' Export of a pump form: F_Main's Экспорт writes its grid, headers and values, to Excel.
+    <Fact>
+    Public Sub ReservoirExportWritesItsGrid()
+        Dim main = MainForm()
+        Dim f = Forms.F_Rezervuar
+        Open(main.tsmRezervuar, f)
+        f.tsAdd.PerformClick()
+        Dim before = Directory.GetFiles(Path.GetTempPath(), "SpecPomosch_excel_*.txt")
+        main.tsExport.PerformClick()
+        Dim text = File.ReadAllText(Directory.GetFiles(Path.GetTempPath(), "SpecPomosch_excel_*.txt").Except(before).Single())
+        For r = 0 To f.grdData.RowCount - 1
+            Assert.Contains(String.Join(vbTab, Enumerable.Range(0, 5).Select(Function(c) CStr(f.grdData.Rows(r).Cells(c).Value))).TrimEnd(ControlChars.Tab), text)
+        Next
+        Assert.Contains(f.grdData.Columns(4).HeaderText, text)
+        f.Close()
+    End Sub
 End Class

@@ -7,6 +7,7 @@ Namespace SpecPomosch
         Public Sub Export_Excel()
             ' Writes the embedded template over KNS.xlsx in the Spec folder on every export, so
             ' each run starts from a clean template and replaces the last export at that path.
+            My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Spec")
             My.Computer.FileSystem.WriteAllBytes(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Spec\KNS.xlsx", My.Resources.KNS, False)
             Dim app As New Excel.Application
             Dim sfdDialog As New SaveFileDialog

@@ -126,6 +126,12 @@ Partial Public Class F_Main
                     End If
                 Case TypeOf ActiveMdiChild Is F_KNS
                     F_KNS.Export_Excel()
+                Case TypeOf ActiveMdiChild Is F_NasosSKV
+                    Export_Grid(F_NasosSKV.grdData, My.Resources.Exp_Nasos, "Exp_Nasos")
+                Case TypeOf ActiveMdiChild Is F_NasosII
+                    Export_Grid(F_NasosII.grdData, My.Resources.Exp_nasos_II, "Exp_nasos_II")
+                Case TypeOf ActiveMdiChild Is F_Rezervuar
+                    Export_Grid(F_Rezervuar.grdData, My.Resources.Exp_reservuar, "Exp_reservuar")
             End Select
         Catch ex As Exception
             MsgBox(ex.Message)

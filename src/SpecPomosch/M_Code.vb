@@ -353,6 +353,26 @@ Module M_Code
             table.Rows(X_int - 1).DefaultCellStyle.Font = New Font("Segoe Print", 9, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
         End If
     End Sub
+    ''' <summary>
+    ''' Export of a calculation grid (the pump and reservoir forms): the form's template goes to
+    ''' the Spec folder under My Documents, its first sheet gets the column headers on row 1 and
+    ''' the grid's rows below, and Excel is shown.
+    ''' </summary>
+    Public Sub Export_Grid(ByVal table As DataGridView, ByVal template As Byte(), ByVal name As String)
+        Dim path As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Spec\" & name & ".xlsx"
+        My.Computer.FileSystem.CreateDirectory(IO.Path.GetDirectoryName(path))
+        My.Computer.FileSystem.WriteAllBytes(path, template, False)
+        Dim app As New Excel.Application
+        Dim sheet As Excel.Worksheet = app.Workbooks.Open(path).Sheets(1)
+        For c = 0 To table.ColumnCount - 1
+            sheet.Range(ChrW(65 + c) & 1).Value = table.Columns(c).HeaderText
+            For r = 0 To table.RowCount - 1
+                sheet.Range(ChrW(65 + c) & (r + 2)).Value = table.Rows(r).Cells(c).Value
+            Next
+        Next
+        app.Visible = True
+    End Sub
+
     Public Sub Print_Table(table As DataGridView, text As TextBox)
 
         Try

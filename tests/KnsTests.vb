@@ -1,4 +1,3 @@
-Imports SpecPomosch
 
 ' F_KNS, the sewage pumping station, opened as F_Main's tsKNS_Click opens it.
 Public Class KnsTests

@@ -1,4 +1,3 @@
-Imports WindowsApplication1
 
 ' F_User, F_User_Reg, F_Setting and F_AcadPrint, opened as F_Main's handlers open them.
 Public Class UsersTests

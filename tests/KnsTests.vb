@@ -1,4 +1,3 @@
-
 ' F_KNS, the sewage pumping station, opened as F_Main's tsKNS_Click opens it.
 Public Class KnsTests
     Implements IDisposable

@@ -1,4 +1,3 @@
-
 ' F_User, F_User_Reg, F_Setting and F_AcadPrint, opened as F_Main's handlers open them.
 Public Class UsersTests
     Private Function Child(Of T As Form)(f As T) As T

@@ -14,7 +14,6 @@ Public Class F_Rezervuar
     ''' </summary>
     Dim grdDataEdit As Boolean = False '2
     Public FileName As String = "" '3
-    Dim strText As String = "" '4
     Dim colCount As Integer = 5 '5
     ''' <summary>
     ''' Input rows, and the values the first variant starts with.
@@ -142,22 +141,7 @@ Public Class F_Rezervuar
                     FileName = file.FileName
                 End If
             End If
-            If FileName <> "" Then
-                ' One line per grid row, holding the values of columns 4 onward joined by ";".
-                strText = ""
-                For n = 0 To grdData.RowCount - 1
-                    For p = 4 To grdData.ColumnCount - 1
-                        If p = 4 Then
-                            strText = strText & grdData.Rows(n).Cells(p).Value
-                        Else strText = strText & ";" & grdData.Rows(n).Cells(p).Value
-                        End If
-                    Next
-                    If n <> grdData.RowCount - 1 Then
-                        strText = strText & vbCrLf
-                    End If
-                Next
-                My.Computer.FileSystem.WriteAllText(FileName, strText, False)
-            End If
+            If FileName <> "" Then My.Computer.FileSystem.WriteAllText(FileName, Variants_Text(grdData), False)
         Else
             MsgBox("Не чего сохранять")
         End If
@@ -178,25 +162,7 @@ Public Class F_Rezervuar
             End If
         End If
         grdDataEdit = False
-        While grdData.ColumnCount > 4
-            grdData.Columns.RemoveAt(grdData.ColumnCount - 1)
-        End While
-        Dim Lines = Split(Replace(FileIO.FileSystem.ReadAllText(FileName, System.Text.Encoding.Default), vbCr, ""), vbLf)
-        ' Line i fills row i, and field i2 goes to column i2 + 4.
-        For i = 0 To Math.Min(Lines.Length, grdData.RowCount) - 1
-            Dim Rows = Split(Lines(i), ";")
-            For i2 = 0 To Rows.Length - 1
-                If i2 + 5 > grdData.ColumnCount Then
-                    Dim gcCel As New DataGridViewTextBoxColumn()
-                    gcCel.HeaderText = "Вариант " & i2 + 1
-                    gcCel.Name = "Column" & colCount
-                    gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
-                    grdData.Columns.Add(gcCel)
-                    colCount = colCount + 1
-                End If
-                grdData.Rows.Item(i).Cells(i2 + 4).Value = Rows(i2)
-            Next
-        Next
+        Variants_Load(grdData, FileIO.FileSystem.ReadAllText(FileName, System.Text.Encoding.Default), colCount)
         grdDataEdit = True
     End Sub
 

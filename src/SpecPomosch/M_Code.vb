@@ -358,6 +358,39 @@ Module M_Code
     ''' the Spec folder under My Documents, its first sheet gets the column headers on row 1 and
     ''' the grid's rows below, and Excel is shown.
     ''' </summary>
+    ''' <summary>
+    ''' The file text of a variant grid (F_NasosSKV, F_NasosII, F_Rezervuar): one line per grid
+    ''' row, holding the values of columns 4 onward joined by ";".
+    ''' </summary>
+    Public Function Variants_Text(ByVal table As DataGridView) As String
+        Return String.Join(vbCrLf, From r As DataGridViewRow In table.Rows Select String.Join(";", From c As DataGridViewCell In r.Cells Where c.ColumnIndex > 3 Select CStr(c.Value)))
+    End Function
+
+    ''' <summary>
+    ''' Puts that text back, replacing every variant column: line i fills row i and field i2 goes
+    ''' to column i2 + 4, which is added, named from the form's colCount, when missing.
+    ''' </summary>
+    Public Sub Variants_Load(ByVal table As DataGridView, ByVal text As String, ByRef colCount As Integer)
+        While table.ColumnCount > 4
+            table.Columns.RemoveAt(table.ColumnCount - 1)
+        End While
+        Dim Lines = Split(Replace(text, vbCr, ""), vbLf)
+        For i = 0 To Math.Min(Lines.Length, table.RowCount) - 1
+            Dim Rows = Split(Lines(i), ";")
+            For i2 = 0 To Rows.Length - 1
+                If i2 + 5 > table.ColumnCount Then
+                    Dim gcCel As New DataGridViewTextBoxColumn()
+                    gcCel.HeaderText = "Вариант " & i2 + 1
+                    gcCel.Name = "Column" & colCount
+                    gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
+                    table.Columns.Add(gcCel)
+                    colCount = colCount + 1
+                End If
+                table.Rows.Item(i).Cells(i2 + 4).Value = Rows(i2)
+            Next
+        Next
+    End Sub
+
     Public Sub Export_Grid(ByVal table As DataGridView, ByVal template As Byte(), ByVal name As String)
         Dim path As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Spec\" & name & ".xlsx"
         My.Computer.FileSystem.CreateDirectory(IO.Path.GetDirectoryName(path))

@@ -311,7 +311,7 @@ Partial Public Class F_Liven
     ''' Таблица результатов (наименование и столбцы вариантов) в файл RTF, который открывает Word.
     ''' </summary>
     Sub SaveRtf(FileName As String)
-        Dim rtf As String = "{\rtf1\ansi\deff0{\fonttbl{\f0 Times New Roman;}}\fs22 " & UnicodeStringToRtfText(Me.Text & " " & txtLGorod.Text) & "\par" & vbCrLf
+        Dim rtf As String = "{\rtf1\ansi\deff0{\fonttbl{\f0 Times New Roman;}}\fs22 " & F_NVK_Nagruzki.UnicodeStringToRtfText(Me.Text & " " & txtLGorod.Text) & "\par" & vbCrLf
         For X = -1 To grdData.RowCount - 1
             rtf = rtf & "\trowd\trgaph70"
             For Y = 0 To grdData.ColumnCount - 3
@@ -319,27 +319,12 @@ Partial Public Class F_Liven
             Next
             For Each col As DataGridViewColumn In grdData.Columns
                 If col.Index = 0 Or col.Index > 2 Then
-                    rtf = rtf & "\pard\intbl " & UnicodeStringToRtfText(If(X < 0, col.HeaderText, grdData.Rows(X).Cells(col.Index).Value & "")) & "\cell"
+                    rtf = rtf & "\pard\intbl " & F_NVK_Nagruzki.UnicodeStringToRtfText(If(X < 0, col.HeaderText, grdData.Rows(X).Cells(col.Index).Value & "")) & "\cell"
                 End If
             Next
             rtf = rtf & "\row" & vbCrLf
         Next
         My.Computer.FileSystem.WriteAllText(FileName, rtf & "}", False, System.Text.Encoding.ASCII)
     End Sub
-
-    Private Function UnicodeStringToRtfText(ByVal str As String) As String
-        Dim arr() As Char = str.ToCharArray()
-        Dim tmp, rtf As String
-        rtf = ""
-        For Each ch As String In arr
-            If AscW(ch) > 122 Then
-                rtf = rtf & "\u" & AscW(ch) & "?"
-            Else
-                tmp = ch
-                rtf = rtf & tmp
-            End If
-        Next
-        Return rtf
-    End Function
 End Class
 End Namespace

@@ -16,7 +16,7 @@ Partial Public Class F_NVK_Nagruzki
         txtExport.Focus()
         txtExport.Select(StartPosition - 1, LastPosition)
     End Sub
-    Private Function UnicodeStringToRtfText(ByVal str As String) As String
+    Friend Shared Function UnicodeStringToRtfText(ByVal str As String) As String
         Dim arr() As Char = str.ToCharArray()
         Dim tmp, rtf As String
         rtf = ""

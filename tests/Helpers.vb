@@ -34,6 +34,19 @@ Friend Module Helpers
         Return table
     End Function
 
+    ' Answers the next modal dialog that the code shows (a message box, a file or colour dialog)
+    ' with the given button, as a user does.
+    Public Sub Answer(ByVal result As DialogResult)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   dialog.DialogResult = result
+                               End Sub
+        timer.Start()
+    End Sub
+
     Public Function MachineId() As String
         Return Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber)
     End Function

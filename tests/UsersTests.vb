@@ -132,4 +132,25 @@ Public Class UsersTests
             main.Font = oldFont : main.MenuStrip.Font = oldFont
         End Try
     End Sub
+
+    ' A row colour picked in the dialog goes, on OK, to the setting that the grids read; a colour
+    ' not picked keeps its setting.
+    <Fact>
+    Public Sub SettingsOkStoresThePickedRowColours()
+        Dim main = MainForm(), settings = Global.My.MySettings.Default
+        Dim oldFont = main.Font, oldName = settings.fontName, oldEnd = settings.colorStrEnd, oldEdit = settings.colorStrEdit
+        Dim f = Forms.F_Setting
+        f.Show() : Application.DoEvents()
+        Try
+            f.dlgColor.Color = Color.Red
+            Answer(DialogResult.OK)
+            f.btnStrEnd.PerformClick()
+            f.btnOk.PerformClick()
+            Assert.Equal(Color.Red.ToArgb(), settings.colorStrEnd.ToArgb())
+            Assert.Equal(oldEdit, settings.colorStrEdit)
+        Finally
+            settings.fontName = oldName : settings.colorStrEnd = oldEnd
+            main.Font = oldFont : main.MenuStrip.Font = oldFont
+        End Try
+    End Sub
 End Class

@@ -269,8 +269,19 @@ Partial Public Class F_Main
         rbtnBrowser_CheckedChanged(rbtnBrowser, e)
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolsStripMenuItem.Click
         Close()
+    End Sub
+
+    Private Sub rbtnVKK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnVKK.Click
+        If MsgBox("Это отдельный продукт, хотите ознакомиться?" & vbCrLf _
+                          & "Хотите перейти для ознакомления?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Выборка ж/б элементов") = MsgBoxResult.Yes Then
+
+            ' Process.Start with a URL hands it to the system's default handler.
+            System.Diagnostics.Process.Start("http://www.vendor.example/page/vkk2.php")
+        End If
+        ' This button opens no window, so it is unchecked again to avoid staying selected.
+        rbtnVKK.Checked = False
     End Sub
 
     Private Sub CascadeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CascadeToolStripMenuItem.Click

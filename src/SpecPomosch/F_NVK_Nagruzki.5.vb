@@ -23,19 +23,19 @@ Partial Public Class F_NVK_Nagruzki
     End Sub
     Private Sub Resize_Voda()
         ' The fractions add up to 0.956 of the grid width (0.23 + 0.086 + ten columns at 0.064),
-        ' so the columns never fill the whole width.
-        grdVoda.Columns(0).Width = grdVoda.Width * 0.23
-        grdVoda.Columns(1).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(2).Width = grdVoda.Width * 0.086
-        grdVoda.Columns(3).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(4).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(5).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(6).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(7).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(8).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(9).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(10).Width = grdVoda.Width * 0.064
-        grdVoda.Columns(11).Width = grdVoda.Width * 0.064
+        ' so the columns never fill the whole width. No column gets less than its MinimumWidth.
+        grdVoda.Columns(0).Width = Math.Max(grdVoda.Width * 0.23, grdVoda.Columns(0).MinimumWidth)
+        grdVoda.Columns(1).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(1).MinimumWidth)
+        grdVoda.Columns(2).Width = Math.Max(grdVoda.Width * 0.086, grdVoda.Columns(2).MinimumWidth)
+        grdVoda.Columns(3).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(3).MinimumWidth)
+        grdVoda.Columns(4).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(4).MinimumWidth)
+        grdVoda.Columns(5).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(5).MinimumWidth)
+        grdVoda.Columns(6).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(6).MinimumWidth)
+        grdVoda.Columns(7).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(7).MinimumWidth)
+        grdVoda.Columns(8).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(8).MinimumWidth)
+        grdVoda.Columns(9).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(9).MinimumWidth)
+        grdVoda.Columns(10).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(10).MinimumWidth)
+        grdVoda.Columns(11).Width = Math.Max(grdVoda.Width * 0.064, grdVoda.Columns(11).MinimumWidth)
 
     End Sub
 

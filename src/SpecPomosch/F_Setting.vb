@@ -23,6 +23,11 @@ Public Class F_Setting
         ' Load never sets grdSet.BackgroundColor from settings, so this saves the grid's current
         ' background, which only btnBack changes.
         My.Settings.colorFon = grdSet.BackgroundColor
+        ' The row colours picked here; a colour not picked stays Color.Empty and keeps its setting.
+        If Not colorStrEdit.IsEmpty Then My.Settings.colorStrEdit = colorStrEdit
+        If Not colorStrTextEdit.IsEmpty Then My.Settings.colorStrTextEdit = colorStrTextEdit
+        If Not colorStrEnd.IsEmpty Then My.Settings.colorStrEnd = colorStrEnd
+        If Not colorStrTextEnd.IsEmpty Then My.Settings.colorStrTextEnd = colorStrTextEnd
 
         DialogResult = DialogResult.OK
         Close()

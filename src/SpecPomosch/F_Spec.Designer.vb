@@ -843,7 +843,7 @@ Partial Class F_Spec
         'lblImgConv
         '
         Me.lblImgConv.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.lblImgConv.AutoSize = True
+        Me.lblImgConv.AutoSize = False
         Me.lblImgConv.ForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         Me.lblImgConv.Location = New System.Drawing.Point(241, 7)
         Me.lblImgConv.Name = "lblImgConv"

@@ -180,14 +180,14 @@ Partial Public Class F_Spec
     End Sub
     Private Sub grdSpec_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles grdSpec.Resize
         ' The fractions add up to 0.96 of the width minus 50 px; at 1000 px the widths are 50,
-        ' 500, 160, 50, 50, 50 and 50.
-        grdSpec.Columns(0).Width = CInt(grdSpec.Width * 0.05)
-        grdSpec.Columns(1).Width = CInt((grdSpec.Width * 0.55) - 50)
-        grdSpec.Columns(2).Width = CInt(grdSpec.Width * 0.16)
-        grdSpec.Columns(3).Width = CInt(grdSpec.Width * 0.05)
-        grdSpec.Columns(4).Width = CInt(grdSpec.Width * 0.05)
-        grdSpec.Columns(5).Width = CInt(grdSpec.Width * 0.05)
-        grdSpec.Columns(6).Width = CInt(grdSpec.Width * 0.05)
+        ' 500, 160, 50, 50, 50 and 50. A narrower grid gives no column less than its MinimumWidth.
+        grdSpec.Columns(0).Width = Math.Max(CInt(grdSpec.Width * 0.05), grdSpec.Columns(0).MinimumWidth)
+        grdSpec.Columns(1).Width = Math.Max(CInt((grdSpec.Width * 0.55) - 50), grdSpec.Columns(1).MinimumWidth)
+        grdSpec.Columns(2).Width = Math.Max(CInt(grdSpec.Width * 0.16), grdSpec.Columns(2).MinimumWidth)
+        grdSpec.Columns(3).Width = Math.Max(CInt(grdSpec.Width * 0.05), grdSpec.Columns(3).MinimumWidth)
+        grdSpec.Columns(4).Width = Math.Max(CInt(grdSpec.Width * 0.05), grdSpec.Columns(4).MinimumWidth)
+        grdSpec.Columns(5).Width = Math.Max(CInt(grdSpec.Width * 0.05), grdSpec.Columns(5).MinimumWidth)
+        grdSpec.Columns(6).Width = Math.Max(CInt(grdSpec.Width * 0.05), grdSpec.Columns(6).MinimumWidth)
     End Sub
     Private Sub grdData_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles grdData.CellDoubleClick
         Try

@@ -85,6 +85,19 @@ Public Class LivenTests
         Assert.Equal({3.0, 0.226, 0.667}, {Val(f.lblPoverh.Text.Replace(",", ".")), Val(f.lblZM.Text.Replace(",", ".")), Val(f.lblWM.Text.Replace(",", "."))})
     End Sub
 
+    ' Areas typed as decimals, in either notation, are taken as .NET takes them.
+    <Fact>
+    Public Sub AreasTypedAsDecimalsAreTaken()
+        Dim f = Liven()
+        For Each a In {(0, "1.5"), (6, "0,5")}
+            f.grdPoverh.CurrentCell = f.grdPoverh.Rows(a.Item1).Cells(2)
+            f.grdPoverh.BeginEdit(True)
+            f.grdPoverh.EditingControl.Text = a.Item2
+            f.grdPoverh.EndEdit()
+        Next
+        Assert.Equal(2.0, Val(f.lblPoverh.Text.Replace(",", ".")))
+    End Sub
+
     <Fact>
     Public Sub EnterpriseGroupSetsTheRainLayerTreated()
         Dim f = Liven()

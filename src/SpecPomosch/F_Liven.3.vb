@@ -119,13 +119,15 @@ Partial Public Class F_Liven
         cmbStrana_SelectedIndexChanged(sender, e)
 
         'Виды поверхности: Zi (СП 32.13330, табл. Zmid) и Ψi, площадь вводит пользователь
-        grdPoverh.Rows.Add(0.32, 0.95, 0) : grdPoverh.Rows(0).HeaderCell.Value = "Кровли зданий и сооружений, асфальтобетонные покрытия"
-        grdPoverh.Rows.Add(0.224, 0.6, 0) : grdPoverh.Rows(1).HeaderCell.Value = "Брусчатые мостовые и чёрные щебёночные покрытия"
-        grdPoverh.Rows.Add(0.145, 0.45, 0) : grdPoverh.Rows(2).HeaderCell.Value = "Булыжные мостовые"
-        grdPoverh.Rows.Add(0.125, 0.4, 0) : grdPoverh.Rows(3).HeaderCell.Value = "Щебёночные покрытия, не обработанные вяжущими"
-        grdPoverh.Rows.Add(0.09, 0.3, 0) : grdPoverh.Rows(4).HeaderCell.Value = "Гравийные садово-парковые дорожки"
-        grdPoverh.Rows.Add(0.064, 0.2, 0) : grdPoverh.Rows(5).HeaderCell.Value = "Грунтовые поверхности (спланированные)"
-        grdPoverh.Rows.Add(0.038, 0.1, 0) : grdPoverh.Rows(6).HeaderCell.Value = "Газоны"
+        ' The area starts as the text "0", as a typed area is kept: Mono parses a typed value to the
+        ' type of the cell's value, and an Integer 0 refused 1.5 or 0,5.
+        grdPoverh.Rows.Add(0.32, 0.95, "0") : grdPoverh.Rows(0).HeaderCell.Value = "Кровли зданий и сооружений, асфальтобетонные покрытия"
+        grdPoverh.Rows.Add(0.224, 0.6, "0") : grdPoverh.Rows(1).HeaderCell.Value = "Брусчатые мостовые и чёрные щебёночные покрытия"
+        grdPoverh.Rows.Add(0.145, 0.45, "0") : grdPoverh.Rows(2).HeaderCell.Value = "Булыжные мостовые"
+        grdPoverh.Rows.Add(0.125, 0.4, "0") : grdPoverh.Rows(3).HeaderCell.Value = "Щебёночные покрытия, не обработанные вяжущими"
+        grdPoverh.Rows.Add(0.09, 0.3, "0") : grdPoverh.Rows(4).HeaderCell.Value = "Гравийные садово-парковые дорожки"
+        grdPoverh.Rows.Add(0.064, 0.2, "0") : grdPoverh.Rows(5).HeaderCell.Value = "Грунтовые поверхности (спланированные)"
+        grdPoverh.Rows.Add(0.038, 0.1, "0") : grdPoverh.Rows(6).HeaderCell.Value = "Газоны"
         grdPoverh_CellEndEdit(sender, Nothing)
 
         '   показатель          -     обозначение (rezN-2)    -     формула (rezN-3)

@@ -147,11 +147,13 @@ Partial Public Class F_NVK_Nagruzki
             End Using
 
             ' Column 4 is never read from the file. These four rows get fixed values on every
-            ' load, and the other rows of column 4 stay empty.
-            .Rows(0).Cells(4).Value = 5420
-            .Rows(3).Cells(4).Value = 1800
-            .Rows(4).Cells(4).Value = 670
-            .Rows(5).Cells(4).Value = 3878
+            ' load, and the other rows of column 4 stay empty. They are text, as typed values are
+            ' kept: Mono parses a typed value to the type of the cell's value, and an Integer
+            ' refused a decimal.
+            .Rows(0).Cells(4).Value = "5420"
+            .Rows(3).Cells(4).Value = "1800"
+            .Rows(4).Cells(4).Value = "670"
+            .Rows(5).Cells(4).Value = "3878"
 
             ' Column 11 holds Boolean values. Rows 1, 2 and 7 start as True; the other rows are
             ' left unset rather than set to False.

@@ -105,6 +105,21 @@ Public Class RefTests
         f.Close()
     End Sub
 
+    ' A row the user adds starts as a copy of the row above it.
+    <Fact>
+    Public Sub LineRowAddedByTheUserStartsAsTheRowAbove()
+        Dim f = Opened(Forms.F_Line, "Линии Autocad")
+        Dim g = f.grdLine
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(1)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "Новая"
+        g.EndEdit()
+        Dim cells = Function(r As Integer) g.Rows(r).Cells.Cast(Of DataGridViewCell).Where(Function(c) c.ColumnIndex <> 1).Select(Function(c) c.Value).ToArray()
+        Assert.Equal("Новая", g.Rows(12).Cells(1).Value)
+        Assert.Equal(cells(11), cells(12))
+        f.Close()
+    End Sub
+
     ' A country lists its stations with their data; zones load their frost depths.
     <Fact>
     Public Sub MeteoListsStationsOfCountryAndDepthsOfZone()

@@ -386,8 +386,10 @@ Public Class F_Line
         End If
     End Sub
 
-    Private Sub grdLine_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles grdLine.DefaultValuesNeeded
+    Private Sub grdLine_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles grdLine.DefaultValuesNeeded, grdLine.UserAddedRow
         'Назначение пользовательских значений по умолчанию при добавлении в вид новой строки пользователем
+        ' Mono never raises DefaultValuesNeeded; it raises UserAddedRow as the new row gets the
+        ' current cell, with that row in e.Row.
         If grdLine.RowCount > 1 Then
             For i = 0 To grdLine.ColumnCount - 1
                 e.Row.Cells(i).Value = grdLine.Rows(grdLine.RowCount - 2).Cells(i).Value

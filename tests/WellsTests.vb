@@ -63,6 +63,18 @@ Public Class WellsTests
         Assert.Equal("11.773", itog.Cells(v.colGidrNar.Index).Value)
     End Sub
 
+    ' A well number typed as the first cell of the new row reaches the selection and the totals.
+    <Fact>
+    Public Sub WellNumberTypedIntoTheNewRowReachesTheSelection()
+        Vyborka(1)
+        Dim v = Forms.F_VKK
+        v.grdData.CurrentCell = v.grdData.Rows(v.grdData.NewRowIndex).Cells(0)
+        v.grdData.BeginEdit(True)
+        v.grdData.EditingControl.Text = "K1"
+        v.grdData.EndEdit()
+        Assert.Equal({"K1", "K1"}, {v.grdVyborka.Rows(0).Cells(0).Value, v.grdItog.Rows(0).HeaderCell.Value})
+    End Sub
+
     <Fact>
     Public Sub RingStackFillsTheHeightLargestFirst()
         ' {900s, 600s}: a remainder of 300 trades one 900 for two 600s.

@@ -12,6 +12,10 @@ Partial Public Class F_VKK
     ''' steps from cell 19 onward run after every edit.
     ''' </summary>
     Private Sub grdData_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles grdData.CellEndEdit
+        ' Mono counts the row of its first edit as the new row until this handler has run, and
+        ' reads the row's cells as empty: grdData_CellLeave runs the handler once the row is added.
+        NewRowEdit = (e.RowIndex = grdData.NewRowIndex)
+        If NewRowEdit Then Exit Sub
         ' Any failing statement is skipped and the handler goes on. A non-numeric cell, a blank in
         ' arithmetic or a row missing from a linked grid leaves that target unchanged instead of
         ' stopping the recalculation.
@@ -566,6 +570,14 @@ Partial Public Class F_VKK
             grdData.Rows(e.RowIndex).Cells(7).Style.BackColor = ErrColor
             grdData.Rows(e.RowIndex).Cells(7).ToolTipText = "Возможно глубины колодца не досточно для сбора горловины"
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono, the row of a first edit is added after grdData_CellEndEdit, and the current cell
+    ''' then leaves for the next new row: the edit is recalculated as it leaves.
+    ''' </summary>
+    Private Sub grdData_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles grdData.CellLeave
+        If NewRowEdit Then grdData_CellEndEdit(sender, e)
     End Sub
 
 End Class

@@ -4,6 +4,10 @@ Partial Public Class F_VKK
 
     Dim X As Integer
     Dim diametr As Double
+    ''' <summary>
+    ''' Set by grdData_CellEndEdit when Mono still counts the edited row as the new row.
+    ''' </summary>
+    Dim NewRowEdit As Boolean
 
     Friend WithEvents grdData As System.Windows.Forms.DataGridView
     Friend WithEvents grdVyborka As System.Windows.Forms.DataGridView

@@ -59,6 +59,18 @@ Public Class KnsTests
         Assert.Equal("K min - 0.61", f.lblKmin.Text)
     End Sub
 
+    ' A ground mark typed with decimals is taken: the height difference follows it.
+    <Fact>
+    Public Sub TypedDecimalMarkGivesTheHeightDifference()
+        Dim f = Kns()
+        Typed(f, 1000, 648)
+        f.grdNapor.CurrentCell = f.grdNapor.Rows(5).Cells(1)
+        f.grdNapor.BeginEdit(True)
+        f.grdNapor.EditingControl.Text = "1990.5"
+        f.grdNapor.EndEdit()
+        Assert.Equal(19.5, CDbl(f.grdNapor.Rows(6).Cells(1).Value))  ' 1990.5 - 1971
+    End Sub
+
     <Fact>
     Public Sub PumpFlowComesFromTheUserColumnOnlyWhenItsFlowIsGiven()
         Dim f = Kns()

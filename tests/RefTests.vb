@@ -84,6 +84,19 @@ Public Class RefTests
         f.Close()
     End Sub
 
+    ' A dose typed with decimals is taken and the variant is computed with it.
+    <Fact>
+    Public Sub HlorTakesATypedDecimalDose()
+        Dim f = Opened(Forms.F_Hlor, "Хлораторная")
+        f.tsAdd.PerformClick()
+        f.grdData.CurrentCell = f.grdData.Rows(5).Cells(4)
+        f.grdData.BeginEdit(True)
+        f.grdData.EditingControl.Text = "1.5"
+        f.grdData.EndEdit()
+        Assert.Equal(FormatNumber(1.37, 2), f.grdData.Rows(6).Cells(4).Value)   ' 912.57 x 1.5 / 1000
+        f.Close()
+    End Sub
+
     ' After a row is erased, Save_Line writes the rows as .csv and the AutoCAD linetypes as the
     ' .lin beside it.
     <Fact>

@@ -81,6 +81,10 @@ Public Class SpecTests
         Assert.Equal("2.5*4+1", f.grdSpec.EditingControl.Text)
         f.grdSpec.EndEdit()
         Assert.Equal(11.0, f.grdSpec.Rows(0).Cells(5).Value)
+        ' A short number keeps no formula, and the cell still takes a decimal typed next.
+        Type(f, 0, 5, "12")
+        Type(f, 0, 5, "2,5")
+        Assert.Equal(2.5, f.grdSpec.Rows(0).Cells(5).Value)
         ' Text that is no formula stays as typed; a cleared cell stays empty.
         Type(f, 0, 5, "около 3")
         Assert.Equal("около 3", f.grdSpec.Rows(0).Cells(5).Value)

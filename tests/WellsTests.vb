@@ -75,6 +75,17 @@ Public Class WellsTests
         Assert.Equal({"K1", "K1"}, {v.grdVyborka.Rows(0).Cells(0).Value, v.grdItog.Rows(0).HeaderCell.Value})
     End Sub
 
+    ' A well row the user adds starts with the pipe and well data of the row above.
+    <Fact>
+    Public Sub NewWellRowStartsWithTheDataOfTheRowAbove()
+        Dim v = SewerWell("КСП", "4,9кПа", "Зеленая зона")
+        v.grdData.CurrentCell = v.grdData.Rows(v.grdData.NewRowIndex).Cells(0)
+        v.grdData.BeginEdit(True)
+        v.grdData.EditingControl.Text = "K2"
+        v.grdData.EndEdit()
+        Assert.Equal({"200", "3000", "900", "1000"}, {1, 7, 15, 16}.Select(Function(i) CStr(v.grdData.Rows(1).Cells(i).Value)))
+    End Sub
+
     <Fact>
     Public Sub RingStackFillsTheHeightLargestFirst()
         ' {900s, 600s}: a remainder of 300 trades one 900 for two 600s.

@@ -264,14 +264,16 @@ Public Class F_Hlor
             grdData.Rows.Item(19).Cells(Y).Value = grdData.Rows.Item(19).Cells(Y - 1).Value
             grdData.Rows.Item(21).Cells(Y).Value = grdData.Rows.Item(21).Cells(Y - 1).Value
         Else
-            grdData.Rows.Item(1).Cells(Y).Value = 14601
+            ' The whole-number defaults are text, as typed values are kept: Mono parses a typed value to
+            ' the type of the cell's value, and an Integer refused a decimal dose.
+            grdData.Rows.Item(1).Cells(Y).Value = "14601"
             grdData.Rows.Item(2).Cells(Y).Value = 1.5
-            grdData.Rows.Item(5).Cells(Y).Value = 1
-            grdData.Rows.Item(9).Cells(Y).Value = 25
-            grdData.Rows.Item(13).Cells(Y).Value = 10
-            grdData.Rows.Item(18).Cells(Y).Value = 6
-            grdData.Rows.Item(19).Cells(Y).Value = 2
-            grdData.Rows.Item(21).Cells(Y).Value = 1
+            grdData.Rows.Item(5).Cells(Y).Value = "1"
+            grdData.Rows.Item(9).Cells(Y).Value = "25"
+            grdData.Rows.Item(13).Cells(Y).Value = "10"
+            grdData.Rows.Item(18).Cells(Y).Value = "6"
+            grdData.Rows.Item(19).Cells(Y).Value = "2"
+            grdData.Rows.Item(21).Cells(Y).Value = "1"
         End If
 
         ' The inputs above were written while grdDataEdit was False, so none of them recalculated.

@@ -167,19 +167,21 @@ Partial Public Class F_KNS
         grdNapor.Rows.Add()
         grdNapor.Rows(1).HeaderCell.Value = "Расчётный расход м3/час"
 
-        ' Rows are added with two values, but Save_KNS stores only the second (column 1).
+        ' Rows are added with two values, but Save_KNS stores only the second (column 1). Lengths,
+        ' marks and percentages are text, as typed values are kept: Mono parses a typed value to the
+        ' type of the cell's value, and an Integer refused a decimal.
         grdNapor.Rows.Add(0, 12.5)
         grdNapor.Rows(2).HeaderCell.Value = "Объём приёмного резервуара, м3"
         ' The hidden row is still copied into grdSave row 10 like the others.
         grdNapor.Rows(2).Visible = False
 
-        grdNapor.Rows.Add(1, 1920)
+        grdNapor.Rows.Add("1", "1920")
         grdNapor.Rows(3).HeaderCell.Value = "Длина напорного коллектора"
 
-        grdNapor.Rows.Add(1, 1971)
+        grdNapor.Rows.Add("1", "1971")
         grdNapor.Rows(4).HeaderCell.Value = "Нижняя отметка коллектора"
 
-        grdNapor.Rows.Add(1, 1988)
+        grdNapor.Rows.Add("1", "1988")
         grdNapor.Rows(5).HeaderCell.Value = "Верхняя отметка коллектора"
 
         grdNapor.Rows.Add()
@@ -204,10 +206,10 @@ Partial Public Class F_KNS
         grdNapor.Rows(10).DefaultCellStyle.Font = New Font(F_Main.Font.Name, F_Main.Font.Size, FontStyle.Bold)
 
 
-        grdNapor.Rows.Add(10, 10)
+        grdNapor.Rows.Add("10", "10")
         grdNapor.Rows(11).HeaderCell.Value = "Процент на местные сопротивления"
 
-        grdNapor.Rows.Add(0, 0)
+        grdNapor.Rows.Add("0", "0")
         grdNapor.Rows(12).HeaderCell.Value = "Свободный напор"
 
         grdNapor.Rows.Add()

@@ -154,6 +154,10 @@ Partial Public Class F_Spec
             ' formula, for "12" it keeps the evaluated value.
             If Len(grdSpec.CurrentCell.Tag) > 2 Then
                 grdSpec.CurrentCell.Value = grdSpec.CurrentCell.Tag
+            Else
+                ' The number is edited as text, as typed values are kept: Mono parses a typed value
+                ' to the type of the cell's value, and a Double refused "2,5" or a formula.
+                grdSpec.CurrentCell.Value = grdSpec.CurrentCell.Value & ""
             End If
         End If
         ChVl(sender.Item(e.ColumnIndex, e.RowIndex))

@@ -7,7 +7,9 @@ Partial Public Class F_VKK
     ''' the changed cells. Cells are addressed by position, so inserting or reordering columns
     ''' shifts every index here.
     ''' </summary>
-    Private Sub grdData_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles grdData.DefaultValuesNeeded
+    Private Sub grdData_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles grdData.DefaultValuesNeeded, grdData.UserAddedRow
+        ' Mono never raises DefaultValuesNeeded; it raises UserAddedRow as the new row gets the
+        ' current cell, with that row in e.Row.
         ' RowCount includes the new row itself, so RowCount - 2 is the last committed row; a count
         ' of 1 means the grid holds only the new row.
         If grdData.RowCount > 1 Then

@@ -225,6 +225,26 @@ Public Class SpecTests
         Assert.Equal("Спецификация (" & file & ")", f.Text)
     End Sub
 
+    ' A cancelled Save As, or a cancelled first Save, leaves the file name, the title, the recent
+    ' files and the rows as they were.
+    <Fact>
+    Public Sub CancelledSaveChangesNothing()
+        Dim f = Spec({"1", "Кран", "", "шт.", "796", "1", ""}), main = MainForm()
+        f.FileName = Path.Combine(Path.GetTempPath(), "spec_test_cancel.csv")
+        f.Save_spec()
+        main.tsmSpec.PerformClick()
+        Dim state = Function() {f.FileName, f.Text, String.Join("|", My.Settings.SpecRecentFiles.Cast(Of String))}
+        Dim before = state()
+        Answer(DialogResult.Cancel)
+        main.SaveAsToolStripMenuItem.PerformClick()
+        Assert.Equal(before, state())
+        f.FileName = ""
+        Answer(DialogResult.Cancel)
+        main.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal({"", before(1), before(2)}, state())
+        Assert.Equal({"Кран"}, Cells(f, 1))
+    End Sub
+
     <Fact>
     Public Sub RecentFilesMoveToTheTopOnceKeepFifteenAndOpenFromTheMenu()
         Dim f = Spec({"1", "Кран", "", "шт.", "796", "1", ""})

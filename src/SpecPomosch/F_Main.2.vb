@@ -83,9 +83,11 @@ Partial Public Class F_Main
 
     Private Sub SaveFile(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click, SaveAsToolStripMenuItem.Click
         ' Saves the active form the way OpenFile opens it. Save As first empties the form's
-        ' FileName, so the form's own save asks for a new name.
+        ' FileName, so the form's own save asks for a new name; a cancelled dialog gets the old
+        ' name back.
+        Dim oldName As String = ""
         Try
-            If sender Is SaveAsToolStripMenuItem Then CObj(ActiveMdiChild).FileName = ""
+            If sender Is SaveAsToolStripMenuItem Then oldName = CObj(ActiveMdiChild).FileName : CObj(ActiveMdiChild).FileName = ""
             Select Case True
                 Case TypeOf ActiveMdiChild Is F_Spec
                     F_Spec.Save_spec()
@@ -110,6 +112,7 @@ Partial Public Class F_Main
                 Case TypeOf ActiveMdiChild Is F_Vyborka
                     F_VKK.SaveVKK()
             End Select
+            If oldName <> "" AndAlso CObj(ActiveMdiChild).FileName = "" Then CObj(ActiveMdiChild).FileName = oldName
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

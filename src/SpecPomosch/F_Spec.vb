@@ -406,8 +406,8 @@ Partial Public Class F_Spec
             ' Open_spec reads with.
             My.Computer.FileSystem.WriteAllText(FileName, strText, False, System.Text.Encoding.Default)
             strText = ""
+            UpdateRecentFiles(FileName)
         End If
-        UpdateRecentFiles(FileName)
     End Sub
     ''' <summary>
     ''' DB True means FileName is already set, as by a recent-file click, and the dialog is skipped.

@@ -36,37 +36,22 @@ Public Class F_NasosII
     Private Sub F_NasosII_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '   показатель          -               символ          -           формула
         ' The row indices are fixed: Raschet, Vvod and the file format (one line per row) use them.
-        AddRow("1", "Подача насосной станции", "", "") '0
-        AddRow("1.1", "Расход воды в сутки максимального водопотребления", "Qсут.max, м³/сут", "") '1
-        AddRow("1.2", "Коэффициент часовой неравномерности водопотребления", "Kч.max", "") '2
-        AddRow("1.3", "Среднечасовой расход в сутки", "Qср.ч, м³/ч", "Qсут.max / 24") '3
-        AddRow("1.4", "Максимальный часовой расход (подача станции)", "Qч.max, м³/ч", "Qср.ч x Kч.max") '4
-        AddRow("1.5", "Количество рабочих насосов", "n, шт", "") '5
-        AddRow("1.6", "Подача одного насоса", "q, м³/ч", "Qч.max / n") '6
-        AddRow("1.7", "Подача одного насоса", "q, л/с", "q / 3.6") '7
-        AddRow("2", "Напор насосной станции", "", "") '8
-        AddRow("2.1", "Отметка поверхности земли в диктующей точке", "Zдт, м", "") '9
-        AddRow("2.2", "Отметка минимального уровня воды в резервуаре", "Zрез, м", "") '10
-        AddRow("2.3", "Геометрическая высота подъёма воды", "Hг, м", "Zдт - Zрез") '11
-        AddRow("2.4", "Свободный напор в диктующей точке", "Hсв, м", "") '12
-        AddRow("2.5", "Потери напора в водоводах и сети", "hсети, м", "") '13
-        AddRow("2.6", "Потери напора в коммуникациях насосной станции", "hнс, м", "") '14
-        AddRow("2.7", "Требуемый напор насосов", "H, м", "Hг + Hсв + hсети + hнс") '15
-    End Sub
-
-    ''' <summary>
-    ''' Adds one indicator row. A row with no symbol is a bold Aquamarine section heading, and a row
-    ''' with a formula is a LightSkyBlue computed row; the rest are inputs.
-    ''' </summary>
-    Private Sub AddRow(num As String, name As String, symbol As String, formula As String)
-        Dim X As Integer = grdData.Rows.Add(num, name, symbol, formula)
-        grdData.Rows(X).HeaderCell.Value = Str(X + 1)
-        If symbol = "" Then
-            grdData.Rows(X).DefaultCellStyle.BackColor = Color.Aquamarine
-            grdData.Rows(X).DefaultCellStyle.Font = New Font("Microsoft Sans Serif", 8.5, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
-        ElseIf formula <> "" Then
-            grdData.Rows(X).DefaultCellStyle.BackColor = Color.LightSkyBlue
-        End If
+        Variants_AddRow(grdData, "1", "Подача насосной станции", "", "") '0
+        Variants_AddRow(grdData, "1.1", "Расход воды в сутки максимального водопотребления", "Qсут.max, м³/сут", "") '1
+        Variants_AddRow(grdData, "1.2", "Коэффициент часовой неравномерности водопотребления", "Kч.max", "") '2
+        Variants_AddRow(grdData, "1.3", "Среднечасовой расход в сутки", "Qср.ч, м³/ч", "Qсут.max / 24") '3
+        Variants_AddRow(grdData, "1.4", "Максимальный часовой расход (подача станции)", "Qч.max, м³/ч", "Qср.ч x Kч.max") '4
+        Variants_AddRow(grdData, "1.5", "Количество рабочих насосов", "n, шт", "") '5
+        Variants_AddRow(grdData, "1.6", "Подача одного насоса", "q, м³/ч", "Qч.max / n") '6
+        Variants_AddRow(grdData, "1.7", "Подача одного насоса", "q, л/с", "q / 3.6") '7
+        Variants_AddRow(grdData, "2", "Напор насосной станции", "", "") '8
+        Variants_AddRow(grdData, "2.1", "Отметка поверхности земли в диктующей точке", "Zдт, м", "") '9
+        Variants_AddRow(grdData, "2.2", "Отметка минимального уровня воды в резервуаре", "Zрез, м", "") '10
+        Variants_AddRow(grdData, "2.3", "Геометрическая высота подъёма воды", "Hг, м", "Zдт - Zрез") '11
+        Variants_AddRow(grdData, "2.4", "Свободный напор в диктующей точке", "Hсв, м", "") '12
+        Variants_AddRow(grdData, "2.5", "Потери напора в водоводах и сети", "hсети, м", "") '13
+        Variants_AddRow(grdData, "2.6", "Потери напора в коммуникациях насосной станции", "hнс, м", "") '14
+        Variants_AddRow(grdData, "2.7", "Требуемый напор насосов", "H, м", "Hг + Hсв + hсети + hнс") '15
     End Sub
 
 #End Region
@@ -76,22 +61,7 @@ Public Class F_NasosII
     Private Sub tsAdd_Click(sender As Object, e As EventArgs) Handles tsAdd.Click
         'tsAdd - Создание нового варианта расчёта
         grdDataEdit = False 'запрещяет вызов функции "Расчёта"
-        Dim gcCel As New DataGridViewTextBoxColumn()
-        gcCel.HeaderText = "Вариант " & grdData.ColumnCount - 3
-        gcCel.Name = "Column" & colCount
-        colCount = colCount + 1
-        gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
-        grdData.Columns.Add(gcCel)
-        grdData.CurrentCell = grdData.Rows(0).Cells(grdData.ColumnCount - 1)
-        Y = grdData.ColumnCount - 1
-        ' The first variant gets the default inputs, and every later one copies the inputs of the
-        ' column to its left.
-        For n = 0 To Vvod.Length - 1
-            If Y > 4 Then
-                grdData.Rows(Vvod(n)).Cells(Y).Value = grdData.Rows(Vvod(n)).Cells(Y - 1).Value
-            Else grdData.Rows(Vvod(n)).Cells(Y).Value = VvodDefault(n)
-            End If
-        Next
+        Y = Variants_Add(grdData, colCount, Vvod, VvodDefault)
         Raschet(Y)
         grdDataEdit = True 'разрешяет вызов функции "Расчёта"
     End Sub

@@ -36,34 +36,19 @@ Public Class F_NasosSKV
     Private Sub F_NasosSKV_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '   показатель          -               символ          -           формула
         ' The row indices are fixed: Raschet, Vvod and the file format (one line per row) use them.
-        AddRow("1", "Требуемая подача насоса", "", "") '0
-        AddRow("1.1", "Расход воды в сутки максимального водопотребления", "Qсут.max, м³/сут", "") '1
-        AddRow("1.2", "Количество рабочих скважин", "n, шт", "") '2
-        AddRow("1.3", "Время работы насосов в сутки", "T, ч", "") '3
-        AddRow("1.4", "Требуемая подача одного насоса", "Q, м³/ч", "Qсут.max / (n x T)") '4
-        AddRow("2", "Требуемый напор насоса", "", "") '5
-        AddRow("2.1", "Глубина до статического уровня воды в скважине", "Hст, м", "") '6
-        AddRow("2.2", "Понижение уровня воды при откачке", "S, м", "") '7
-        AddRow("2.3", "Глубина до динамического уровня воды", "Hдин, м", "Hст + S") '8
-        AddRow("2.4", "Высота подъёма от устья скважины до уровня воды в резервуаре (башне)", "Hр, м", "") '9
-        AddRow("2.5", "Потери напора в водоподъёмной трубе и водоводе", "hпот, м", "") '10
-        AddRow("2.6", "Свободный напор на изливе", "Hсв, м", "") '11
-        AddRow("2.7", "Требуемый напор насоса", "H, м", "Hдин + Hр + hпот + Hсв") '12
-    End Sub
-
-    ''' <summary>
-    ''' Adds one indicator row. A row with no symbol is a bold Aquamarine section heading, and a row
-    ''' with a formula is a LightSkyBlue computed row; the rest are inputs.
-    ''' </summary>
-    Private Sub AddRow(num As String, name As String, symbol As String, formula As String)
-        Dim X As Integer = grdData.Rows.Add(num, name, symbol, formula)
-        grdData.Rows(X).HeaderCell.Value = Str(X + 1)
-        If symbol = "" Then
-            grdData.Rows(X).DefaultCellStyle.BackColor = Color.Aquamarine
-            grdData.Rows(X).DefaultCellStyle.Font = New Font("Microsoft Sans Serif", 8.5, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
-        ElseIf formula <> "" Then
-            grdData.Rows(X).DefaultCellStyle.BackColor = Color.LightSkyBlue
-        End If
+        Variants_AddRow(grdData, "1", "Требуемая подача насоса", "", "") '0
+        Variants_AddRow(grdData, "1.1", "Расход воды в сутки максимального водопотребления", "Qсут.max, м³/сут", "") '1
+        Variants_AddRow(grdData, "1.2", "Количество рабочих скважин", "n, шт", "") '2
+        Variants_AddRow(grdData, "1.3", "Время работы насосов в сутки", "T, ч", "") '3
+        Variants_AddRow(grdData, "1.4", "Требуемая подача одного насоса", "Q, м³/ч", "Qсут.max / (n x T)") '4
+        Variants_AddRow(grdData, "2", "Требуемый напор насоса", "", "") '5
+        Variants_AddRow(grdData, "2.1", "Глубина до статического уровня воды в скважине", "Hст, м", "") '6
+        Variants_AddRow(grdData, "2.2", "Понижение уровня воды при откачке", "S, м", "") '7
+        Variants_AddRow(grdData, "2.3", "Глубина до динамического уровня воды", "Hдин, м", "Hст + S") '8
+        Variants_AddRow(grdData, "2.4", "Высота подъёма от устья скважины до уровня воды в резервуаре (башне)", "Hр, м", "") '9
+        Variants_AddRow(grdData, "2.5", "Потери напора в водоподъёмной трубе и водоводе", "hпот, м", "") '10
+        Variants_AddRow(grdData, "2.6", "Свободный напор на изливе", "Hсв, м", "") '11
+        Variants_AddRow(grdData, "2.7", "Требуемый напор насоса", "H, м", "Hдин + Hр + hпот + Hсв") '12
     End Sub
 
 #End Region
@@ -73,22 +58,7 @@ Public Class F_NasosSKV
     Private Sub tsAdd_Click(sender As Object, e As EventArgs) Handles tsAdd.Click
         'tsAdd - Создание нового варианта расчёта
         grdDataEdit = False 'запрещяет вызов функции "Расчёта"
-        Dim gcCel As New DataGridViewTextBoxColumn()
-        gcCel.HeaderText = "Вариант " & grdData.ColumnCount - 3
-        gcCel.Name = "Column" & colCount
-        colCount = colCount + 1
-        gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
-        grdData.Columns.Add(gcCel)
-        grdData.CurrentCell = grdData.Rows(0).Cells(grdData.ColumnCount - 1)
-        Y = grdData.ColumnCount - 1
-        ' The first variant gets the default inputs, and every later one copies the inputs of the
-        ' column to its left.
-        For n = 0 To Vvod.Length - 1
-            If Y > 4 Then
-                grdData.Rows(Vvod(n)).Cells(Y).Value = grdData.Rows(Vvod(n)).Cells(Y - 1).Value
-            Else grdData.Rows(Vvod(n)).Cells(Y).Value = VvodDefault(n)
-            End If
-        Next
+        Y = Variants_Add(grdData, colCount, Vvod, VvodDefault)
         Raschet(Y)
         grdDataEdit = True 'разрешяет вызов функции "Расчёта"
     End Sub

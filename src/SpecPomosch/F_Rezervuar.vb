@@ -36,38 +36,23 @@ Public Class F_Rezervuar
     Private Sub F_Rezervuar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '   показатель          -               символ          -           формула
         ' The row indices are fixed: Raschet, Vvod and the file format (one line per row) use them.
-        AddRow("1", "Регулирующий объём", "", "") '0
-        AddRow("1.1", "Расход воды в сутки максимального водопотребления", "Qсут.max, м³/сут", "") '1
-        AddRow("1.2", "Регулирующая доля суточного расхода", "Kр, %", "") '2
-        AddRow("1.3", "Регулирующий объём", "Wр, м³", "Qсут.max x Kр / 100") '3
-        AddRow("2", "Противопожарный запас воды", "", "") '4
-        AddRow("2.1", "Расход воды на наружное пожаротушение (один пожар)", "qн, л/с", "") '5
-        AddRow("2.2", "Количество одновременных пожаров", "nп, шт", "") '6
-        AddRow("2.3", "Расход воды на внутреннее пожаротушение", "qв, л/с", "") '7
-        AddRow("2.4", "Продолжительность тушения пожара", "t, ч", "") '8
-        AddRow("2.5", "Противопожарный запас воды", "Wпож, м³", "3.6 x t x (qн x nп + qв)") '9
-        AddRow("3", "Запас воды на собственные нужды", "", "") '10
-        AddRow("3.1", "Расход воды на собственные нужды, от суточного", "Kсн, %", "") '11
-        AddRow("3.2", "Запас воды на собственные нужды", "Wсн, м³", "Qсут.max x Kсн / 100") '12
-        AddRow("4", "Объём резервуаров", "", "") '13
-        AddRow("4.1", "Полный объём резервуаров", "W, м³", "Wр + Wпож + Wсн") '14
-        AddRow("4.2", "Количество резервуаров", "N, шт", "") '15
-        AddRow("4.3", "Объём одного резервуара", "W1, м³", "W / N") '16
-    End Sub
-
-    ''' <summary>
-    ''' Adds one indicator row. A row with no symbol is a bold Aquamarine section heading, and a row
-    ''' with a formula is a LightSkyBlue computed row; the rest are inputs.
-    ''' </summary>
-    Private Sub AddRow(num As String, name As String, symbol As String, formula As String)
-        Dim X As Integer = grdData.Rows.Add(num, name, symbol, formula)
-        grdData.Rows(X).HeaderCell.Value = Str(X + 1)
-        If symbol = "" Then
-            grdData.Rows(X).DefaultCellStyle.BackColor = Color.Aquamarine
-            grdData.Rows(X).DefaultCellStyle.Font = New Font("Microsoft Sans Serif", 8.5, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
-        ElseIf formula <> "" Then
-            grdData.Rows(X).DefaultCellStyle.BackColor = Color.LightSkyBlue
-        End If
+        Variants_AddRow(grdData, "1", "Регулирующий объём", "", "") '0
+        Variants_AddRow(grdData, "1.1", "Расход воды в сутки максимального водопотребления", "Qсут.max, м³/сут", "") '1
+        Variants_AddRow(grdData, "1.2", "Регулирующая доля суточного расхода", "Kр, %", "") '2
+        Variants_AddRow(grdData, "1.3", "Регулирующий объём", "Wр, м³", "Qсут.max x Kр / 100") '3
+        Variants_AddRow(grdData, "2", "Противопожарный запас воды", "", "") '4
+        Variants_AddRow(grdData, "2.1", "Расход воды на наружное пожаротушение (один пожар)", "qн, л/с", "") '5
+        Variants_AddRow(grdData, "2.2", "Количество одновременных пожаров", "nп, шт", "") '6
+        Variants_AddRow(grdData, "2.3", "Расход воды на внутреннее пожаротушение", "qв, л/с", "") '7
+        Variants_AddRow(grdData, "2.4", "Продолжительность тушения пожара", "t, ч", "") '8
+        Variants_AddRow(grdData, "2.5", "Противопожарный запас воды", "Wпож, м³", "3.6 x t x (qн x nп + qв)") '9
+        Variants_AddRow(grdData, "3", "Запас воды на собственные нужды", "", "") '10
+        Variants_AddRow(grdData, "3.1", "Расход воды на собственные нужды, от суточного", "Kсн, %", "") '11
+        Variants_AddRow(grdData, "3.2", "Запас воды на собственные нужды", "Wсн, м³", "Qсут.max x Kсн / 100") '12
+        Variants_AddRow(grdData, "4", "Объём резервуаров", "", "") '13
+        Variants_AddRow(grdData, "4.1", "Полный объём резервуаров", "W, м³", "Wр + Wпож + Wсн") '14
+        Variants_AddRow(grdData, "4.2", "Количество резервуаров", "N, шт", "") '15
+        Variants_AddRow(grdData, "4.3", "Объём одного резервуара", "W1, м³", "W / N") '16
     End Sub
 
 #End Region
@@ -77,22 +62,7 @@ Public Class F_Rezervuar
     Private Sub tsAdd_Click(sender As Object, e As EventArgs) Handles tsAdd.Click
         'tsAdd - Создание нового варианта расчёта
         grdDataEdit = False 'запрещяет вызов функции "Расчёта"
-        Dim gcCel As New DataGridViewTextBoxColumn()
-        gcCel.HeaderText = "Вариант " & grdData.ColumnCount - 3
-        gcCel.Name = "Column" & colCount
-        colCount = colCount + 1
-        gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
-        grdData.Columns.Add(gcCel)
-        grdData.CurrentCell = grdData.Rows(0).Cells(grdData.ColumnCount - 1)
-        Y = grdData.ColumnCount - 1
-        ' The first variant gets the default inputs, and every later one copies the inputs of the
-        ' column to its left.
-        For n = 0 To Vvod.Length - 1
-            If Y > 4 Then
-                grdData.Rows(Vvod(n)).Cells(Y).Value = grdData.Rows(Vvod(n)).Cells(Y - 1).Value
-            Else grdData.Rows(Vvod(n)).Cells(Y).Value = VvodDefault(n)
-            End If
-        Next
+        Y = Variants_Add(grdData, colCount, Vvod, VvodDefault)
         Raschet(Y)
         grdDataEdit = True 'разрешяет вызов функции "Расчёта"
     End Sub

@@ -354,11 +354,6 @@ Module M_Code
         End If
     End Sub
     ''' <summary>
-    ''' Export of a calculation grid (the pump and reservoir forms): the form's template goes to
-    ''' the Spec folder under My Documents, its first sheet gets the column headers on row 1 and
-    ''' the grid's rows below, and Excel is shown.
-    ''' </summary>
-    ''' <summary>
     ''' The file text of a variant grid (F_NasosSKV, F_NasosII, F_Rezervuar): one line per grid
     ''' row, holding the values of columns 4 onward joined by ";".
     ''' </summary>
@@ -378,19 +373,62 @@ Module M_Code
         For i = 0 To Math.Min(Lines.Length, table.RowCount) - 1
             Dim Rows = Split(Lines(i), ";")
             For i2 = 0 To Rows.Length - 1
-                If i2 + 5 > table.ColumnCount Then
-                    Dim gcCel As New DataGridViewTextBoxColumn()
-                    gcCel.HeaderText = "Вариант " & i2 + 1
-                    gcCel.Name = "Column" & colCount
-                    gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
-                    table.Columns.Add(gcCel)
-                    colCount = colCount + 1
-                End If
+                If i2 + 5 > table.ColumnCount Then Variants_Column(table, colCount)
                 table.Rows.Item(i).Cells(i2 + 4).Value = Rows(i2)
             Next
         Next
     End Sub
 
+    ''' <summary>
+    ''' Adds a variant column ("Вариант n") to a variant grid, named from the form's colCount, and
+    ''' returns its index.
+    ''' </summary>
+    Public Function Variants_Column(ByVal table As DataGridView, ByRef colCount As Integer) As Integer
+        Dim gcCel As New DataGridViewTextBoxColumn()
+        gcCel.HeaderText = "Вариант " & table.ColumnCount - 3
+        gcCel.Name = "Column" & colCount
+        colCount = colCount + 1
+        gcCel.SortMode = DataGridViewColumnSortMode.NotSortable
+        Return table.Columns.Add(gcCel)
+    End Function
+
+    ''' <summary>
+    ''' A new variant of a variant grid: its column becomes current, and the first variant gets the
+    ''' default inputs while every later one copies the inputs of the column to its left. Returns
+    ''' the column's index.
+    ''' </summary>
+    Public Function Variants_Add(ByVal table As DataGridView, ByRef colCount As Integer, ByVal vvod() As Integer, ByVal defaults() As Double) As Integer
+        Dim Y = Variants_Column(table, colCount)
+        table.CurrentCell = table.Rows(0).Cells(Y)
+        For n = 0 To vvod.Length - 1
+            If Y > 4 Then
+                table.Rows(vvod(n)).Cells(Y).Value = table.Rows(vvod(n)).Cells(Y - 1).Value
+            Else table.Rows(vvod(n)).Cells(Y).Value = defaults(n)
+            End If
+        Next
+        Return Y
+    End Function
+
+    ''' <summary>
+    ''' Adds one indicator row to a variant grid. A row with no symbol is a bold Aquamarine section
+    ''' heading, and a row with a formula is a LightSkyBlue computed row; the rest are inputs.
+    ''' </summary>
+    Public Sub Variants_AddRow(ByVal table As DataGridView, num As String, name As String, symbol As String, formula As String)
+        Dim X As Integer = table.Rows.Add(num, name, symbol, formula)
+        table.Rows(X).HeaderCell.Value = Str(X + 1)
+        If symbol = "" Then
+            table.Rows(X).DefaultCellStyle.BackColor = Color.Aquamarine
+            table.Rows(X).DefaultCellStyle.Font = New Font("Microsoft Sans Serif", 8.5, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
+        ElseIf formula <> "" Then
+            table.Rows(X).DefaultCellStyle.BackColor = Color.LightSkyBlue
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Export of a calculation grid (the pump and reservoir forms): the form's template goes to
+    ''' the Spec folder under My Documents, its first sheet gets the column headers on row 1 and
+    ''' the grid's rows below, and Excel is shown.
+    ''' </summary>
     Public Sub Export_Grid(ByVal table As DataGridView, ByVal template As Byte(), ByVal name As String)
         Dim path As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Spec\" & name & ".xlsx"
         My.Computer.FileSystem.CreateDirectory(IO.Path.GetDirectoryName(path))

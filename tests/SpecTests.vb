@@ -66,6 +66,18 @@ Public Class SpecTests
     End Sub
 
     <Fact>
+    Public Sub GroupNodeWithAnEmptyTagKeepsTheItemsAndASectionStillLoads()
+        Dim f = Spec()
+        f.tvMain.SelectedNode = Node(f.tvMain.Nodes, "56")
+        Dim fire = f.tvMain.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = "Пожаротушение")
+        f.tvMain.SelectedNode = fire
+        Assert.Equal(2, f.grdData.Rows.Count)
+        Assert.Equal(2, f.mnuAddValue.DropDownItems.Count)
+        f.tvMain.SelectedNode = Node(f.tvMain.Nodes, "1") ' Запорно регулирующая арматура / Кран
+        Assert.Equal(4, f.grdData.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub QuantityFormulaIsEvaluatedKeptForEditingAndUndoneRedone()
         Dim f = Spec({"1", "Труба", "", "м.", "ОО6", "5", ""})
         Type(f, 0, 5, "=2,5*4+1")

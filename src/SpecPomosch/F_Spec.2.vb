@@ -91,7 +91,7 @@ Partial Public Class F_Spec
 
         ' Only nodes with a positive Tag reload the item grid; other nodes keep the previous rows,
         ' but the menu below is still rebuilt from them.
-        If tvMain.SelectedNode.Tag > 0 Then
+        If Val(tvMain.SelectedNode.Tag) > 0 Then
             tvMain.Update()
             GetDataSpec("SELECT * FROM spec WHERE Sort = @sort", CStr(tvMain.SelectedNode.Tag))
         End If

@@ -192,7 +192,7 @@ Public Class F_DST
                             Exit For
                         End If
                     Else
-                        If grdDst.Rows(n).Cells(2).Value.ToString.Contains(txtFind.Text) Then
+                        If Convert.ToString(grdDst.Rows(n).Cells(2).Value).Contains(txtFind.Text) Then
                             grdDst.CurrentCell = grdDst.Rows(n).Cells(2)
                             Exit For
                         End If
@@ -207,7 +207,7 @@ Public Class F_DST
                             grdDst.Rows(n).Selected = True
                         End If
                     Else
-                        If grdDst.Rows(n).Cells(2).Value.ToString.Contains(txtFind.Text) Then
+                        If Convert.ToString(grdDst.Rows(n).Cells(2).Value).Contains(txtFind.Text) Then
                             grdDst.Rows(n).Selected = True
                         End If
                     End If
@@ -287,7 +287,7 @@ Public Class F_DST
                     File.Copy(FileName, FileName & ".bak", True) ' Перезаписываем, если существует
                 End If
             Catch ex As Exception
-                Console.WriteLine("Ошибка: " & ex.Message)
+                MsgBox("Ошибка: " & ex.Message)
                 Exit Sub
             End Try
             ' Sheet edits from grdMain are written only when the "Листы" tab is selected. On any
@@ -361,7 +361,7 @@ Public Class F_DST
                         xmlDoc.LoadXml(strDST)
                         Dim nodes As XmlNodeList = xmlDoc.SelectNodes("//AcSmSheet")
                         For Each node As XmlNode In nodes
-                            If Not IsNothing(grdMain(colMAcDbHandle.Index, grdMain.CurrentCell.RowIndex).Value) Then
+                            If Not IsNothing(grdMain(colMAcDbHandle.Index, i).Value) Then
                                 ' A sheet is matched when its inner XML contains the handle text
                                 ' of row i.
                                 If node.InnerXml.Contains(grdMain(colMAcDbHandle.Index, i).Value) Then
@@ -387,7 +387,7 @@ Public Class F_DST
 
                     End If
                 Catch ex As Exception
-                    Console.WriteLine("Ошибка: " & ex.Message)
+                    MsgBox("Ошибка: " & ex.Message)
                     Exit Sub
                 End Try
 
@@ -474,11 +474,11 @@ Public Class F_DST
                 For k As Integer = 0 To grdMain.Columns.Count - 1
                     If rtfXml.Lines(j).Contains("""" & grdMain.Columns(k).Tag & """") Then
                         Dim xmlDoc0 As XmlDocument = New XmlDocument
-                        xmlDoc.LoadXml(rtfXml.Lines(j))
+                        xmlDoc0.LoadXml(rtfXml.Lines(j))
                         ' The raw line is kept in Tag for SaveDST. Value shows only the element's
                         ' inner text.
                         grdMain.Rows(grdMain.Rows.Count - 1).Cells(k).Tag = rtfXml.Lines(j)
-                        grdMain.Rows(grdMain.Rows.Count - 1).Cells(k).Value = xmlDoc.DocumentElement.InnerText
+                        grdMain.Rows(grdMain.Rows.Count - 1).Cells(k).Value = xmlDoc0.DocumentElement.InnerText
                     End If
                 Next
                 ' The layout reference and sheet views lines are held in hidden columns so SaveDST
@@ -568,10 +568,10 @@ Public Class F_DST
             MsgBox("Нет выбранных строк.")
         Else
             Dim iNum As Integer
-            ' A cancelled or non-numeric answer makes the Integer conversion throw. Numbers are
+            ' A cancelled or non-numeric answer changes nothing. Numbers are
             ' given in grid row order, not selection order. For example, prefix "A-", start 5 and
             ' no suffix give "A-5", "A-6".
-            iNum = InputBox("Введите начальный номер.")
+            If Not Integer.TryParse(InputBox("Введите начальный номер."), iNum) Then Exit Sub
             For i As Integer = 0 To grdMain.Rows.Count - 1
                 If grdMain.Rows(i).Selected = True Then
                     grdMain.Rows(i).Cells(colMNumber.Index).Value = pref & iNum & suf

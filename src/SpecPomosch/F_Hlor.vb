@@ -295,7 +295,7 @@ Public Class F_Hlor
             If grdData.CurrentCell.ColumnIndex > 3 Then
                 ' Text that is not numeric is replaced by its leading number: "12abc" becomes 12
                 ' and "abc" becomes 0. The column is then computed with that number.
-                If Not IsNumeric(grdData.CurrentCell.Value) Then grdData.CurrentCell.Value = Val(grdData.CurrentCell.Value)
+                If e.RowIndex = grdData.CurrentCell.RowIndex AndAlso e.ColumnIndex = grdData.CurrentCell.ColumnIndex AndAlso Not IsNumeric(grdData.CurrentCell.Value) Then grdData.CurrentCell.Value = Val(grdData.CurrentCell.Value)
                 grdDataEdit = False ' Mono raises CellValueChanged on every write, even of an equal value
                 'Пропускная способность хлораторной установки
                 '----------------------------------------------------

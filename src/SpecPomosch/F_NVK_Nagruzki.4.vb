@@ -138,9 +138,10 @@ Partial Public Class F_NVK_Nagruzki
                             x += 1
                         Next
                     Catch ex As FileIO.MalformedLineException
-                        ' A malformed line is skipped without advancing the counter, so the fields
-                        ' of later lines move up into the slots the skipped line would have
-                        ' filled.
+                        ' A malformed line is skipped, but the counter still advances by the
+                        ' number of ";"-separated fields in that line, so the fields of later
+                        ' lines keep their own slots.
+                        x += TextFieldParser.ErrorLine.Split(";"c).Length
                         MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
                     End Try
                 Loop

@@ -85,6 +85,7 @@ Partial Public Class F_NVK_Nagruzki
         ' The second-to-last row applies its norm to the whole row 0 population, not to its own
         ' count.
         grdVoda.Rows(grdVoda.RowCount - 2).Cells(5).Value = grdVoda.Rows(grdVoda.RowCount - 2).Cells(2).Value * grdVoda.Rows(0).Cells(4).Value / 1000
+        grdVoda.Rows(6).Cells(5).Value = FormatNumber((grdVoda.Rows(1).Cells(5).Value + grdVoda.Rows(2).Cells(5).Value) * grdVoda.Rows(6).Cells(3).Value / 100, 2)
 
         X = 1
         Drob = 0
@@ -98,8 +99,8 @@ Partial Public Class F_NVK_Nagruzki
         End While
         grdVoda.Rows(grdVoda.RowCount - 1).Cells(5).Value = FormatNumber(Drob * grdVoda.Rows(grdVoda.RowCount - 1).Cells(3).Value / 100, 2)
 
-        ' This overwrites the count-times-norm value the loop wrote for row 6 with a percent of
-        ' rows 1 and 2. The ticked-row sum above is taken before this.
+        ' Row 6 holds a percent of rows 1 and 2 instead of the count-times-norm value the loop
+        ' wrote. It is set before the ticked-row sum above.
         grdVoda.Rows(6).Cells(5).Value = FormatNumber((grdVoda.Rows(1).Cells(5).Value + grdVoda.Rows(2).Cells(5).Value) * grdVoda.Rows(6).Cells(3).Value / 100, 2)
 
         X = 3
@@ -115,6 +116,7 @@ Partial Public Class F_NVK_Nagruzki
             X += 1
         End While
         grdVoda.Rows(grdVoda.RowCount - 2).Cells(8).Value = grdVoda.Rows(grdVoda.RowCount - 2).Cells(2).Value * grdVoda.Rows(0).Cells(7).Value / 1000
+        grdVoda.Rows(6).Cells(8).Value = FormatNumber((grdVoda.Rows(1).Cells(8).Value + grdVoda.Rows(2).Cells(8).Value) * grdVoda.Rows(6).Cells(6).Value / 100, 2)
 
         X = 1
         Drob = 0
@@ -206,7 +208,7 @@ Partial Public Class F_NVK_Nagruzki
     End Sub
 
     Private Sub numChel_ValueChanged(sender As Object, e As EventArgs) Handles numChel.ValueChanged, numAmax.ValueChanged, numAmin.ValueChanged
-        ' Any error silently ends the handler and skips the chart and the flows.
+        ' Any error outside the chart silently ends the handler and skips the chart and the flows.
         Try
             ' numChel is in thousands. Each band selects one β column, and 650 and above selects
             ' the last.
@@ -269,7 +271,11 @@ Partial Public Class F_NVK_Nagruzki
                 Case Is > 2.25
                     grdK.CurrentCell = grdK.Rows(0).Cells(12)
             End Select
-            Grafik(grdK.CurrentCell.ColumnIndex)
+            Try
+                Grafik(grdK.CurrentCell.ColumnIndex)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
             Rashod_Vody()
         Catch
         End Try

@@ -124,8 +124,10 @@ Partial Public Class F_NVK_Nagruzki
                     For Each currentField In currentRow
                         ' Decimal marks are switched to match the current culture before parsing.
                         ' Under a comma culture "1.5" becomes "1,5"; otherwise "1,5" becomes
-                        ' "1.5". Every field is converted, text fields included.
-                        If separator = "," Then currentField = Replace(currentField, ".", ",",, ,0) Else currentField = Replace(currentField, ",", ".",, ,0)
+                        ' "1.5". The year and name text fields on the first two lines are not converted.
+                        If F_Main.Rows_Save > 1 Then
+                            If separator = "," Then currentField = Replace(currentField, ".", ",",, ,0) Else currentField = Replace(currentField, ",", ".",, ,0)
+                        End If
                         Select Case F_Main.Rows_Save
                             Case 0
                                 tsGod.Text = currentField
@@ -257,9 +259,10 @@ Partial Public Class F_NVK_Nagruzki
                     Next currentField
                     F_Main.Rows_Save = F_Main.Rows_Save + 1
                 Catch ex As Exception
-                    ' After a failed line the counter is not advanced, so the next line is
-                    ' assigned to the slot of the failed one.
+                    ' After a failed line the counter is still advanced, so the next line keeps
+                    ' its own slot.
                     MsgBox(ex.Message & vbNewLine & "Main " & F_Main.Rows_Save & vbNewLine & "X " & X)
+                    F_Main.Rows_Save = F_Main.Rows_Save + 1
                 End Try
             End While
         End Using
@@ -326,8 +329,11 @@ Partial Public Class F_NVK_Nagruzki
         str.Value = If(str.Value <> Nothing, If(txtUR.Text = str.Value, txtUR.Text, str.Value), "Пусто")
 
         ' Only a real change is recorded, and it holds the previous value. Recording clears
-        ' nothing from stac2.
-        If txtUR.Text <> str.Value Then stac1.Push(str.DataGridView.Name & "^" & str.RowIndex & "^" & str.ColumnIndex & "^" & txtUR.Text)
+        ' stac2.
+        If txtUR.Text <> str.Value Then
+            stac1.Push(str.DataGridView.Name & "^" & str.RowIndex & "^" & str.ColumnIndex & "^" & txtUR.Text)
+            stac2.Clear()
+        End If
 
         ' Cleared so the next edit starts without a stale value.
         txtUR.Text = Nothing

@@ -12,6 +12,7 @@ Public Class F_NasosECV
 
         ' Column indexes follow the column order of Nasos and exist only after the fill above.
         grdNasos.DataSource = DataBindingSource
+        If grdNasos.Columns.Count = 0 Then Exit Sub
         grdNasos.Columns(0).HeaderText = "Ключ"
         grdNasos.Columns(0).Visible = False
         grdNasos.Columns(1).HeaderText = "Марка насоса"
@@ -26,6 +27,7 @@ Public Class F_NasosECV
         grdNasos.Columns(10).HeaderText = "n"
         grdNasos.Columns(11).HeaderText = "Оголовок"
         grdNasos.Columns(12).HeaderText = "Труба"
+        grdNasos.AutoGenerateColumns = False
 
     End Sub
 

@@ -65,6 +65,7 @@ Public Class F_RIK
 
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
+            Return
 
         Finally
             If (Not (oleConnect) Is Nothing) Then
@@ -74,7 +75,7 @@ Public Class F_RIK
             End If
         End Try
         TableView.DataSource = ds.Tables(tableName).DefaultView
-        Dim bfs As New FileStream(put & "\" & tableName, FileMode.Open)
+        Dim bfs As New FileStream(put & "\" & tableName, FileMode.Open, FileAccess.Read)
         ' Offset 29 of the DBF header holds the code-page marker byte; ReadByte gives -1 if the
         ' file is shorter than 30 bytes.
         bfs.Seek(29, SeekOrigin.Begin)

@@ -86,6 +86,9 @@ Public Class F_Sbornik
                     grd39_17.Rows(63).Cells(5).Value += grd39_17.Rows(49).Cells(5).Value * ((Convert.ToDouble(num17_Light.Value) - 0.5) / 0.5 * 0.2)
                 End If
             End If
+        ElseIf LoadTable = True Then
+            grd39_17.Rows(63).Cells(2).Value = 0
+            grd39_17.Rows(63).Cells(5).Value = 0
         End If
     End Sub
 #End Region

@@ -20,8 +20,8 @@ Public Class F_Setting
         My.Settings.fontSize = numFont.Value
         My.Settings.fontName = cmbFont.Text
 
-        ' Load never sets grdSet.BackgroundColor from settings, so this saves the grid's current
-        ' background, which only btnBack changes.
+        ' Load sets grdSet.BackgroundColor from settings, so this saves the stored background
+        ' unless btnBack changed it.
         My.Settings.colorFon = grdSet.BackgroundColor
         ' The row colours picked here; a colour not picked stays Color.Empty and keeps its setting.
         If Not colorStrEdit.IsEmpty Then My.Settings.colorStrEdit = colorStrEdit
@@ -35,6 +35,10 @@ Public Class F_Setting
     End Sub
 
     Private Sub FrmSetting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        If Not My.Settings.colorFon.IsEmpty Then
+            grdSet.BackgroundColor = My.Settings.colorFon
+        End If
 
         With grdSet.DefaultCellStyle
             .SelectionBackColor = My.Settings.colorStrEdit

@@ -80,7 +80,7 @@ Partial Public Class F_Spec
             ' Bindings on DataBindingSource, such as lblImgSpec, follow the new table without
             ' being re-added.
             DataBindingSource.DataSource = dtb
-        Catch ex As OleDbException
+        Catch ex As MySqlException
             Dim message As String
             message = Err.Description & vbCrLf & F_Main.connString
             MessageBox.Show(message)
@@ -103,6 +103,7 @@ Partial Public Class F_Spec
         For I = 0 To grdData.Rows.Count - 1
             Dim mnuA_Spec As New ToolStripMenuItem("mnu" & I + 1)
             mnuA_Spec.Text = grdData.Rows(I).Cells(2).Value
+            mnuA_Spec.Name = "mnu" & I + 1
             mnuA_Spec.Tag = I
             AddHandler mnuA_Spec.Click, AddressOf mnuItem_Click
             mnuAddValue.DropDownItems.Add(mnuA_Spec)
@@ -233,13 +234,19 @@ Partial Public Class F_Spec
     Private Sub lblImgSpec_TextChanged(sender As Object, e As EventArgs) Handles lblImgSpec.TextChanged
         ' Changing the item's img value loads the matching Image record. lblImgConv is bound to
         ' that record, and its handler then redraws the picture.
-        GetDataImg("SELECT * FROM Image WHERE ind=" & lblImgSpec.Text)
+        Dim imgInd As Long
+        If Not Long.TryParse(Trim(lblImgSpec.Text), imgInd) Then Exit Sub
+        GetDataImg("SELECT * FROM Image WHERE ind=" & imgInd)
     End Sub
 
     Private Sub lblImgConv_TextChanged(sender As Object, e As EventArgs) Handles lblImgConv.TextChanged
         ' Text of 10 characters or fewer after trimming is not decoded, and the previous picture
         ' stays.
-        If Len(Trim(lblImgConv.Text)) > 10 Then picImage.Image = Base64ToImage(lblImgConv.Text)
+        If Len(Trim(lblImgConv.Text)) > 10 Then
+            Dim oldImage As System.Drawing.Image = picImage.Image
+            picImage.Image = Base64ToImage(lblImgConv.Text)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
+        End If
     End Sub
 End Class
 End Namespace

@@ -23,6 +23,10 @@ Namespace Microsoft.Office.Interop.Excel
                 Next
             End Set
         End Property
+        Public Property DisplayAlerts As Boolean = True
+        ' Ends the instance. The stand-in runs no process, so there is nothing to close.
+        Public Sub Quit()
+        End Sub
         Private Shared Function TempName(n As Integer) As String
             Return Path.Combine(Path.GetTempPath(), "SpecPomosch_excel_" & n & ".txt")
         End Function

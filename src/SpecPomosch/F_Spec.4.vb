@@ -110,6 +110,7 @@ Partial Public Class F_Spec
 
             Ybuf += 1
             Y += 1
+            F_Main.pbStatus.Value = Y
         Loop
         mText2_dxf.Save(f_name)
         F_Main.pbStatus.Visible = False

@@ -108,7 +108,9 @@ Public Class F_SpecPic
         Try
             ' Column 2 of Image holds the encoded picture. With no current cell this throws, and
             ' the message box shows the error.
+            Dim oldImg As Image = picImg.Image
             picImg.Image = Base64ToImage(CStr(grdImg.Rows(grdImg.CurrentCell.RowIndex).Cells(2).Value))
+            If oldImg IsNot Nothing Then oldImg.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -137,6 +139,8 @@ Public Class F_SpecPic
             Dim resizedImage As New Bitmap(upImg, 300, CInt(300.0 / originalAspectRatio))
 
             ImgToBase = ImageToBase64(resizedImage, ImageFormat.Jpeg)
+            resizedImage.Dispose()
+            upImg.Dispose()
             ' The VALUES list has no column names, so it depends on the column order of Image. Ind
             ' takes the current grdImg row count, and the second field comes from spec column 3.
             gdSetData("INSERT INTO Image VALUES ('" & grdImg.RowCount & "', '" & SqlText(grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(3).Value) & "', '" & ImgToBase & "')")
@@ -155,6 +159,8 @@ Public Class F_SpecPic
             Dim resizedImage As New Bitmap(upImg, 300, CInt(300.0 / originalAspectRatio))
 
             ImgToBase = ImageToBase64(resizedImage, ImageFormat.Jpeg)
+            resizedImage.Dispose()
+            upImg.Dispose()
             gdSetData("UPDATE Image SET img = '" & ImgToBase & "' WHERE ind = '" & SqlText(grdImg.Rows(grdImg.CurrentCell.RowIndex).Cells(0).Value) & "'")
             gdImg("SELECT * FROM Image ORDER BY Ind DESC")
         End If

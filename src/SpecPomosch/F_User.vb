@@ -88,7 +88,7 @@ Public Class F_User
             SaveDataAdapter.Fill(TableSave)
             SaveDataBindingSource.DataSource = TableSave
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As MySqlException
             MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
         End Try
 
@@ -111,7 +111,7 @@ Public Class F_User
             SortDataAdapter.Fill(Table)
             SortDataBindingSource.DataSource = Table
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As MySqlException
             MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
         End Try
 
@@ -136,7 +136,7 @@ Public Class F_User
             DataAdapter.Fill(TableUpdate)
             DataBindingSource.DataSource = TableUpdate
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As MySqlException
             MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
         End Try
     End Sub
@@ -429,16 +429,30 @@ Public Class F_User
         Dim connection As New MySqlConnection(F_Main.connString)
 
         Dim newValue As Integer = 1
+        Dim transaction As MySqlTransaction = Nothing
         Try
             connection.Open()
+            transaction = connection.BeginTransaction()
+
+            ' Shown rows first move above the largest Ind, so the new numbers meet no old ones
+            Dim maxCommand As New MySqlCommand("SELECT IFNULL(MAX(Ind), 0) FROM User", connection, transaction)
+            Dim offset As Long = Convert.ToInt64(maxCommand.ExecuteScalar())
+            For Each row As DataGridViewRow In grdUser.Rows
+                Dim moveCommand As New MySqlCommand("UPDATE User SET Ind = @name WHERE Ind = @id", connection, transaction)
+                moveCommand.Parameters.AddWithValue("@name", offset + newValue)
+                moveCommand.Parameters.AddWithValue("@id", CInt(row.Cells(0).Value))
+                moveCommand.ExecuteNonQuery()
+                newValue += 1
+            Next
+            newValue = 1
 
             ' Обновление записей в базе данных
             For Each row As DataGridViewRow In grdUser.Rows
-                Dim id As Integer = CInt(row.Cells(0).Value)
+                Dim id As Long = offset + newValue
                 Dim updateCommand As String = "UPDATE User SET Ind = @name WHERE Ind = @id"
 
                 ' Создаем команду
-                Dim command As New MySqlCommand(updateCommand, connection)
+                Dim command As New MySqlCommand(updateCommand, connection, transaction)
 
                 ' Добавляем параметры
                 command.Parameters.AddWithValue("@name", newValue)
@@ -447,9 +461,6 @@ Public Class F_User
                 ' Выполнение команды
                 Dim rowsAffected As Integer = command.ExecuteNonQuery()
 
-                ' Обновляем значение в DataGridView
-                row.Cells(0).Value = newValue
-
                 ' Инкрементируем новое значение
                 newValue += 1
 
@@ -457,9 +468,21 @@ Public Class F_User
                 ' while the loop is still running.
                 My.Application.DoEvents() ' Обновление интерфейса
             Next
+            transaction.Commit()
+
+            ' Обновляем значение в DataGridView
+            newValue = 1
+            For Each row As DataGridViewRow In grdUser.Rows
+                row.Cells(0).Value = newValue
+                newValue += 1
+            Next
 
             MessageBox.Show("Записи успешно обновлены!")
         Catch ex As Exception
+            Try
+                If transaction IsNot Nothing Then transaction.Rollback()
+            Catch
+            End Try
             MessageBox.Show("Ошибка: " & ex.Message)
         Finally
             connection.Close()

@@ -58,7 +58,7 @@ Public Class F_User_Reg
         Catch ex As MySqlException
             ' Only MySqlException is caught here. Other errors go to the caller's On Error Resume
             ' Next.
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
 
     End Sub

@@ -233,7 +233,7 @@ Public Class LoadsTests
         Assert.True(f.grdPribor.RowCount > 0)
         Assert.True(f.cmbDom.Items.Count > 0 AndAlso f.cmbEda.Items.Count > 0 AndAlso f.cmbDush.Items.Count > 0)
         f.cmbDom.SelectedIndex = 1
-        Dim row = Sql("SELECT `2`, `7`, `11` FROM Potreb WHERE Sort='1'").Rows(1)
+        Dim row = Sql("SELECT `2`, `7`, `11` FROM Potreb WHERE Sort='1' ORDER BY `1`").Rows(1)
         Assert.Equal(row(0), f.Label8.Text)
         Assert.Equal(CDbl(row(1)), CDbl(f.txtOb_Dom.Text))
         Assert.Equal(CDbl(row(2)), CDbl(f.txtPrib_Dom.Text))

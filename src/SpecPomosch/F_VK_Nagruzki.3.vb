@@ -199,9 +199,9 @@ Partial Public Class F_VK_Nagruzki
         ' All six tables are filled before any control is bound to their binding sources. Grid
         ' columns must exist before the header and width code below runs.
         Call GetDataNP("SELECT * FROM NP")
-        Call GetDataPotreb_Dom("SELECT * FROM Potreb WHERE Sort='1' Order By '1'")
-        Call GetDataPotreb_Eda("SELECT * FROM Potreb WHERE Sort='2' Order By '1'")
-        Call GetDataPotreb_Dush("SELECT * FROM Potreb WHERE Sort='3' Order By '1'")
+        Call GetDataPotreb_Dom("SELECT * FROM Potreb WHERE Sort='1' Order By `1`")
+        Call GetDataPotreb_Eda("SELECT * FROM Potreb WHERE Sort='2' Order By `1`")
+        Call GetDataPotreb_Dush("SELECT * FROM Potreb WHERE Sort='3' Order By `1`")
         Call GetDataPribor("SELECT * FROM Pribor")
         Call GetDataPotreb("SELECT * FROM Potreb")
 
@@ -244,6 +244,11 @@ Partial Public Class F_VK_Nagruzki
         grdNP.DataSource = NPDataBindingSource
         grdLydi.DataSource = PotrebDataBindingSource
         grdPribor.DataSource = PriborDataBindingSource
+
+        If grdLydi.ColumnCount < 12 OrElse grdPribor.ColumnCount < 11 Then
+            BeginInvoke(New MethodInvoker(AddressOf Close))
+            Exit Sub
+        End If
 
         ' grdNP is left without double buffering.
         SetDoubleBuffered(grdLydi)

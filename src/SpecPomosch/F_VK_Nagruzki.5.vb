@@ -124,7 +124,7 @@ line:
             End If
             X += 1
         Loop
-        grdResult.Rows(15).Cells(Y).Value = FormatNumber(0.005 * grdResult.Rows(3).Cells(Y).Value * grdResult.Rows(14).Cells(Y).Value, 2)
+        grdResult.Rows(15).Cells(Y).Value = FormatNumber(0.005 * grdResult.Rows(6).Cells(Y).Value * grdResult.Rows(14).Cells(Y).Value, 2)
         ' Rows 16 and 17 are written out of order. Neither depends on the other, so the order does
         ' not matter.
         grdResult.Rows(17).Cells(Y).Value = FormatNumber(grdResult.Rows(1).Cells(Y).Value * grdResult.Rows(6).Cells(Y).Value / 1000, 2)

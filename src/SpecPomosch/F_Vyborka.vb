@@ -33,10 +33,10 @@ Public Class F_Vyborka
         Dim r As Rectangle = tb.GetTabRect(e.Index)
         If e.Index = tb.SelectedIndex Then
             br = New SolidBrush(Color.Blue)
-            g.FillRectangle(New SolidBrush(Color.LightGray), r)
+            g.FillRectangle(Brushes.LightGray, r)
         Else
             br = New SolidBrush(Color.Black)
-            g.FillRectangle(New SolidBrush(Color.White), r)
+            g.FillRectangle(Brushes.White, r)
         End If
 
         Dim s As String = tb.TabPages(e.Index).Text
@@ -46,6 +46,7 @@ Public Class F_Vyborka
         f.LineAlignment = StringAlignment.Center
         g.DrawString(s, tb.Font, br, r, f)
         br.Dispose()
+        f.Dispose()
     End Sub
 
 End Class

@@ -101,7 +101,7 @@ Module M_Code
             If TypeOf ctrl Is TextBox Then
                 Dim textBox As TextBox = ctrl
                 Dim selText As String = textBox.SelectedText
-                Clipboard.SetText(selText)
+                If selText <> "" Then Clipboard.SetText(selText)
             End If
         Else
             Clipboard.SetDataObject(table.GetClipboardContent)
@@ -171,7 +171,8 @@ Module M_Code
     Public Sub Clear_Cell(table As DataGridView)
         Dim iCell As Integer
         ' Selected cells are copied to the clipboard before they are cleared, as in a cut.
-        Clipboard.SetDataObject(table.GetClipboardContent)
+        Dim content As DataObject = table.GetClipboardContent
+        If content IsNot Nothing Then Clipboard.SetDataObject(content)
         iCell = table.GetCellCount(DataGridViewElementStates.Selected)
         If iCell > 0 Then
             For Count As Integer = 0 To iCell - 1
@@ -349,8 +350,8 @@ Module M_Code
                 ' (column 2).
                 table.Rows(X_int - 1).Cells(6).Value = "Разница составляет " & FormatNumber(zena_2 - zena)
             End If
-            table.Rows(X_int - 1).DefaultCellStyle.BackColor = Color.SkyBlue
-            table.Rows(X_int - 1).DefaultCellStyle.Font = New Font("Segoe Print", 9, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
+            table.Rows(itog - 1).DefaultCellStyle.BackColor = Color.SkyBlue
+            table.Rows(itog - 1).DefaultCellStyle.Font = New Font("Segoe Print", 9, FontStyle.Bold, GraphicsUnit.Point, CType(204, Byte))
         End If
     End Sub
     ''' <summary>
@@ -445,14 +446,13 @@ Module M_Code
     End Sub
 
     Public Sub Print_Table(table As DataGridView, text As TextBox)
-
+        Dim ObjectExcel As Object = Nothing
         Try
             F_Sbornik.pbStat.Value = 0
             F_Sbornik.lblStatus.Visible = True
             F_Sbornik.pbStat.Visible = True
             F_Sbornik.pbStat.Maximum = table.RowCount
 
-            Dim ObjectExcel As Object
             Dim ObjectBook As Object
             Dim ObjectList As Object
             ' Excel stays hidden while the sheet is filled and is shown only after the last row.
@@ -553,6 +553,14 @@ Module M_Code
             F_Sbornik.lblStatus.Visible = False
         Catch ex As Exception
             Call MsgBox(ex.Message)
+            F_Sbornik.pbStat.Visible = False
+            F_Sbornik.lblStatus.Visible = False
+            If ObjectExcel IsNot Nothing Then
+                ObjectExcel.DisplayAlerts = False
+                ObjectExcel.Quit()
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(ObjectExcel)
+                ObjectExcel = Nothing
+            End If
         End Try
 
     End Sub
@@ -801,14 +809,17 @@ Module M_Code
             Dim dt As New DataTable
             dt.Clear()
             Dim sqlcmd = New oData.OleDbCommand(SQLQuery, sqlcnx)
-            sqlcnx.Open()
-            sqlcmd.ExecuteNonQuery()
-            Dim da = New oData.OleDbDataAdapter(sqlcmd)
-            da.Fill(dt)
-            cmbTable.DataSource = dt
-            cmbTable.DisplayMember = "FileName"
-            cmbTable.ValueMember = "PuthFile"
-            sqlcnx.Close()
+            Try
+                sqlcnx.Open()
+                sqlcmd.ExecuteNonQuery()
+                Dim da = New oData.OleDbDataAdapter(sqlcmd)
+                da.Fill(dt)
+                cmbTable.DataSource = dt
+                cmbTable.DisplayMember = "FileName"
+                cmbTable.ValueMember = "PuthFile"
+            Finally
+                sqlcnx.Close()
+            End Try
 
             ' tsPath receives the PuthFile values in the same order as the combo items.
             tsPath.Items.Clear()
@@ -836,10 +847,13 @@ Module M_Code
                 End If
                 adoCMD.Connection = adcCnx
 
-                adcCnx.Open()
-                Dim sqlcmd = New oData.OleDbCommand(SQLQuery, adcCnx)
-                sqlcmd.ExecuteNonQuery()
-                adcCnx.Close()
+                Try
+                    adcCnx.Open()
+                    Dim sqlcmd = New oData.OleDbCommand(SQLQuery, adcCnx)
+                    sqlcmd.ExecuteNonQuery()
+                Finally
+                    adcCnx.Close()
+                End Try
 
             End If
         Catch ex As Exception

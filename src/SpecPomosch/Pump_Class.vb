@@ -72,7 +72,7 @@ Public Class Pump
     ''' <param name="Q">Flow rate in units of Qmax.</param>
     ''' <returns>Efficiency corresponding to the given flow rate.</returns>
     Public Function Eta(ByVal Q As Double) As Double
-        If Qmax = 0 Then Return 0
+        If Qmax = 0 OrElse Qopt = 0 Then Return 0
         Dim qNormalized As Double = Q / Qmax
         Dim qOptNormalized As Double = Qopt / Qmax
         ' The efficiency parabola peaks at Qopt and reaches zero at Q=0 and Q=2*Qopt.

@@ -96,11 +96,17 @@ Public Class UC_Nasos
     End Sub
 
     Private Sub OnAddPump(sender As Object, e As RoutedEventArgs)
-        Dim Qmax As Double = Double.Parse(txtQmax.Text)
-        Dim Hmax As Double = Double.Parse(txtHmax.Text)
-        Dim ethamax As Double = Double.Parse(txtEta.Text)
-        Dim Qw As Double = Double.Parse(txtPumpQwork.Text)
-        Dim Hw As Double = Double.Parse(txtPumpHwork.Text)
+        Dim Qmax, Hmax, ethamax, Qw, Hw As Double
+        If Not (Double.TryParse(txtQmax.Text, Qmax) AndAlso Double.TryParse(txtHmax.Text, Hmax) AndAlso
+                Double.TryParse(txtEta.Text, ethamax) AndAlso Double.TryParse(txtPumpQwork.Text, Qw) AndAlso
+                Double.TryParse(txtPumpHwork.Text, Hw)) Then
+            System.Windows.MessageBox.Show("Неверный формат числа в параметрах насоса")
+            Exit Sub
+        End If
+        If Qmax = 0 Then
+            System.Windows.MessageBox.Show("Максимальный расход не должен быть равен нулю")
+            Exit Sub
+        End If
 
         Dim pump As New Pump(Qmax, Hmax, ethamax, Qw, Hw)
         pumps.Add(pump)

@@ -320,7 +320,7 @@ Public Class F_AcadPrint
     End Sub
 
     Private Sub grdPrint_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles grdPrint.RowsRemoved
-        If Me.grdPrint.RowCount < 1 Then
+        If Me.grdPrint.RowCount <= 1 Then
             Me.btnCreatLT.Enabled = False
         End If
 
@@ -382,8 +382,8 @@ Public Class F_AcadPrint
     End Sub
 
     Private Sub grdPrint_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdPrint.SelectionChanged
-        ' A sheet taller than it is long checks rbtnAlb.
-        If Me.grdPrint.Rows(Me.grdPrint.CurrentCell.RowIndex).Cells(8).Value > Me.grdPrint.Rows(Me.grdPrint.CurrentCell.RowIndex).Cells(7).Value Then
+        ' A sheet longer than it is tall checks rbtnAlb.
+        If Me.grdPrint.Rows(Me.grdPrint.CurrentCell.RowIndex).Cells(7).Value > Me.grdPrint.Rows(Me.grdPrint.CurrentCell.RowIndex).Cells(8).Value Then
             rbtnAlb.Checked = True
         Else
             rbtnPort.Checked = True

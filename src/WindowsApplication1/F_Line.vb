@@ -44,9 +44,8 @@ Public Class F_Line
             cmbFont.Items.Add(ff.Name)
         Next
 
-        ' Selects index 142 of the installed family list; with fewer than 143 families this throws
-        ' ArgumentOutOfRangeException.
-        cmbFont.SelectedIndex = 142 ' моей по умолчанию
+        ' Selects index 142 of the installed family list, or the last family when there are fewer.
+        cmbFont.SelectedIndex = Math.Min(142, cmbFont.Items.Count - 1) ' моей по умолчанию
         chkItalic.Checked = True
         lblMaket.Text = ""
 
@@ -129,6 +128,7 @@ Public Class F_Line
         g.Clear(Color.White)
 
         Dim pn As New Pen(Color.Blue, numLine.Value)
+        Dim fnt As Font = Nothing
         X_st = 0
         X_end = grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(3).Value
 
@@ -146,17 +146,18 @@ Public Class F_Line
 
 
         If chkItalic.Checked Then
-            g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * Scale, FontStyle.Italic), Brushes.Red, X_text * Scale, Y_text)
+            fnt = New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * Scale, FontStyle.Italic)
         Else
-            g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * Scale, FontStyle.Regular), Brushes.Red, X_text * Scale, Y_text)
+            fnt = New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * Scale, FontStyle.Regular)
         End If
+        g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, fnt, Brushes.Red, X_text * Scale, Y_text)
 
         X = 0
         ' A zero dash length would never advance X_end, so the repeat loop is skipped.
-        If X_end = 0 Then Exit Sub
+        If X_end = 0 Then Release_Preview(g, pn, fnt) : Exit Sub
         Do While X_end * Scale <= pnlLine.Width
             ' Caps the pattern at about 51 repeats whatever the values.
-            If X > 50 Then Exit Sub
+            If X > 50 Then Release_Preview(g, pn, fnt) : Exit Sub
 
             ' Next dash starts after the gap before the text and the gap after it: gas row 15 + 2
             ' + 4 = 21 units.
@@ -165,20 +166,28 @@ Public Class F_Line
             g.DrawLine(pn, X_st * Scale, CSng(pnlLine.Height / 2), X_end * Scale, CSng(pnlLine.Height / 2))
 
             If chkItalic.Checked Then
-                g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * Scale, FontStyle.Italic), Brushes.Red, (X_text + X_st) * Scale, CInt(Y_text))
+                g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, fnt, Brushes.Red, (X_text + X_st) * Scale, CInt(Y_text))
             Else
-                g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * Scale, FontStyle.Regular), Brushes.Red, (X_text + X_st) * Scale, CInt(Y_text))
+                g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, fnt, Brushes.Red, (X_text + X_st) * Scale, CInt(Y_text))
             End If
 
             X += 1
         Loop
+        Release_Preview(g, pn, fnt)
+    End Sub
+
+    Private Sub Release_Preview(g As Graphics, pn As Pen, fnt As Font)
+        If fnt IsNot Nothing Then fnt.Dispose()
+        If pn IsNot Nothing Then pn.Dispose()
+        If g IsNot Nothing Then g.Dispose()
     End Sub
 
     ''' <summary>
     ''' Swaps every cell with the row above, then moves the current cell so the selection follows
-    ''' the row. On the first row the index -1 throws.
+    ''' the row. On the first row nothing is moved.
     ''' </summary>
     Private Sub mnuLeft_Click(sender As Object, e As EventArgs) Handles mnuUp.Click
+        If grdLine.CurrentCell.RowIndex < 1 Then Exit Sub
         X = 0
         strText = ""
         Do Until X = grdLine.ColumnCount
@@ -192,9 +201,10 @@ Public Class F_Line
     End Sub
 
     ''' <summary>
-    ''' Mirror of moving up; on the last row the index past the end throws.
+    ''' Mirror of moving up; on the last filled row or the new row nothing is moved.
     ''' </summary>
     Private Sub mnuDown_Click(sender As Object, e As EventArgs) Handles mnuDown.Click
+        If grdLine.CurrentCell.RowIndex + 1 >= grdLine.RowCount OrElse grdLine.Rows(grdLine.CurrentCell.RowIndex + 1).IsNewRow Then Exit Sub
         X = 0
         strText = ""
         Do Until X = grdLine.ColumnCount

@@ -37,7 +37,11 @@ Partial Public Class F_Spec
             ' Removing a row also drops it from SelectedRows, so item 0 is always the next row
             ' still selected.
             Do While Not (grdSpec.SelectedRows.Count = 0)
-                grdSpec.Rows.Remove(grdSpec.Rows(grdSpec.SelectedRows.Item(0).Index))
+                If grdSpec.SelectedRows.Item(0).IsNewRow Then
+                    grdSpec.SelectedRows.Item(0).Selected = False
+                Else
+                    grdSpec.Rows.Remove(grdSpec.Rows(grdSpec.SelectedRows.Item(0).Index))
+                End If
             Loop
             X = 0
             ' Stops at RowCount - 1, so the last row is left unnumbered.

@@ -99,6 +99,7 @@ Partial Public Class F_Spec
             End If
             Ybuf = Ybuf + 1
             Y = Y + 1
+            F_Main.pbStatus.Value = Y
         Loop
         dxf.Save(f_name)
         F_Main.pbStatus.Visible = False

@@ -10,7 +10,8 @@ Partial Public Class F_Spec
         Dim st = ""
         ' The remainder row moves to index i+1 after an insert, so the next pass measures it again
         ' and splits it further if it is still too wide.
-        For i As Integer = 0 To grdSpec.RowCount - 2
+        Dim i As Integer = 0
+        Do While i <= grdSpec.RowCount - 2
             st = grdSpec.Rows.Item(i).Cells(1).Value
             vr = TextRenderer.MeasureText(st, Font).Width
             If grdSpec.Columns(1).Width < vr Then
@@ -33,7 +34,8 @@ Partial Public Class F_Spec
                     X -= 1
                 Loop
             End If
-        Next
+            i += 1
+        Loop
     End Sub
 
     Private Sub grdSpec_CellMouseLeave(sender As Object, e As DataGridViewCellEventArgs) Handles grdSpec.CellMouseLeave

@@ -421,7 +421,7 @@ Partial Class F_Spec
         'ClearToolStripMenuItem
         '
         Me.ClearToolStripMenuItem.Name = "ClearToolStripMenuItem"
-        Me.ClearToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.W), System.Windows.Forms.Keys)
+        Me.ClearToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Delete), System.Windows.Forms.Keys)
         Me.ClearToolStripMenuItem.Size = New System.Drawing.Size(265, 22)
         Me.ClearToolStripMenuItem.Text = "Очистить ячейку"
         '

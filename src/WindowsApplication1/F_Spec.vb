@@ -47,7 +47,9 @@ Partial Public Class F_Spec
         ChVl1(sender.CurrentCell)
         ' Bold marks the row being edited. CellBeginEdit sets it and this restores the regular
         ' font.
+        Dim oldFont As Font = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).DefaultCellStyle.Font
         grdSpec.Rows(grdSpec.CurrentCell.RowIndex).DefaultCellStyle.Font = New Font(Font, FontStyle.Regular)
+        If oldFont IsNot Nothing Then oldFont.Dispose()
     End Sub
 
     Private Sub grdSpec_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles grdSpec.CellBeginEdit
@@ -57,7 +59,9 @@ Partial Public Class F_Spec
             If Len(grdSpec.CurrentCell.Tag) > 2 Then grdSpec.CurrentCell.Value = grdSpec.CurrentCell.Tag
         End If
         ChVl(sender.Item(e.ColumnIndex, e.RowIndex))
+        Dim oldFont As Font = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).DefaultCellStyle.Font
         grdSpec.Rows(grdSpec.CurrentCell.RowIndex).DefaultCellStyle.Font = New Font(Font, FontStyle.Bold)
+        If oldFont IsNot Nothing Then oldFont.Dispose()
     End Sub
 
     Private Sub KodES()
@@ -133,8 +137,8 @@ Partial Public Class F_Spec
                 ' Cyrillic "х" is turned into Latin "x", so either letter works as the separator.
                 Dim first As String() = Split(grdSpec.Rows.Item(grdSpec.CurrentCell.RowIndex).Cells(1).Value, "мм ")
                 If first.Length = 2 Then
-                    ' A name missing the dash or an "x" throws here or below. The empty Catch then
-                    ' leaves the boxes partly updated.
+                    ' A name missing the dash or an "x" throws here or below. The Catch then
+                    ' clears the boxes.
                     Dim Article() As String = Split(first(1), "-")
                     Dim FromTo As String = Article(0)
                     FromTo = Replace(FromTo, "х", "x")
@@ -156,6 +160,12 @@ Partial Public Class F_Spec
                 End If
             End If
         Catch ex As Exception
+            txtDy1.Text = ""
+            txtDy2.Text = ""
+            txtd1.Text = ""
+            txtd2.Text = ""
+            txtV1.Text = ""
+            txtV2.Text = ""
         End Try
     End Sub
 
@@ -216,7 +226,7 @@ Partial Public Class F_Spec
         ' A cancelled or non-numeric entry adds nothing. With no cell selected, rows go to the
         ' top.
         If IsNumeric(InputVal) Then
-            While InputVal <> 0
+            While InputVal > 0
                 If grdSpec.SelectedCells.Count = 0 Then
                     grdSpec.Rows.Insert(0)
                 Else
@@ -244,6 +254,9 @@ Partial Public Class F_Spec
             strText = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Value
             grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Value = grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(X).Value
             grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(X).Value = strText
+            Dim tagValue As Object = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Tag
+            grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Tag = grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(X).Tag
+            grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(X).Tag = tagValue
             X += 1
         End While
         grdSpec.CurrentCell = grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(grdSpec.CurrentCell.ColumnIndex)
@@ -260,6 +273,9 @@ Partial Public Class F_Spec
             strText = grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(X).Value
             grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(X).Value = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Value
             grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Value = strText
+            Dim tagValue As Object = grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(X).Tag
+            grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(X).Tag = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Tag
+            grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Tag = tagValue
             X += 1
         End While
         grdSpec.CurrentCell = grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(grdSpec.CurrentCell.ColumnIndex)

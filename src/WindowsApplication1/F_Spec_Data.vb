@@ -12,7 +12,7 @@ Public Class F_Spec_Data
 
             grdEdit.Rows.Clear()
             ' Off while loading so RowCount - 1 is the last added row, not the new-row
-            ' placeholder; turned back on only after a full read.
+            ' placeholder; turned back on after reading, even if reading fails.
             grdEdit.AllowUserToAddRows = False
             Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(fname, System.Text.Encoding.Default)
                 MyReader.TextFieldType = FieldType.Delimited
@@ -48,13 +48,14 @@ Public Class F_Spec_Data
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                         ' ReadFields throws before any cell is written, so the bad line adds no
                         ' row and reading goes on.
-                        MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                        MsgBox("Line " & ex.LineNumber & " is not valid and will be skipped.")
                     End Try
                 End While
             End Using
             grdEdit.AllowUserToAddRows = True
         Catch ex As Exception
-            ' Rows read so far stay, but the new-row line is not turned back on.
+            ' Rows read so far stay, and the new-row line is turned back on.
+            grdEdit.AllowUserToAddRows = True
             MsgBox("Файл " & fname & " не найден или имеет не верный формат.")
         End Try
 
@@ -71,8 +72,9 @@ Public Class F_Spec_Data
     End Sub
 
     Private Sub conCopy_Click(sender As Object, e As EventArgs) Handles conCopy.Click
-        ' Only the first four columns are copied; the unit column is left out. Needs a current
-        ' cell, otherwise CurrentCell is Nothing and this throws.
+        ' Only the first four columns are copied; the unit column is left out. Does nothing
+        ' when there is no current cell.
+        If grdEdit.CurrentCell Is Nothing Then Exit Sub
         X0 = grdEdit.Rows(grdEdit.CurrentCell.RowIndex).Cells(0).Value
         X1 = grdEdit.Rows(grdEdit.CurrentCell.RowIndex).Cells(1).Value
         X2 = grdEdit.Rows(grdEdit.CurrentCell.RowIndex).Cells(2).Value
@@ -81,6 +83,7 @@ Public Class F_Spec_Data
 
     Private Sub conPaste_Click(sender As Object, e As EventArgs) Handles conPaste.Click
         ' Pasting before any copy writes Nothing into the four cells.
+        If grdEdit.CurrentCell Is Nothing Then Exit Sub
         grdEdit.Rows(grdEdit.CurrentCell.RowIndex).Cells(0).Value = X0
         grdEdit.Rows(grdEdit.CurrentCell.RowIndex).Cells(1).Value = X1
         grdEdit.Rows(grdEdit.CurrentCell.RowIndex).Cells(2).Value = X2

@@ -353,7 +353,7 @@ Partial Class F_TEO
         'ClearToolStripMenuItem
         '
         Me.ClearToolStripMenuItem.Name = "ClearToolStripMenuItem"
-        Me.ClearToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.W), System.Windows.Forms.Keys)
+        Me.ClearToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Delete), System.Windows.Forms.Keys)
         Me.ClearToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
         Me.ClearToolStripMenuItem.Text = "Очистить ячейку"
         '

@@ -47,7 +47,7 @@ Public Class F_TEO
 
             NaimenDataBindingSource.DataSource = table
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As MySqlException
             MessageBox.Show(Err.Description + vbCrLf + F_Main.ConnectStr)
         End Try
     End Sub
@@ -72,7 +72,7 @@ Public Class F_TEO
 
             TipDataBindingSource.DataSource = table
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As MySqlException
             MessageBox.Show(Err.Description + vbCrLf + F_Main.ConnectStr)
         End Try
     End Sub
@@ -128,7 +128,9 @@ Public Class F_TEO
         End If
 
         ' Moves down one row so the next double-click fills the next line.
-        grdData.CurrentCell = grdData.Rows(grdData.CurrentCell.RowIndex + 1).Cells(grdData.CurrentCell.ColumnIndex)
+        If grdData.CurrentCell.RowIndex + 1 < grdData.RowCount Then
+            grdData.CurrentCell = grdData.Rows(grdData.CurrentCell.RowIndex + 1).Cells(grdData.CurrentCell.ColumnIndex)
+        End If
     End Sub
 
     ''' <summary>
@@ -190,10 +192,11 @@ Public Class F_TEO
         Sum_Value = 0
         ' Stops at RowCount - 1 so the grid's empty new-row line at the bottom is never read.
         While X <> grdData.RowCount - 1
-            Sum_Value += grdData.Rows(X).Cells(5).Value
             If grdData.Rows(X).Cells(0).Value = "Итог" Then
                 grdData.Rows(X).Cells(5).Value = Sum_Value
                 Sum_Value = 0
+            Else
+                Sum_Value += grdData.Rows(X).Cells(5).Value
             End If
             X += 1
         End While

@@ -238,7 +238,7 @@ Partial Public Class F_VKK
         ' quantity is zeroed first. A combination without a case ends with all zeros: cell 15
         ' between the inclusive ranges (such as 1000 or 1900), diameter 2500, or unlisted seismic
         ' text.
-        If X = 1 Or X = 2 Or X = 3 Or X = 4 Or X = 5 Or X = 6 Or X = 7 Or X = 10 Or X = 15 Or X = 16 Or X = 20 Or X = 21 Or X = 23 Or X = 24 Then
+        If X = 1 Or X = 2 Or X = 3 Or X = 4 Or X = 5 Or X = 6 Or X = 7 Or X = 8 Or X = 9 Or X = 10 Or X = 13 Or X = 14 Or X = 15 Or X = 16 Or X = 20 Or X = 21 Or X = 23 Or X = 24 Then
             grdVyborka.Rows(e.RowIndex).Cells(36).Value = 0
             grdItog.Item(colMS1.Index, e.RowIndex).Value = 0
             grdItog.Item(colMS2.Index, e.RowIndex).Value = 0
@@ -380,7 +380,7 @@ Partial Public Class F_VKK
                                     grdItog.Item(colMS7.Index, e.RowIndex).Value = 12
                                     grdItog.Item(colMS1.Index, e.RowIndex).Value = K * 4
                                     grdItog.Item(colMSGorl.Index, e.RowIndex).Value = K * 7.76
-                                    grdItog.Item(colMSSumm.Index, e.RowIndex).Value = 37.85
+                                    grdItog.Item(colMSSumm.Index, e.RowIndex).Value = 37.86
                                     grdVyborka.Rows(e.RowIndex).Cells(36).Value = grdItog.Item(colMSSumm.Index, e.RowIndex).Value + grdItog.Item(colMSGorl.Index, e.RowIndex).Value
                                 Case "9 баллов"
                                     grdItog.Item(colMS3.Index, e.RowIndex).Value = 8

@@ -91,11 +91,11 @@ Partial Public Class F_VKK
             MyString = Split(rtB1.Lines(I), ";")
 
             For J As Integer = 0 To MyString.Length - 1
-                ' These columns are numeric. An empty field leaves the cell unset, and Val reads
-                ' only a leading number, so "12,5" becomes 12.
+                ' These columns are numeric. An empty field leaves the cell unset, and a field is
+                ' read in the current number format, or by Val when that fails.
                 If J = 1 Or J = 2 Or J = 3 Or J = 4 Or J = 5 Or J = 6 Or J = 7 Or J = 9 Or J = 17 Or J = 18 Or J = 19 Or J = 21 Or J = 22 Or J = 23 Or J = 24 Or J = 25 Or J = 26 Or J = 27 Or J = 28 Then
                     If MyString(J) <> "" Then
-                        grdData.Rows(I).Cells(J).Value = Val(MyString(J))
+                        grdData.Rows(I).Cells(J).Value = ParseStored(MyString(J))
                     End If
                 Else
                     grdData.Rows(I).Cells(J).Value = MyString(J)
@@ -117,12 +117,13 @@ Partial Public Class F_VKK
             MyString = Split(rtB1.Lines(I), ";")
 
             For J As Integer = 0 To MyString.Length - 1
-                ' Only columns 0, 1, 2 and 34 stay text. Every other column goes through Val.
+                ' Only columns 0, 1, 2 and 34 stay text. Every other column is read as a number, as
+                ' in grdData.
                 If J = 0 Or J = 1 Or J = 2 Or J = 34 Then
                     grdVyborka.Rows(I).Cells(J).Value = MyString(J)
                 Else
                     If MyString(J) <> "" Then
-                        grdVyborka.Rows(I).Cells(J).Value = Val(MyString(J))
+                        grdVyborka.Rows(I).Cells(J).Value = ParseStored(MyString(J))
                     End If
                 End If
             Next
@@ -141,6 +142,14 @@ Partial Public Class F_VKK
             grdData.EndEdit()
         Next
     End Sub
+
+    Private Function ParseStored(ByVal s As String) As Double
+        Dim d As Double
+        If Double.TryParse(s, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.CurrentCulture, d) Then
+            Return d
+        End If
+        Return Val(s)
+    End Function
 
     Private Sub grdData_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles grdData.DataError
         e.Cancel = True

@@ -3,6 +3,7 @@ Partial Public Class F_VKK
     Inherits System.Windows.Forms.Form
 
     Dim X As Integer
+    Dim DeletingRowIndex As Integer
     Dim diametr As Double
     ''' <summary>
     ''' Set by grdData_CellEndEdit when Mono still counts the edited row as the new row.
@@ -175,9 +176,9 @@ Partial Public Class F_VKK
     End Sub
     Private Sub grdSeriya_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
         Dim RowNameMass() As String = {"Материал", " "}
-        ' The bound 1 * 2 - 2 is 0, so only j = 0 runs, and "Материал" is drawn across columns 0
-        ' and 1. The pair at columns 2 and 3 gets no top caption.
-        For j = 0 To 1 * 2 - 2 Step 2
+        ' The bound 2 * 2 - 2 is 2, so j = 0 and j = 2 run: "Материал" is drawn across columns 0
+        ' and 1, and the blank caption fills the top half of columns 2 and 3.
+        For j = 0 To 2 * 2 - 2 Step 2
             ' Расчёт кода для размещения данных
             Dim r1 As Rectangle = grdSeriya.GetCellDisplayRectangle(j, -1, True)
             Dim w2 As Integer = grdSeriya.GetCellDisplayRectangle(j + 1, -1, True).Width
@@ -237,11 +238,14 @@ Partial Public Class F_VKK
             r1.Y += 1
             r1.Width = r1.Width + w2 - 2
             r1.Height = r1.Height / 2 - 2
-            e.Graphics.FillRectangle(New SolidBrush(Me.grdBetonStal.ColumnHeadersDefaultCellStyle.BackColor), r1)
-            Dim format As StringFormat = New StringFormat()
-            format.Alignment = StringAlignment.Center
-            format.LineAlignment = StringAlignment.Center
-            e.Graphics.DrawString(ColNameMass(j / 2), Me.grdBetonStal.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(Me.grdBetonStal.ColumnHeadersDefaultCellStyle.ForeColor), r1, format)
+            Using backBrush As New SolidBrush(Me.grdBetonStal.ColumnHeadersDefaultCellStyle.BackColor)
+                e.Graphics.FillRectangle(backBrush, r1)
+            End Using
+            Using format As StringFormat = New StringFormat(), foreBrush As New SolidBrush(Me.grdBetonStal.ColumnHeadersDefaultCellStyle.ForeColor)
+                format.Alignment = StringAlignment.Center
+                format.LineAlignment = StringAlignment.Center
+                e.Graphics.DrawString(ColNameMass(j / 2), Me.grdBetonStal.ColumnHeadersDefaultCellStyle.Font, foreBrush, r1, format)
+            End Using
         Next
     End Sub
 
@@ -263,12 +267,16 @@ Partial Public Class F_VKK
         End If
     End Sub
 
+    Private Sub grdData_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles grdData.UserDeletingRow
+        DeletingRowIndex = e.Row.Index
+    End Sub
+
     Private Sub grdData_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles grdData.UserDeletedRow
-        ' Removes from the other grids at the index of grdData's current cell, so all four grids
-        ' must keep the same row order.
-        Me.grdVyborka.Rows.RemoveAt(Me.grdData.CurrentCell.RowIndex)
-        Me.grdBetonStal.Rows.RemoveAt(Me.grdData.CurrentCell.RowIndex)
-        Me.grdItog.Rows.RemoveAt(Me.grdData.CurrentCell.RowIndex)
+        ' Removes from the other grids at the index the deleted row had in grdData, so all four
+        ' grids must keep the same row order.
+        Me.grdVyborka.Rows.RemoveAt(DeletingRowIndex)
+        Me.grdBetonStal.Rows.RemoveAt(DeletingRowIndex)
+        Me.grdItog.Rows.RemoveAt(DeletingRowIndex)
     End Sub
 
     Private Sub grdData_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles grdData.CellPainting
@@ -289,10 +297,13 @@ Partial Public Class F_VKK
             ' reads bottom to top.
             e.Graphics.TranslateTransform(e.CellBounds.Right, e.CellBounds.Height)
             e.Graphics.RotateTransform(180)
-            e.Graphics.DrawString(Me.grdData.Columns(e.ColumnIndex).HeaderText, New System.Drawing.Font(Me.Font.Name, 9, System.Drawing.FontStyle.Regular), System.Drawing.Brushes.Blue, New Rectangle(0, 0, e.CellBounds.Width, e.CellBounds.Height), printFormat)
+            Using headerFont As New System.Drawing.Font(Me.Font.Name, 9, System.Drawing.FontStyle.Regular)
+                e.Graphics.DrawString(Me.grdData.Columns(e.ColumnIndex).HeaderText, headerFont, System.Drawing.Brushes.Blue, New Rectangle(0, 0, e.CellBounds.Width, e.CellBounds.Height), printFormat)
+            End Using
             e.Graphics.EndContainer(newState)
             e.Handled = True
         End If
+        printFormat.Dispose()
 
     End Sub
     Private Sub grdItog_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles grdItog.CellPainting
@@ -310,10 +321,13 @@ Partial Public Class F_VKK
             Dim newState As System.Drawing.Drawing2D.GraphicsContainer = e.Graphics.BeginContainer(e.Graphics.ClipBounds, e.Graphics.ClipBounds, System.Drawing.GraphicsUnit.Pixel)
             e.Graphics.TranslateTransform(e.CellBounds.Right, e.CellBounds.Height)
             e.Graphics.RotateTransform(180)
-            e.Graphics.DrawString(Me.grdItog.Columns(e.ColumnIndex).HeaderText, New System.Drawing.Font(Me.Font.Name, 9, System.Drawing.FontStyle.Regular), System.Drawing.Brushes.Blue, New Rectangle(0, 0, e.CellBounds.Width, e.CellBounds.Height), printFormat)
+            Using headerFont As New System.Drawing.Font(Me.Font.Name, 9, System.Drawing.FontStyle.Regular)
+                e.Graphics.DrawString(Me.grdItog.Columns(e.ColumnIndex).HeaderText, headerFont, System.Drawing.Brushes.Blue, New Rectangle(0, 0, e.CellBounds.Width, e.CellBounds.Height), printFormat)
+            End Using
             e.Graphics.EndContainer(newState)
             e.Handled = True
         End If
+        printFormat.Dispose()
 
     End Sub
     Private Sub grdVyborka_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles grdVyborka.CellPainting
@@ -330,10 +344,13 @@ Partial Public Class F_VKK
             Dim newState As System.Drawing.Drawing2D.GraphicsContainer = e.Graphics.BeginContainer(e.Graphics.ClipBounds, e.Graphics.ClipBounds, System.Drawing.GraphicsUnit.Pixel)
             e.Graphics.TranslateTransform(e.CellBounds.Right, e.CellBounds.Height)
             e.Graphics.RotateTransform(180)
-            e.Graphics.DrawString(Me.grdVyborka.Columns(e.ColumnIndex).HeaderText, New System.Drawing.Font(Me.Font.Name, 9, System.Drawing.FontStyle.Regular), System.Drawing.Brushes.Blue, New Rectangle(0, 0, e.CellBounds.Width, e.CellBounds.Height), printFormat)
+            Using headerFont As New System.Drawing.Font(Me.Font.Name, 9, System.Drawing.FontStyle.Regular)
+                e.Graphics.DrawString(Me.grdVyborka.Columns(e.ColumnIndex).HeaderText, headerFont, System.Drawing.Brushes.Blue, New Rectangle(0, 0, e.CellBounds.Width, e.CellBounds.Height), printFormat)
+            End Using
             e.Graphics.EndContainer(newState)
             e.Handled = True
         End If
+        printFormat.Dispose()
 
     End Sub
 

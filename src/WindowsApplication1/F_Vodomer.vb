@@ -186,6 +186,7 @@ Public Class F_Vodomer
             Loop
             ' Starts at 1 so row X - 1 exists. Assumes flows ascend down the column and selects
             ' the first row at or above k.
+            If grdTruba.RowCount > 1 AndAlso grdTruba.Rows(0).Cells(0).Value >= k Then grdTruba.CurrentCell = grdTruba.Rows(0).Cells(0)
             X = 1
             Do Until X = grdTruba.RowCount - 1
                 If grdTruba.Rows(X - 1).Cells(0).Value < k And grdTruba.Rows(X).Cells(0).Value > k Then

@@ -34,6 +34,10 @@ Partial Public Class F_Welmevel
     ''' </summary>
     Private Sub frmWelmevel_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         GetDataSpec("SELECT * FROM Voda")
+        If DataBindingSource.Count = 0 Then
+            BeginInvoke(New MethodInvoker(AddressOf Close))
+            Exit Sub
+        End If
         lstTemp.DataSource = DataBindingSource
         lstTemp.DisplayMember = "Temp"
         ' This needs at least eleven rows in Voda; with fewer, setting index 10 throws.

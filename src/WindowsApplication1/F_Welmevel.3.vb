@@ -67,9 +67,9 @@ Partial Public Class F_Welmevel
                     lbl3262_Nar_Diam.Text = 165
             End Select
             ' The outer-diameter label is set after the list is rebound. Changing the selection
-            ' here raises SelectedValueChanged again, so the inner diameter is recomputed with the
-            ' new outer diameter.
-            If lst3262_S.SelectedIndex <> 0 Then lst3262_S.SelectedIndex = 0 Else lst3262_S.SelectedIndex = 1
+            ' here raises SelectedValueChanged again, and when the first entry is already selected
+            ' the inner diameter is recomputed directly with the new outer diameter.
+            If lst3262_S.SelectedIndex <> 0 Then lst3262_S.SelectedIndex = 0 Else Skorost_3262()
         Catch ex As Exception
         End Try
     End Sub
@@ -174,6 +174,8 @@ Partial Public Class F_Welmevel
                 txt3262_soprotivlenie.Text = FormatNumber(((0.312 / (txt3262_diam_val.Text ^ 0.226)) * ((0.0000019 + (txt3262_vyazkost.Text) / txt3262_skorost.Text) ^ 0.226) * (1 / txt3262_diam_val.Text) * ((txt3262_skorost.Text ^ 2) / 19.62)) * 1000, 3)
             End If
         Catch ex As Exception
+            ' Non-numeric inputs end here and show a loss of 0.
+            txt3262_soprotivlenie.Text = 0
         End Try
     End Sub
 

@@ -32,10 +32,11 @@ Partial Public Class F_Welmevel
     Private Sub txt18599_skorost_TextChanged(sender As Object, e As EventArgs) Handles txt18599_vyazkost.TextChanged, txt18599_skorost.TextChanged
         Try
             Skorost_18599()
-            ' E.g. speed 1 and diameter 100 give 0.685/0.1^1.226 ≈ 11.53; any failure leaves the
-            ' old text.
+            ' E.g. speed 1 and diameter 100 give 0.685/0.1^1.226 ≈ 11.53; any failure clears the
+            ' text.
             txt18599_soprotivlenie.Text = FormatNumber(0.685 * (txt18599_skorost.Text ^ 1.774) / ((txt18599_diam.Text / 1000) ^ 1.226), 3)
         Catch ex As Exception
+            txt18599_soprotivlenie.Text = ""
         End Try
     End Sub
 
@@ -44,6 +45,7 @@ Partial Public Class F_Welmevel
             ' E.g. resistance 11.53 over length 100 gives 1.153.
             lbl18599_poteri.Text = FormatNumber(CDbl(txt18599_soprotivlenie.Text) * Convert.ToDouble(num18599_dlina.Value) / 1000, 3) & " м.вод.ст."
         Catch ex As Exception
+            lbl18599_poteri.Text = ""
         End Try
     End Sub
 

@@ -125,7 +125,7 @@ Module M_Code
                 Dim tb As TextBox = CType(ctl, TextBox)
                 Dim t As String = tb.SelectedText
 
-                Clipboard.SetText(t)
+                If t <> "" Then Clipboard.SetText(t)
             End If
         Else
             ' If the cell contents can be cut, copy to the clipboard.
@@ -146,6 +146,7 @@ Module M_Code
             End If
         Else
             Dim clipboardText As String = Clipboard.GetText()
+            If clipboardText.EndsWith(vbCrLf) Then clipboardText = clipboardText.Substring(0, clipboardText.Length - vbCrLf.Length)
 
             ' Get the starting indexes for cell insertion.
             Dim colStart As Integer = table.CurrentCell.ColumnIndex
@@ -409,20 +410,21 @@ Module M_Code
                 table.Rows(X_int - 1).Cells(5).Value = itogo
                 table.Rows(X_int - 1).Cells(6).Value = "Разница составляет " & FormatNumber(itogo - vsego)
             End If
-            table.Rows(X_int - 1).DefaultCellStyle.BackColor = Color.SkyBlue
-            table.Rows(X_int - 1).DefaultCellStyle.Font = New Font("Segoe Print", 9, FontStyle.Bold, GraphicsUnit.Point, 204)
+            table.Rows(itog - 1).DefaultCellStyle.BackColor = Color.SkyBlue
+            table.Rows(itog - 1).DefaultCellStyle.Font = New Font("Segoe Print", 9, FontStyle.Bold, GraphicsUnit.Point, 204)
         End If
     End Sub
 
     '**************   ПЕЧАТАТЬ В ЭКСЕЛЬ  *********************************
     Public Sub Print_Table(table As DataGridView, text As TextBox)
+        Dim app As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             F_Sbornik.pbStat.Value = 0
             F_Sbornik.lblStatus.Visible = True
             F_Sbornik.pbStat.Visible = True
             F_Sbornik.pbStat.Maximum = table.RowCount
 
-            Dim app As New Microsoft.Office.Interop.Excel.Application
+            app = New Microsoft.Office.Interop.Excel.Application
             Dim book As Microsoft.Office.Interop.Excel.Workbook = app.Workbooks.Add
             Dim sheet1 As Microsoft.Office.Interop.Excel.Worksheet = DirectCast(book.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
             app.Visible = False
@@ -509,6 +511,10 @@ Module M_Code
             F_Sbornik.pbStat.Visible = False
             F_Sbornik.lblStatus.Visible = False
         Catch ex As Exception
+            If app IsNot Nothing AndAlso Not app.Visible Then
+                app.DisplayAlerts = False
+                app.Quit()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -765,16 +771,19 @@ Module M_Code
             Dim dbTable As New DataTable
             dbTable.Clear()
             cmd = New OleDbCommand(SQLQuery, conn)
-            conn.Open()
-            cmd.ExecuteNonQuery()
-            Dim oleDB As New OleDbDataAdapter(cmd)
-            oleDB.Fill(dbTable)
-            cmbTable.DataSource = dbTable
-            ' The query result must contain columns named FileName and PuthFile, or the binding
-            ' and the path list below fail.
-            cmbTable.DisplayMember = "FileName"
-            cmbTable.ValueMember = "PuthFile"
-            conn.Close()
+            Try
+                conn.Open()
+                cmd.ExecuteNonQuery()
+                Dim oleDB As New OleDbDataAdapter(cmd)
+                oleDB.Fill(dbTable)
+                cmbTable.DataSource = dbTable
+                ' The query result must contain columns named FileName and PuthFile, or the binding
+                ' and the path list below fail.
+                cmbTable.DisplayMember = "FileName"
+                cmbTable.ValueMember = "PuthFile"
+            Finally
+                conn.Close()
+            End Try
             'Создаём выпадающий список путей
             tsPath.Items.Clear()
             ' The tool-strip list mirrors the bound rows, keeping the same order and holding the
@@ -799,9 +808,12 @@ Module M_Code
                 End If
                 cmd.Connection = conn
                 conn.Open()
-                Dim sql As New OleDbCommand(SQLQuery, conn)
-                sql.ExecuteNonQuery()
-                conn.Close()
+                Try
+                    Dim sql As New OleDbCommand(SQLQuery, conn)
+                    sql.ExecuteNonQuery()
+                Finally
+                    conn.Close()
+                End Try
             End If
         Catch ex As Exception
             ' The failing SQL text is shown with the error message. A missing file produces no

@@ -142,7 +142,7 @@ Partial Public Class F_NVK_Nagruzki
                         ' number of ";"-separated fields in that line, so the fields of later
                         ' lines keep their own slots.
                         x += TextFieldParser.ErrorLine.Split(";"c).Length
-                        MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                        MsgBox("Line " & ex.LineNumber & " is not valid and will be skipped.")
                     End Try
                 Loop
             End Using

@@ -468,7 +468,7 @@ Partial Public Class F_Spec
                 Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                     ' A malformed line is reported and skipped, and reading continues with the
                     ' next line.
-                    MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                    MsgBox("Line " & ex.LineNumber & " is not valid and will be skipped.")
                 End Try
             End While
         End Using

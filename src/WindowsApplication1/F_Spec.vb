@@ -389,7 +389,7 @@ Partial Public Class F_Spec
                         My.Application.DoEvents()
                     Next
                 Catch ex As FileIO.MalformedLineException
-                    MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                    MsgBox("Line " & ex.LineNumber & " is not valid and will be skipped.")
                 End Try
             End While
         End Using

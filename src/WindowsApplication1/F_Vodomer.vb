@@ -66,8 +66,8 @@ Public Class F_Vodomer
                         X = X + 1
                     Next
                 Catch ex As FileIO.MalformedLineException
-                    MsgBox("Line " & ex.Message &
-                "is not valid and will be skipped.")
+                    MsgBox("Line " & ex.LineNumber &
+                " is not valid and will be skipped.")
                 End Try
             End While
         End Using
@@ -152,8 +152,8 @@ Public Class F_Vodomer
                         X = X + 1
                     Next
                 Catch ex As FileIO.MalformedLineException
-                    MsgBox("Line " & ex.Message &
-                "is not valid and will be skipped.")
+                    MsgBox("Line " & ex.LineNumber &
+                " is not valid and will be skipped.")
                 End Try
             End While
         End Using

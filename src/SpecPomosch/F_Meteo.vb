@@ -28,7 +28,7 @@ Public Class F_Meteo
             StranaDataAdapter.Fill(table)
             StranaDataBindingSource.DataSource = table
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -50,7 +50,7 @@ Public Class F_Meteo
             MeteoDataAdapter.Fill(table)
             MeteoDataBindingSource.DataSource = table
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -67,7 +67,7 @@ Public Class F_Meteo
             PromerzDataAdapter.Fill(table)
             PromerzDataBindingSource.DataSource = table
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 

@@ -47,7 +47,7 @@ Public Class F_NasosECV
             DataAdapter.Fill(table)
             DataBindingSource.DataSource = table
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 

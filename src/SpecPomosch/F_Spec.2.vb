@@ -82,7 +82,7 @@ Partial Public Class F_Spec
             DataBindingSource.DataSource = dtb
         Catch ex As MySqlException
             Dim message As String
-            message = Err.Description & vbCrLf & F_Main.connString
+            message = Err.Description
             MessageBox.Show(message)
         End Try
     End Sub

@@ -89,7 +89,7 @@ Public Class F_User
             SaveDataBindingSource.DataSource = TableSave
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
 
     End Sub
@@ -112,7 +112,7 @@ Public Class F_User
             SortDataBindingSource.DataSource = Table
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
 
     End Sub
@@ -137,7 +137,7 @@ Public Class F_User
             DataBindingSource.DataSource = TableUpdate
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 

@@ -88,7 +88,7 @@ Partial Public Class F_VK_Nagruzki
             PotrebDataBindingSource.DataSource = PotrebTable
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -106,7 +106,7 @@ Partial Public Class F_VK_Nagruzki
             PriborDataBindingSource.DataSource = PriborTable
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -125,7 +125,7 @@ Partial Public Class F_VK_Nagruzki
 
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -144,7 +144,7 @@ Partial Public Class F_VK_Nagruzki
 
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class F_VK_Nagruzki
 
             PotrebEdaBindingSource.DataSource = PotrebTable
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -179,7 +179,7 @@ Partial Public Class F_VK_Nagruzki
             NPDataBindingSource.DataSource = NPTable
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 

@@ -24,7 +24,7 @@ Public Class F_Litra
             Doc_TipDataAdapter.Fill(table)
             Doc_TipDataBindingSource.DataSource = table
         Catch ex As System.Data.OleDb.OleDbException
-            Windows.Forms.MessageBox.Show(Err().Description + vbNewLine + F_Main.connString)
+            Windows.Forms.MessageBox.Show(Err().Description)
         End Try
     End Sub
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -44,7 +44,7 @@ Public Class F_Litra
             Doc_SpisokDataAdapter.Fill(table)
             Doc_SpisokDataBindingSource.DataSource = table
         Catch ex As System.Data.OleDb.OleDbException
-            Windows.Forms.MessageBox.Show(Err().Description + vbNewLine + F_Main.connString)
+            Windows.Forms.MessageBox.Show(Err().Description)
         End Try
     End Sub
     ' Метод для нажатия на выбраную кнопку

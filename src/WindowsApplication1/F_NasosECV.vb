@@ -51,7 +51,7 @@ Public Class F_NasosECV
             DataAdapter.Fill(table)
             DataBindingSource.DataSource = table
         Catch ex As OleDb.OleDbException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description)
         End Try
 
     End Sub

@@ -456,7 +456,7 @@ Partial Public Class F_Spec
             DataAdapter.Fill(reserve)
             DataBindingSource.DataSource = reserve
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.ConnectStr)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 

@@ -48,7 +48,7 @@ Public Class F_TEO
             NaimenDataBindingSource.DataSource = table
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description + vbCrLf + F_Main.ConnectStr)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -73,7 +73,7 @@ Public Class F_TEO
             TipDataBindingSource.DataSource = table
 
         Catch ex As MySqlException
-            MessageBox.Show(Err.Description + vbCrLf + F_Main.ConnectStr)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 

@@ -24,7 +24,7 @@ Partial Public Class F_Welmevel
             DataBindingSource.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -87,7 +87,7 @@ Partial Public Class F_Welmevel
             DataBindingSource3262.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -107,7 +107,7 @@ Partial Public Class F_Welmevel
             DataBindingSource3262_S.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 #End Region
@@ -128,7 +128,7 @@ Partial Public Class F_Welmevel
             DataBindingSource10704.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class F_Welmevel
             DataBindingSource10704_S.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 #End Region
@@ -168,7 +168,7 @@ Partial Public Class F_Welmevel
             DataBindingSource18599.DataSource = table
 
         Catch eX As MySqlException
-            MessageBox.Show(Err.Description & vbCrLf & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 

@@ -22,7 +22,7 @@ Partial Public Class F_Welmevel
             DataAdapter18599_S.Fill(test18599_S)
             DataBindingSource18599_S.DataSource = test18599_S
         Catch ex As OleDbException
-            MessageBox.Show(Err.Description & vbNewLine & F_Main.connString)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
     Private Sub cmb3262_SelectedValueChanged(sender As Object, e As EventArgs) Handles cmb3262.SelectedValueChanged

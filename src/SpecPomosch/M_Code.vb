@@ -104,7 +104,8 @@ Module M_Code
                 If selText <> "" Then Clipboard.SetText(selText)
             End If
         Else
-            Clipboard.SetDataObject(table.GetClipboardContent)
+            Dim content As DataObject = table.GetClipboardContent
+            If content IsNot Nothing Then Clipboard.SetDataObject(content)
         End If
     End Sub
     Public Sub Paste_Cell(table As DataGridView)
@@ -117,13 +118,14 @@ Module M_Code
             End If
         Else
             Dim clpData As String = Clipboard.GetText
+            If clpData.EndsWith(vbCrLf) Then clpData = clpData.Substring(0, clpData.Length - vbCrLf.Length)
             Dim startColumn As Integer = table.CurrentCell.ColumnIndex
             Dim startRow As Integer = table.CurrentCell.RowIndex
             Dim columnCount As Integer = table.Columns.Count
             Dim rowCount As Integer = table.Rows.Count
-            ' Lines are split on CR LF and cells on tabs. A trailing line break yields an extra
-            ' empty line that writes "" into the start column of the next row. Cells past the last
-            ' column and lines past the last row are dropped, and no rows are added.
+            ' Lines are split on CR LF and cells on tabs; the line break that ends a spreadsheet's
+            ' copy is dropped first. Cells past the last column and lines past the last row are
+            ' dropped, and no rows are added.
             For Each clpRow As String In clpData.Split(New String() {vbCrLf}, StringSplitOptions.None)
                 Dim iCol As Integer = startColumn
                 For Each clpCell As String In clpRow.Split(New Char() {CChar(vbTab)}, StringSplitOptions.None)
@@ -152,7 +154,8 @@ Module M_Code
                 End If
             End If
         Else
-            Clipboard.SetDataObject(table.GetClipboardContent)
+            Dim content As DataObject = table.GetClipboardContent
+            If content IsNot Nothing Then Clipboard.SetDataObject(content)
             Dim iCell As Integer
             iCell = table.GetCellCount(DataGridViewElementStates.Selected)
             If iCell > 0 Then

@@ -129,7 +129,8 @@ Module M_Code
             End If
         Else
             ' If the cell contents can be cut, copy to the clipboard.
-            Clipboard.SetDataObject(table.GetClipboardContent())
+            Dim content As DataObject = table.GetClipboardContent()
+            If content IsNot Nothing Then Clipboard.SetDataObject(content)
         End If
     End Sub
 
@@ -205,7 +206,8 @@ Module M_Code
             End If
         Else
             ' If the cell contents can be cut, copy to the clipboard.
-            Clipboard.SetDataObject(table.GetClipboardContent())
+            Dim content As DataObject = table.GetClipboardContent()
+            If content IsNot Nothing Then Clipboard.SetDataObject(content)
 
             ' Retrieve the number of selected cells in the grid.
             Dim cellCount As Integer = table.GetCellCount(DataGridViewElementStates.Selected)
@@ -228,7 +230,8 @@ Module M_Code
     '**************   Очистить ячейки *********************************
     Public Sub Clear_Cell(table As DataGridView)
         ' If the cell contents can be cut, copy to the clipboard.
-        Clipboard.SetDataObject(table.GetClipboardContent())
+        Dim content As DataObject = table.GetClipboardContent()
+        If content IsNot Nothing Then Clipboard.SetDataObject(content)
 
         ' Retrieve the number of selected cells in the grid.
         Dim cellCount As Integer = table.GetCellCount(DataGridViewElementStates.Selected)

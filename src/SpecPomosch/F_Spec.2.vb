@@ -183,7 +183,11 @@ Partial Public Class F_Spec
 
             ' SelectedRows is read again on each pass because every removal shrinks it.
             While Not grdSpec.SelectedRows.Count = 0
-                grdSpec.Rows.Remove(grdSpec.Rows(grdSpec.SelectedRows(0).Index))
+                If grdSpec.SelectedRows(0).IsNewRow Then
+                    grdSpec.SelectedRows(0).Selected = False
+                Else
+                    grdSpec.Rows.Remove(grdSpec.Rows(grdSpec.SelectedRows(0).Index))
+                End If
             End While
             X = 0
             ' Header numbers are rewritten for every row except the last. With 5 rows, headers 1

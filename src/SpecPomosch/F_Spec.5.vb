@@ -19,9 +19,10 @@ Partial Public Class F_Spec
     Private Sub РазделитьДлинныеЯчейкиToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles РазделитьДлинныеЯчейкиToolStripMenuItem.Click
         Dim Size_ As Integer = 0
         Dim CelsValue As String = ""
-        ' The upper bound stops before the last row, the grid's new-record row, and is computed
-        ' once, before any inserts.
-        For i = 0 To grdSpec.RowCount - 2 'цикл по строкам таблицы
+        ' The bound stops before the last row, the grid's new-record row, and is read again after
+        ' each insert.
+        Dim i As Integer = 0
+        Do While i <= grdSpec.RowCount - 2 'цикл по строкам таблицы
             CelsValue = grdSpec.Rows(i).Cells(1).Value
             Size_ = TextRenderer.MeasureText(CelsValue, Me.Font).Width
             If grdSpec.Columns(1).Width < Size_ Then
@@ -46,7 +47,8 @@ Partial Public Class F_Spec
                     X = X - 1
                 End While
             End If
-        Next
+            i += 1
+        Loop
     End Sub
 #End Region
 

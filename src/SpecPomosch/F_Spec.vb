@@ -146,7 +146,9 @@ Partial Public Class F_Spec
             End Try
         Next
 1: ChVl1(sender.CurrentCell)
+        Dim oldFont As Font = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).DefaultCellStyle.Font
         grdSpec.Rows(grdSpec.CurrentCell.RowIndex).DefaultCellStyle.Font = New Font(Font, FontStyle.Regular)
+        If oldFont IsNot Nothing Then oldFont.Dispose()
     End Sub
     Private Sub grdSpec_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles grdSpec.CellBeginEdit
         If grdSpec.CurrentCell.ColumnIndex = 5 Then
@@ -162,7 +164,9 @@ Partial Public Class F_Spec
         End If
         ChVl(sender.Item(e.ColumnIndex, e.RowIndex))
         ' The row stays bold while a cell is being edited and returns to regular in CellEndEdit.
+        Dim oldFont As Font = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).DefaultCellStyle.Font
         grdSpec.Rows(grdSpec.CurrentCell.RowIndex).DefaultCellStyle.Font = New Font(Font, FontStyle.Bold)
+        If oldFont IsNot Nothing Then oldFont.Dispose()
     End Sub
     Private Sub KodES()
         Dim un As Object
@@ -232,8 +236,8 @@ Partial Public Class F_Spec
         Try
             If grdSpec.CurrentCell.ColumnIndex <> 1 Then Exit Sub
             ' A name must contain "мм " exactly once, followed by "AхB-CхD". For "...мм
-            ' 57х3-45х2.5" the boxes get 57, 3, 45 and 2.5. A missing part throws, and the boxes
-            ' keep whatever was filled before.
+            ' 57х3-45х2.5" the boxes get 57, 3, 45 and 2.5. A missing part throws, and the Catch
+            ' clears the boxes.
             Dim name() As String = Split(grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(1).Value, "мм ")
             If name.Count = 2 Then
                 Dim pnm() As String = Split(name(1), "-")
@@ -257,6 +261,12 @@ Partial Public Class F_Spec
                 txtV2.Text = ""
             End If
         Catch ex As Exception
+            txtDy1.Text = ""
+            txtDy2.Text = ""
+            txtd1.Text = ""
+            txtd2.Text = ""
+            txtV1.Text = ""
+            txtV2.Text = ""
         End Try
     End Sub
     Private Sub frmSpec_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
@@ -313,7 +323,7 @@ Partial Public Class F_Spec
         InputVal = InputBox("Укажите количество строк.", "Добавить строки")
         If IsNumeric(InputVal) Then
             ' Each insert goes at the current row, so all the new blank rows end up above it.
-            Do Until InputVal = 0
+            Do While InputVal > 0
                 If grdSpec.SelectedCells.Count = 0 Then
                     grdSpec.Rows().Insert(0)
                 Else
@@ -340,6 +350,9 @@ Partial Public Class F_Spec
             strText = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Value
             grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Value = grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(X).Value
             grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(X).Value = strText
+            Dim tagValue As Object = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Tag
+            grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Tag = grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(X).Tag
+            grdSpec.Rows(grdSpec.CurrentCell.RowIndex - 1).Cells(X).Tag = tagValue
             X = X + 1
         Loop
         ' Moving up needs a row above; rbtnVisible disables this item on row 0.
@@ -354,6 +367,9 @@ Partial Public Class F_Spec
             strText = grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(X).Value
             grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(X).Value = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Value
             grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Value = strText
+            Dim tagValue As Object = grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(X).Tag
+            grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(X).Tag = grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Tag
+            grdSpec.Rows(grdSpec.CurrentCell.RowIndex).Cells(X).Tag = tagValue
             X = X + 1
         Loop
         grdSpec.CurrentCell = grdSpec.Rows(grdSpec.CurrentCell.RowIndex + 1).Cells(grdSpec.CurrentCell.ColumnIndex)

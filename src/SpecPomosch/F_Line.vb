@@ -120,6 +120,7 @@ Public Class F_Line
         Dim scale As Integer = 0
         Dim g As Graphics
         Dim red As New Pen(Color.Blue, numLine.Value)
+        Dim fnt As Font = Nothing
         On Error Resume Next
         scale = numScale.Value
         g = pnlLine.CreateGraphics
@@ -136,37 +137,42 @@ Public Class F_Line
         Y_text = Y_text - (grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(10).Value * scale)
         If chkItalic.Checked Then
             ' Font size is the text height times the scale, for example 2 * 20 = 40 pt.
-            g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * scale, FontStyle.Italic), Brushes.Red, X_text * scale, Y_text)
+            fnt = New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * scale, FontStyle.Italic)
         Else
-            g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * scale, FontStyle.Regular), Brushes.Red, X_text * scale, Y_text)
+            fnt = New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * scale, FontStyle.Regular)
         End If
+        g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, fnt, Brushes.Red, X_text * scale, Y_text)
         ' Линиия повторов
         X = 0
-        If X_end = 0 Then Exit Sub
+        If X_end = 0 Then Release_Preview(g, red, fnt) : Exit Sub
         While X_end * scale <= pnlLine.Width
             ' Файл не безразмерный
-            If X > 50 Then Exit Sub
+            If X > 50 Then Release_Preview(g, red, fnt) : Exit Sub
             ' Each repeat moves by the dash length minus both gaps. For the gas row that is 15 -
             ' (-2) - (-4) = 21, so the second dash runs from 21 to 36. Negative gaps widen the
             ' period.
             X_st = X_end - grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(4).Value - grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(11).Value
             X_end = X_st + grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(3).Value
             g.DrawLine(red, X_st * scale, CSng(pnlLine.Height / 2), X_end * scale, CSng(pnlLine.Height / 2))
-            If chkItalic.Checked Then
-                g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * scale, FontStyle.Italic), Brushes.Red, (X_text + X_st) * scale, Y_text)
-            Else
-                g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, New Font(cmbFont.Text, grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(7).Value * scale, FontStyle.Regular), Brushes.Red, (X_text + X_st) * scale, Y_text)
-            End If
+            g.DrawString(grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(5).Value, fnt, Brushes.Red, (X_text + X_st) * scale, Y_text)
             X = X + 1
         End While
+        Release_Preview(g, red, fnt)
+    End Sub
+
+    Private Sub Release_Preview(g As Graphics, pn As Pen, fnt As Font)
+        If fnt IsNot Nothing Then fnt.Dispose()
+        If pn IsNot Nothing Then pn.Dispose()
+        If g IsNot Nothing Then g.Dispose()
     End Sub
     '========================================================
     Private Sub mnuLeft_Click(sender As Object, e As EventArgs) Handles mnuUp.Click
+        If grdLine.CurrentCell.RowIndex < 1 Then Exit Sub
         X = 0
         strText = ""
         While X <> grdLine.ColumnCount
-            ' Values pass through a String, so numeric cells come back as text after a move. Needs
-            ' a row above the current one.
+            ' Values pass through a String, so numeric cells come back as text after a move. On
+            ' the first row nothing is moved.
             strText = grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(X).Value
             grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(X).Value = grdLine.Rows(grdLine.CurrentCell.RowIndex - 1).Cells(X).Value
             grdLine.Rows(grdLine.CurrentCell.RowIndex - 1).Cells(X).Value = strText
@@ -176,10 +182,12 @@ Public Class F_Line
     End Sub
 
     Private Sub mnuDown_Click(sender As Object, e As EventArgs) Handles mnuDown.Click
+        If grdLine.CurrentCell.RowIndex + 1 >= grdLine.RowCount OrElse grdLine.Rows(grdLine.CurrentCell.RowIndex + 1).IsNewRow Then Exit Sub
         X = 0
         strText = ""
         While X <> grdLine.ColumnCount
-            ' Needs a row below the current one. Uses the same String round trip as mnuLeft_Click.
+            ' On the last filled row nothing is moved. Uses the same String round trip as
+            ' mnuLeft_Click.
             strText = grdLine.Rows(grdLine.CurrentCell.RowIndex + 1).Cells(X).Value
             grdLine.Rows(grdLine.CurrentCell.RowIndex + 1).Cells(X).Value = grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(X).Value
             grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(X).Value = strText

@@ -97,6 +97,13 @@ Public Class LoadsTests
         Assert.Equal(6.504D, f.numChel.Value)
         Assert.Equal(1967.35, MainForm().RashodData(0))
         Assert.Equal(1.82, MainForm().RashodData(1))
+        ' Row 6, a percent of rows 1 and 2, ticked: the last row sums its final value.
+        f.grdVoda.Rows(6).Cells(11).Value = True
+        Edit(f.grdVoda, 3, 4, "200")
+        Dim ticked = Function(c As Integer) Enumerable.Range(1, f.grdVoda.RowCount - 2).Where(Function(r) f.grdVoda.Rows(r).Cells(11).Value = True).Sum(Function(r) CDbl(f.grdVoda.Rows(r).Cells(c).Value))
+        Dim last = f.grdVoda.Rows(f.grdVoda.RowCount - 1)
+        Assert.Equal(Math.Round(ticked(5) * last.Cells(3).Value / 100, 2, MidpointRounding.AwayFromZero), CDbl(last.Cells(5).Value), 6)
+        Assert.Equal(Math.Round(ticked(8) * last.Cells(6).Value / 100, 2, MidpointRounding.AwayFromZero), CDbl(last.Cells(8).Value), 6)
     End Sub
 
     ' β by the future population (thousands) and Kmax = αmax·βmax picks the hourly profile column.
@@ -183,7 +190,7 @@ Public Class LoadsTests
             Assert.Equal(before, Table(f))
             Assert.Equal(1.4D, f.numAmax.Value)
             Edit(f.grdVoda, 3, 4, "200")
-            f.tsNaimen.Text = "Посёлок"
+            f.tsNaimen.Text = "пос. Мирный"
             f.numKolodec.Value = 12
             before = Table(f)
             Dim labels = {f.lblQSumNow.Text, f.lblQmaxSA.Text, f.lblSummLitr.Text}
@@ -194,7 +201,7 @@ Public Class LoadsTests
             f = Nvk()
             f.FileName = TempFile(".csv")
             f.Open_balance(True)
-            Assert.Equal("Посёлок", f.tsNaimen.Text)
+            Assert.Equal("пос. Мирный", f.tsNaimen.Text)
             Assert.Equal(12D, f.numKolodec.Value)
             Assert.Equal(before, Table(f))
             Assert.Equal(labels, {f.lblQSumNow.Text, f.lblQmaxSA.Text, f.lblSummLitr.Text})
@@ -241,6 +248,31 @@ Public Class LoadsTests
         Assert.NotEqual("", f.rtfPribor.Text)
         Assert.Equal(36, f.grdResult.RowCount)
         Assert.Equal("14. NPчас (холодная вода)", f.grdResult.Rows(13).HeaderCell.Value)
+    End Sub
+
+    ' With the database down, each query's error is shown and the form closes instead of failing.
+    <Fact>
+    Public Sub BuildingLoadsFormClosesAfterItsMessagesWhenTheDatabaseIsDown()
+        Dim main = MainForm(), conn = main.connString, shown = 0
+        If Forms.F_VK_Nagruzki.Visible Then Forms.F_VK_Nagruzki.Close()
+        main.connString = "server=127.0.0.1;port=1"
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(d) d.Modal)
+                                   If dialog Is Nothing Then Return
+                                   shown += 1
+                                   dialog.DialogResult = DialogResult.OK
+                               End Sub
+        timer.Start()
+        Try
+            main.rbtnVK_Nagruzki.PerformClick()
+            For i = 1 To 5 : Application.DoEvents() : Next
+        Finally
+            timer.Dispose()
+            main.connString = conn
+        End Try
+        Assert.Equal(6, shown)
+        Assert.DoesNotContain(main.MdiChildren, Function(c) TypeOf c Is F_VK_Nagruzki)
     End Sub
 
     Private Shared Function Dom(f As F_VK_Nagruzki, kol As String, ob As String, gor As String, prib As String, prib_chas As String, sut As String, gor_sut As String) As String()
@@ -332,6 +364,11 @@ Public Class LoadsTests
         Assert.Equal(0.493, CDbl(r(11)), 6)
         Assert.Equal(9.86, CDbl(r(12)), 6)
         Assert.Equal({3.6, 0.45, 6.0, 2.4, 0.3}, {CDbl(r(17)), CDbl(r(16)), CDbl(r(18)), CDbl(r(26)), CDbl(r(25))})
+        ' The cold hourly flow takes q0,hr, as the hot one does: 0.005 · q0,hr · αhr.
+        f.txtPrib_Chas_Dush.Text = "200"
+        f.btnAdd_Dush.PerformClick()
+        r = Column(f.grdResult, 0)
+        Assert.Equal(Math.Round(0.005 * 200 * CDbl(r(14)), 2), CDbl(r(15)), 6)
         Assert.Equal("3-" & f.cmbDush.SelectedIndex, f.grdResult.Columns(0).HeaderText)
         Assert.Equal(f.Label35.Text, r(35))
     End Sub

@@ -67,6 +67,7 @@ Public Class RefTests
     Public Sub HlorComputesVariantsAndOpensItsSavedFileBackTheSame()
         Dim f = Opened(Forms.F_Hlor, "Хлораторная")
         f.tsAdd.PerformClick()
+        Assert.True(String.IsNullOrEmpty(CStr(f.grdData.Rows(0).Cells(4).Value)))  ' a heading row
         Assert.Equal(FormatNumber(608.38, 2), f.grdData.Rows(4).Cells(4).Value)
         Assert.Equal(FormatNumber(912.57, 2), f.grdData.Rows(3).Cells(4).Value)
         Assert.Equal(FormatNumber(876.06, 2), f.grdData.Rows(22).Cells(4).Value)
@@ -104,6 +105,7 @@ Public Class RefTests
         Dim f = Opened(Forms.F_Line, "Линии Autocad")
         Assert.Equal(13, f.grdLine.RowCount)
         f.grdLine.CurrentCell = f.grdLine.Rows(0).Cells(0)
+        f.mnuUp.PerformClick()                          ' the first row has none above: nothing moves
         f.mnuErase.PerformClick()
         Dim name = Path.Combine(Path.GetTempPath(), "ref_test.csv")
         f.FileName = name

@@ -112,9 +112,11 @@ Public Class SpecTests
         f.grdSpec.CurrentCell = f.grdSpec.Rows(1).Cells(1)
         f.contInsU.PerformClick()                       ' blank row above B
         Assert.Equal({"A", "", "B", "C"}, Cells(f, 1))
+        Type(f, 2, 5, "=2*3")
         f.grdSpec.CurrentCell = f.grdSpec.Rows(2).Cells(1)
         f.conDown.PerformClick()                        ' B below C; the numbers stay in place
         Assert.Equal({"A", "", "C", "B"}, Cells(f, 1))
+        Assert.Equal("2*3", f.grdSpec.Rows(3).Cells(5).Tag)   ' B's formula went with it
         Assert.Equal(3, f.grdSpec.CurrentCell.RowIndex)
         f.conUp.PerformClick()
         Assert.Equal({"A", "", "B", "C"}, Cells(f, 1))
@@ -155,6 +157,10 @@ Public Class SpecTests
         Assert.All(parts, Sub(p) Assert.True(TextRenderer.MeasureText(p, f.Font).Width < f.grdSpec.Columns(1).Width))
         Assert.Equal({"7"}, Cells(f, 0).Where(Function(c) c <> "").ToArray())
         Assert.Equal("ГОСТ", f.grdSpec.Rows(parts.Length - 1).Cells(2).Value)
+        ' The last row, pushed down by the split above it, is split as well.
+        f = Spec({"7", name, "", "", "", "", ""}, {"8", name, "", "", "", "", ""})
+        f.РазделитьДлинныеЯчейкиToolStripMenuItem.PerformClick()
+        Assert.Equal(4, Cells(f, 1).Length)
     End Sub
 
     <Fact>

@@ -134,11 +134,12 @@ Public Class UsersTests
     End Sub
 
     ' A row colour picked in the dialog goes, on OK, to the setting that the grids read; a colour
-    ' not picked keeps its setting.
+    ' not picked, and the background, keep their settings.
     <Fact>
     Public Sub SettingsOkStoresThePickedRowColours()
         Dim main = MainForm(), settings = Global.My.MySettings.Default
-        Dim oldFont = main.Font, oldName = settings.fontName, oldEnd = settings.colorStrEnd, oldEdit = settings.colorStrEdit
+        Dim oldFont = main.Font, oldName = settings.fontName, oldEnd = settings.colorStrEnd, oldEdit = settings.colorStrEdit, oldFon = settings.colorFon
+        settings.colorFon = Color.Green
         Dim f = Forms.F_Setting
         f.Show() : Application.DoEvents()
         Try
@@ -148,8 +149,9 @@ Public Class UsersTests
             f.btnOk.PerformClick()
             Assert.Equal(Color.Red.ToArgb(), settings.colorStrEnd.ToArgb())
             Assert.Equal(oldEdit, settings.colorStrEdit)
+            Assert.Equal(Color.Green, settings.colorFon)
         Finally
-            settings.fontName = oldName : settings.colorStrEnd = oldEnd
+            settings.fontName = oldName : settings.colorStrEnd = oldEnd : settings.colorFon = oldFon
             main.Font = oldFont : main.MenuStrip.Font = oldFont
         End Try
     End Sub

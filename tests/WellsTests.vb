@@ -163,6 +163,8 @@ Public Class WellsTests
         Typ(s.grd39_17, 48, 3, True)
         s.num17_Light.Value = 1
         Assert.Equal(128.76, CDbl(s.grd39_17.Rows(63).Cells(5).Value), 6)
+        s.num17_Light.Value = 0.5D                      ' back to 0.5 or less: no surcharge
+        Assert.Equal(0.0, CDbl(s.grd39_17.Rows(63).Cells(5).Value))
 
         s.tabMain.SelectedIndex = 0
         s.txt16_Naimen.Text = "Объект " & Guid.NewGuid().ToString()

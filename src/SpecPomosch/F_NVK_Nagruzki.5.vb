@@ -85,6 +85,8 @@ Partial Public Class F_NVK_Nagruzki
         ' The second-to-last row applies its norm to the whole row 0 population, not to its own
         ' count.
         grdVoda.Rows(grdVoda.RowCount - 2).Cells(5).Value = grdVoda.Rows(grdVoda.RowCount - 2).Cells(2).Value * grdVoda.Rows(0).Cells(4).Value / 1000
+        ' Row 6 holds a percent of rows 1 and 2 instead of the count-times-norm value the loop
+        ' wrote. It is set before the ticked-row sum below.
         grdVoda.Rows(6).Cells(5).Value = FormatNumber((grdVoda.Rows(1).Cells(5).Value + grdVoda.Rows(2).Cells(5).Value) * grdVoda.Rows(6).Cells(3).Value / 100, 2)
 
         X = 1
@@ -98,10 +100,6 @@ Partial Public Class F_NVK_Nagruzki
             X += 1
         End While
         grdVoda.Rows(grdVoda.RowCount - 1).Cells(5).Value = FormatNumber(Drob * grdVoda.Rows(grdVoda.RowCount - 1).Cells(3).Value / 100, 2)
-
-        ' Row 6 holds a percent of rows 1 and 2 instead of the count-times-norm value the loop
-        ' wrote. It is set before the ticked-row sum above.
-        grdVoda.Rows(6).Cells(5).Value = FormatNumber((grdVoda.Rows(1).Cells(5).Value + grdVoda.Rows(2).Cells(5).Value) * grdVoda.Rows(6).Cells(3).Value / 100, 2)
 
         X = 3
         While Not X = grdVoda.RowCount - 3

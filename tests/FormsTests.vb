@@ -1,5 +1,5 @@
-' The forms of the missing-forms issue: the three pump forms, the channel pick, the date
-' difference and the Civil data viewer, each opened as F_Main opens it.
+' The three pump forms, the channel pick, the date difference and the Civil data viewer, each
+' opened as F_Main opens it.
 Public Class FormsTests
     Private Shared Function Open(ByVal item As ToolStripMenuItem, ByVal f As Form) As Form
         item.PerformClick()

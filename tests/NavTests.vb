@@ -1,4 +1,4 @@
-' F_Main's navigation and file commands (issue 4), driven as a user clicks them.
+' F_Main's navigation and file commands, driven as a user clicks them.
 Public Class NavTests
     Private Shared Function Item(name As String) As Object
         ' The controls are Friend WithEvents properties, out of late binding's reach.

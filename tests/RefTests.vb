@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Hydraulics and reference forms (issue 10): each opened as F_Main's handlers open them.
+' Hydraulics and reference forms: each opened as F_Main's handlers open them.
 Public Class RefTests
     Private Shared Function Opened(Of T As Form)(f As T, title As String) As T
         f.MdiParent = MainForm() : f.Text = title : f.Show() : f.Select()

@@ -1,4 +1,4 @@
--- Reference tables of the hydraulics and reference forms (issue 10).
+-- Reference tables of the hydraulics and reference forms.
 -- Voda (F_Welmevel): water properties by temperature, in Temp order; Load selects row 10 (10 °C).
 --   Plotn kg/m3, D_vyaz mPa·s, K_vyaz 10^-6 m2/s (the form divides by 10^6), Teployom kJ/(kg·K),
 --   Rasshiren 10^-4 1/K, Prandl.

@@ -166,7 +166,7 @@ Public Class F_Line
         If g IsNot Nothing Then g.Dispose()
     End Sub
     '========================================================
-    Private Sub mnuLeft_Click(sender As Object, e As EventArgs) Handles mnuUp.Click
+    Private Sub mnuUp_Click(sender As Object, e As EventArgs) Handles mnuUp.Click
         If grdLine.CurrentCell.RowIndex < 1 Then Exit Sub
         X = 0
         strText = ""
@@ -187,7 +187,7 @@ Public Class F_Line
         strText = ""
         While X <> grdLine.ColumnCount
             ' On the last filled row nothing is moved. Uses the same String round trip as
-            ' mnuLeft_Click.
+            ' mnuUp_Click.
             strText = grdLine.Rows(grdLine.CurrentCell.RowIndex + 1).Cells(X).Value
             grdLine.Rows(grdLine.CurrentCell.RowIndex + 1).Cells(X).Value = grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(X).Value
             grdLine.Rows(grdLine.CurrentCell.RowIndex).Cells(X).Value = strText

@@ -154,7 +154,7 @@ Public Class F_Setting
     ''' This also fires while Load sets numFont and cmbFont. A failing Font constructor shows a
     ''' message box instead of propagating.
     ''' </summary>
-    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles cmbFont.SelectedIndexChanged, numFont.ValueChanged
+    Private Sub numFont_ValueChanged(sender As Object, e As EventArgs) Handles cmbFont.SelectedIndexChanged, numFont.ValueChanged
         Try
 
 

@@ -229,7 +229,7 @@ Partial Public Class F_VK_Nagruzki
     ''' <summary>
     ''' Example: 220 * 12 * 0.45 = 1188. An index outside 0 to 2 leaves txtSutki unchanged.
     ''' </summary>
-    Private Sub TextBox3_TextChanged_1(sender As Object, e As EventArgs) Handles txtTime.TextChanged, cmbCafe_Ind.SelectedIndexChanged, txtChas.TextChanged
+    Private Sub txtChas_TextChanged(sender As Object, e As EventArgs) Handles txtTime.TextChanged, cmbCafe_Ind.SelectedIndexChanged, txtChas.TextChanged
         Try
             Select Case cmbCafe_Ind.SelectedIndex
                 Case 0

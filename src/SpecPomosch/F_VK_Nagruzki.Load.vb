@@ -400,7 +400,7 @@ Partial Public Class F_VK_Nagruzki
         grdResult.Rows(35).HeaderCell.Value = "Единица измерения"
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles txtKol_Dom.TextChanged
+    Private Sub txtKol_Dom_TextChanged(sender As Object, e As EventArgs) Handles txtKol_Dom.TextChanged
         On Error Resume Next
 
     End Sub

@@ -186,7 +186,7 @@ Public Class F_Line
     ''' Swaps every cell with the row above, then moves the current cell so the selection follows
     ''' the row. On the first row nothing is moved.
     ''' </summary>
-    Private Sub mnuLeft_Click(sender As Object, e As EventArgs) Handles mnuUp.Click
+    Private Sub mnuUp_Click(sender As Object, e As EventArgs) Handles mnuUp.Click
         If grdLine.CurrentCell.RowIndex < 1 Then Exit Sub
         X = 0
         strText = ""

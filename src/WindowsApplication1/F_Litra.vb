@@ -291,7 +291,7 @@ Public Class F_Litra
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         On Error Resume Next
         ' Errors are ignored when no tab is selected.
         TabControl1.TabPages.Remove(TabControl1.SelectedTab)

@@ -253,21 +253,20 @@ Partial Public Class F_Spec
                 txtd1.Text = mtr2(0)
                 txtd2.Text = mtr2(1)
             Else
-                txtDy1.Text = ""
-                txtDy2.Text = ""
-                txtd1.Text = ""
-                txtd2.Text = ""
-                txtV1.Text = ""
-                txtV2.Text = ""
+                Clear_Sizes()
             End If
         Catch ex As Exception
-            txtDy1.Text = ""
-            txtDy2.Text = ""
-            txtd1.Text = ""
-            txtd2.Text = ""
-            txtV1.Text = ""
-            txtV2.Text = ""
+            Clear_Sizes()
         End Try
+    End Sub
+
+    Private Sub Clear_Sizes()
+        txtDy1.Text = ""
+        txtDy2.Text = ""
+        txtd1.Text = ""
+        txtd2.Text = ""
+        txtV1.Text = ""
+        txtV2.Text = ""
     End Sub
     Private Sub frmSpec_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         F_Main.txtEdit = strData

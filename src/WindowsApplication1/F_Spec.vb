@@ -151,22 +151,21 @@ Partial Public Class F_Spec
                     txtd1.Text = ProfileSplit(0)
                     txtd2.Text = ProfileSplit(1)
                 Else
-                    txtDy1.Text = ""
-                    txtDy2.Text = ""
-                    txtd1.Text = ""
-                    txtd2.Text = ""
-                    txtV1.Text = ""
-                    txtV2.Text = ""
+                    Clear_Sizes()
                 End If
             End If
         Catch ex As Exception
-            txtDy1.Text = ""
-            txtDy2.Text = ""
-            txtd1.Text = ""
-            txtd2.Text = ""
-            txtV1.Text = ""
-            txtV2.Text = ""
+            Clear_Sizes()
         End Try
+    End Sub
+
+    Private Sub Clear_Sizes()
+        txtDy1.Text = ""
+        txtDy2.Text = ""
+        txtd1.Text = ""
+        txtd2.Text = ""
+        txtV1.Text = ""
+        txtV2.Text = ""
     End Sub
 
     Private Sub frmSpec_Activated(sender As Object, e As EventArgs)

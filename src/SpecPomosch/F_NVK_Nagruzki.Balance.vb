@@ -126,10 +126,6 @@ Partial Public Class F_NVK_Nagruzki
         End While
         grdVoda.Rows(grdVoda.RowCount - 1).Cells(8).Value = FormatNumber(Drob * grdVoda.Rows(grdVoda.RowCount - 1).Cells(6).Value / 100, 2)
 
-
-        grdVoda.Rows(6).Cells(5).Value = FormatNumber((grdVoda.Rows(1).Cells(5).Value + grdVoda.Rows(2).Cells(5).Value) * grdVoda.Rows(6).Cells(3).Value / 100, 2)
-        grdVoda.Rows(6).Cells(8).Value = FormatNumber((grdVoda.Rows(1).Cells(8).Value + grdVoda.Rows(2).Cells(8).Value) * grdVoda.Rows(6).Cells(6).Value / 100, 2)
-
         ' Future population in thousands drives the β lookup. It must fit within numChel's Minimum
         ' and Maximum or the assignment throws. The change reruns the whole coefficient chain.
         numChel.Value = grdVoda.Rows(0).Cells(7).Value / 1000

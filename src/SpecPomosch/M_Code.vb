@@ -552,18 +552,16 @@ Module M_Code
                 X_int += 1
             End While
             ObjectExcel.Visible = True
-            F_Sbornik.pbStat.Visible = False
-            F_Sbornik.lblStatus.Visible = False
         Catch ex As Exception
             Call MsgBox(ex.Message)
-            F_Sbornik.pbStat.Visible = False
-            F_Sbornik.lblStatus.Visible = False
             If ObjectExcel IsNot Nothing Then
                 ObjectExcel.DisplayAlerts = False
                 ObjectExcel.Quit()
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(ObjectExcel)
-                ObjectExcel = Nothing
             End If
+        Finally
+            F_Sbornik.pbStat.Visible = False
+            F_Sbornik.lblStatus.Visible = False
         End Try
 
     End Sub

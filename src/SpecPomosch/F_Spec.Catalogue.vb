@@ -81,9 +81,7 @@ Partial Public Class F_Spec
             ' being re-added.
             DataBindingSource.DataSource = dtb
         Catch ex As MySqlException
-            Dim message As String
-            message = Err.Description
-            MessageBox.Show(message)
+            MessageBox.Show(Err.Description)
         End Try
     End Sub
 

@@ -81,10 +81,12 @@ Public Class F_Meteo
         ' DISTINCT gives one list entry per country.
         GetDataStrana("SELECT DISTINCT Strana FROM Meteo")
 
-        lstStrana.DataSource = StranaDataBindingSource
         ' Picking a country reloads stations into MeteoDataBindingSource, and lstMeteo follows
-        ' without rebinding.
+        ' without rebinding. ValueMember is set first, so binding already hands the first
+        ' country's name to lstStrana_SelectedIndexChanged.
         lstStrana.ValueMember = "Strana"
+        lstStrana.DataSource = StranaDataBindingSource
+
 
         lstMeteo.DataSource = MeteoDataBindingSource
         lstMeteo.DisplayMember = "Naimen"

@@ -307,6 +307,12 @@ Public Class LoadsTests
         Assert.Equal("10", f.txtGor_Dom.Text)
         Assert.Equal("0.2", f.txtPrib_Dom.Text)
         f.chkDomPlus.Checked = False
+        ' A count that is no number leaves the computed cells empty, not those of the last run,
+        ' and the error is shown.
+        Answer(DialogResult.OK)
+        r = Dom(f, "сто", "15.6", "10", "0.2", "200", "300", "120")
+        Assert.Equal({"сто", Nothing, Nothing, Nothing}, {r(1), r(10), r(17), r(26)})
+
     End Sub
 
     ' α: the table row at or below NP (rows 0.5 -> 0.678, 0.6 -> 0.742); beyond the table nothing.
@@ -346,6 +352,12 @@ Public Class LoadsTests
         Assert.Equal(0.79, CDbl(r(16)), 6)
         Assert.Equal(14.26, CDbl(r(18)), 6)
         Assert.Equal("12", r(29))
+        ' No working hours: the rows divided by them stay empty, and the error is shown.
+        f.txtTime.Text = ""
+        Answer(DialogResult.OK)
+        f.btnAdd_Eda.PerformClick()
+        r = Column(f.grdResult, 0)
+        Assert.Equal({Nothing, Nothing}, {r(16), r(25)})
         f.cmbCafe.SelectedIndex = 2
         Assert.Equal(165.0, CDbl(f.txtChas.Text), 6)
     End Sub
@@ -371,6 +383,15 @@ Public Class LoadsTests
         Assert.Equal(Math.Round(0.005 * 200 * CDbl(r(14)), 2), CDbl(r(15)), 6)
         Assert.Equal("3-" & f.cmbDush.SelectedIndex, f.grdResult.Columns(0).HeaderText)
         Assert.Equal(f.Label35.Text, r(35))
+        ' No total flow: the rows computed from it stay empty, and the error is shown.
+        f.txtOb_Dush.Text = ""
+        Answer(DialogResult.OK)
+        f.btnAdd_Dush.PerformClick()
+        r = Column(f.grdResult, 0)
+        Assert.Equal({Nothing, Nothing, Nothing}, {r(3), r(10), r(18)})
+        f.txtOb_Dush.Text = "500"
+
+
     End Sub
 
     <Fact>

@@ -10,8 +10,8 @@ Partial Public Class F_VK_Nagruzki
 
     Private Sub btnAdd_Dom_Click(sender As Object, e As EventArgs) Handles btnAdd_Dom.Click
         ' With On Error Resume Next, any statement that throws (non-numeric text, division by
-        ' zero, a failed lookup) is skipped and its cell keeps whatever it held before. Execution
-        ' still reaches the restore block at the end.
+        ' zero, a failed lookup) is skipped and its cell, cleared beforehand, stays empty.
+        ' Execution still reaches the restore block and the error message at the end.
         On Error Resume Next
 
         Dim tempvals(3) As Decimal
@@ -37,6 +37,7 @@ Partial Public Class F_VK_Nagruzki
         ' If no cell is current, this assignment is skipped and Y keeps its earlier value, so that
         ' column is written.
         Y = grdResult.CurrentCell.ColumnIndex
+        For X = 0 To 29 : grdResult.Rows(X).Cells(Y).Value = Nothing : Next
         grdResult.Columns(Y).HeaderText = "1" & "-" & cmbDom.SelectedIndex
         grdResult.Rows(0).Cells(Y).Value = rtfNaimen_Dom.Text
 
@@ -55,8 +56,8 @@ Partial Public Class F_VK_Nagruzki
         X = 0
         ' This lookup assumes grdNP is sorted ascending by column 0. It takes column 1 of the row
         ' just before the first one that exceeds the value. If the first row already exceeds it,
-        ' index -1 throws and row 11 is left unchanged. If no row exceeds it, row 11 is left
-        ' unchanged too.
+        ' index -1 throws and row 11 is left empty. If no row exceeds it, row 11 is left empty
+        ' too.
         Do Until X = grdNP.RowCount
             If grdNP.Rows(X).Cells(0).Value > grdResult.Rows(10).Cells(Y).Value Then
                 grdResult.Rows(11).Cells(Y).Value = grdNP.Rows(X - 1).Cells(1).Value
@@ -124,6 +125,7 @@ Partial Public Class F_VK_Nagruzki
             txtPrib_Chas_Dom.Text = tempvals(2)
             txt_Gor_Sut_Dom.Text = tempvals(3)
         End If
+        If Err.Number <> 0 Then MsgBox(Err.Description)
 
     End Sub
 
@@ -131,6 +133,7 @@ Partial Public Class F_VK_Nagruzki
         On Error Resume Next
 
         Y = grdResult.CurrentCell.ColumnIndex
+        For X = 0 To 29 : grdResult.Rows(X).Cells(Y).Value = Nothing : Next
         grdResult.Columns(Y).HeaderText = "2" & "-" & cmbEda.SelectedIndex
         grdResult.Rows(0).Cells(Y).Value = rtfNaimen_Eda.Text
 
@@ -169,8 +172,7 @@ Partial Public Class F_VK_Nagruzki
         grdResult.Rows(15).Cells(Y).Value = FormatNumber(0.005 * grdResult.Rows(6).Cells(Y).Value * grdResult.Rows(14).Cells(Y).Value, 2)
 
         grdResult.Rows(17).Cells(Y).Value = FormatNumber(txtSutki.Text * grdResult.Rows(8).Cells(Y).Value / 1000, 2)
-        ' If txtTime is empty or zero, this division throws and rows 16 and 25 keep their old
-        ' values.
+        ' If txtTime is empty or zero, this division throws and rows 16 and 25 stay empty.
         grdResult.Rows(16).Cells(Y).Value = FormatNumber(grdResult.Rows(17).Cells(Y).Value / txtTime.Text, 2)
         grdResult.Rows(18).Cells(Y).Value = FormatNumber(txtSutki.Text * grdResult.Rows(7).Cells(Y).Value / 1000, 2)
         grdResult.Rows(19).Cells(Y).Value = FormatNumber(txtGor_Eda.Text * txtChas.Text / (txtPrib_Eda.Text * 3600), 3)
@@ -204,7 +206,9 @@ Partial Public Class F_VK_Nagruzki
         grdResult.Rows(29).Cells(Y).Value = txtTime.Text
 
         grdResult.Rows(35).Cells(Y).Value = "Условные блюда"
+        If Err.Number <> 0 Then MsgBox(Err.Description)
     End Sub
+
 
     ''' <summary>
     ''' Example: 50 with case 0 gives 2.2 * 50 * 2 = 220. Writing txtChas raises the handler below,

@@ -79,13 +79,14 @@ line:
 
     Private Sub btnAdd_Dush_Click(sender As Object, e As EventArgs) Handles btnAdd_Dush.Click
         ' Any failing statement below (text that is not a number, a zero divisor, a lookup that
-        ' finds nothing) is skipped and the run goes on, so that cell keeps whatever it held
-        ' before.
+        ' finds nothing) is skipped and the run goes on, so that cell, cleared beforehand, stays
+        ' empty and the error is shown at the end.
         On Error Resume Next
 
         ' Results always go into the column of the current cell, replacing whatever variant is
         ' already there.
         Y = grdResult.CurrentCell.ColumnIndex
+        For X = 0 To 29 : grdResult.Rows(X).Cells(Y).Value = Nothing : Next
 
         grdResult.Columns(Y).HeaderText = "3-" & cmbDush.SelectedIndex
 
@@ -107,7 +108,7 @@ line:
         Do Until X = grdNP.RowCount
             ' Finds the first table row whose column 0 is greater than the computed value and
             ' takes column 1 of the row before it, so grdNP must be sorted ascending by column 0.
-            ' If no row is greater, row 11 is left unchanged.
+            ' If no row is greater, row 11 is left empty.
             If grdNP.Rows(X).Cells(0).Value > grdResult.Rows(10).Cells(Y).Value Then
                 grdResult.Rows(11).Cells(Y).Value = grdNP.Rows(X - 1).Cells(1).Value
                 Exit Do
@@ -159,6 +160,7 @@ line:
         grdResult.Rows(28).Cells(Y).Value = FormatNumber(grdResult.Rows(25).Cells(Y).Value * 60 * 1000, 0) & "кКал/час (" & FormatNumber(grdResult.Rows(25).Cells(Y).Value * 60 * 1.163, 2) & "кВт/час)"
         grdResult.Rows(29).Cells(Y).Value = "24"
         grdResult.Rows(35).Cells(Y).Value = Label35.Text
+        If Err.Number <> 0 Then MsgBox(Err.Description)
 
 
     End Sub

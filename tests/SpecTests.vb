@@ -204,10 +204,14 @@ Public Class SpecTests
         Assert.StartsWith("Tройник стальной %%c108x3-89x3 ", CStr(f.grdSpec.Rows(0).Cells(1).Value))
         Assert.Equal(2.16D, f.grdSpec.Rows(0).Cells(6).Value)        ' 0,2*7,77 + 0,096*6,36
         Assert.Equal("Задвижка", f.grdSpec.Rows(3).Cells(1).Value)
+        ' A new main diameter clears the branch choice and leaves its sizes.
+        f.cmbMajorD.SelectedItem = "150"
+        Assert.Equal({-1, 0.096}, {f.cmbMinorD.SelectedIndex, CDbl(f.txtL2.Text)})
     End Sub
 
     <Fact>
     Public Sub CrossCountsTheBranchTwiceAndSizesComeFromAFittingName()
+
         Dim f = Svar(True)
         Assert.StartsWith("Крест стальной %%c108x3-89x3 ", CStr(f.grdSpec.Rows(0).Cells(1).Value))
         Assert.Equal(2.78D, f.grdSpec.Rows(0).Cells(6).Value)        ' 0,2*7,77 + 2*0,096*6,36

@@ -237,14 +237,16 @@ Partial Public Class F_Spec
                 txtDy2.Text = 8
                 txtL1.Text = 0.5
         End Select
-        ' Clearing the minor selection raises cmbMinorD_SelectedIndexChanged with empty text, so
-        ' no case matches there but its final subtraction still runs.
+        ' Clearing the minor selection raises cmbMinorD_SelectedIndexChanged, which returns at
+        ' once and leaves the branch sizes until a minor diameter is chosen again.
         cmbMinorD.SelectedIndex = -1
     End Sub
     'выбор промежуточного диаметра
     Private Sub cmbMinorD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMinorD.SelectedIndexChanged
+        If cmbMinorD.SelectedIndex = -1 Then Exit Sub
         Dim strSelect As String = cmbMinorD.Text
         Select Case strSelect
+
             Case 50
                 txtd1.Text = 57
                 txtd2.Text = 3

@@ -94,8 +94,9 @@ Partial Public Class F_VKK
             .Columns.Add("КС20.9", "Сталь")
             .Columns.Add("КС25.6", "Бетон")
             .Columns.Add("КС25.6", "Сталь")
-            .Columns.Add("КС25.12", "Бетон")
-            .Columns.Add("КС25.12", "Сталь")
+            .Columns.Add("КС25.9", "Бетон")
+            .Columns.Add("КС25.9", "Сталь")
+
 
             .Columns.Add("ПП10-1", "Бетон")
             .Columns.Add("ПП10-1", "Сталь")

@@ -16,8 +16,9 @@ Partial Public Class F_Main
             ' LIKE here matches only the exact Id.
             GetDataSpec("SELECT * FROM User WHERE Id LIKE '" + Hex(CreateObject("Scripting.FileSystemObject").GetDrive("C").SerialNumber) + "'")
             Try
-                ' visitForms is Nothing until a stored list is adopted further down, so indexing
+                ' visitForms is empty until a stored list is adopted further down, so indexing
                 ' it throws here and the empty Catch skips the row-count prefix.
+
                 If Char.IsDigit(visitForms(0)) Then
                     ' Первый символ — цифра
                     Dim chars() As Char = visitForms.ToCharArray()

@@ -312,7 +312,6 @@ Public Class LoadsTests
         Answer(DialogResult.OK)
         r = Dom(f, "сто", "15.6", "10", "0.2", "200", "300", "120")
         Assert.Equal({"сто", Nothing, Nothing, Nothing}, {r(1), r(10), r(17), r(26)})
-
     End Sub
 
     ' α: the table row at or below NP (rows 0.5 -> 0.678, 0.6 -> 0.742); beyond the table nothing.
@@ -390,8 +389,6 @@ Public Class LoadsTests
         r = Column(f.grdResult, 0)
         Assert.Equal({Nothing, Nothing, Nothing}, {r(3), r(10), r(18)})
         f.txtOb_Dush.Text = "500"
-
-
     End Sub
 
     <Fact>

@@ -141,7 +141,6 @@ Public Class RefTests
         Dim f = Opened(Forms.F_Meteo, "Глубина промерзания")
         Assert.Equal(7, f.lstMeteo.Items.Count)      ' the first country, Кыргызстан, on opening
         f.TabControl1.SelectedIndex = 1
-
         f.lstStrana.SelectedIndex = f.lstStrana.FindStringExact("Казахстан")
         Assert.Equal(3, f.lstMeteo.Items.Count)
         Assert.Equal("Алматы", f.Label5.Text)

@@ -211,7 +211,6 @@ Public Class SpecTests
 
     <Fact>
     Public Sub CrossCountsTheBranchTwiceAndSizesComeFromAFittingName()
-
         Dim f = Svar(True)
         Assert.StartsWith("Крест стальной %%c108x3-89x3 ", CStr(f.grdSpec.Rows(0).Cells(1).Value))
         Assert.Equal(2.78D, f.grdSpec.Rows(0).Cells(6).Value)        ' 0,2*7,77 + 2*0,096*6,36

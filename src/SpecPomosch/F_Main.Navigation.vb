@@ -18,7 +18,6 @@ Partial Public Class F_Main
             Try
                 ' visitForms is empty until a stored list is adopted further down, so indexing
                 ' it throws here and the empty Catch skips the row-count prefix.
-
                 If Char.IsDigit(visitForms(0)) Then
                     ' Первый символ — цифра
                     Dim chars() As Char = visitForms.ToCharArray()

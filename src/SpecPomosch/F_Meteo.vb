@@ -87,7 +87,6 @@ Public Class F_Meteo
         lstStrana.ValueMember = "Strana"
         lstStrana.DataSource = StranaDataBindingSource
 
-
         lstMeteo.DataSource = MeteoDataBindingSource
         lstMeteo.DisplayMember = "Naimen"
 

@@ -246,7 +246,6 @@ Partial Public Class F_Spec
         If cmbMinorD.SelectedIndex = -1 Then Exit Sub
         Dim strSelect As String = cmbMinorD.Text
         Select Case strSelect
-
             Case 50
                 txtd1.Text = 57
                 txtd2.Text = 3

@@ -209,7 +209,6 @@ Partial Public Class F_VK_Nagruzki
         If Err.Number <> 0 Then MsgBox(Err.Description)
     End Sub
 
-
     ''' <summary>
     ''' Example: 50 with case 0 gives 2.2 * 50 * 2 = 220. Writing txtChas raises the handler below,
     ''' which then recomputes txtSutki. Non-numeric text, or an index outside 0 to 2, leaves txtChas

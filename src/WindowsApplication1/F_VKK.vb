@@ -97,7 +97,6 @@ Partial Public Class F_VKK
             .Columns.Add("КС25.9", "Бетон")
             .Columns.Add("КС25.9", "Сталь")
 
-
             .Columns.Add("ПП10-1", "Бетон")
             .Columns.Add("ПП10-1", "Сталь")
             .Columns.Add("ПП10-2", "Бетон")
